@@ -1,0 +1,15 @@
+''' <summary>
+''' Each delegate takes a sender and an args object. Paired Handler and DoneHandler delegates share
+''' one args type.
+''' </summary>
+Friend Delegate Sub ArchiveEventHandler(ByVal sender As Object, ByVal e As ArchiveEventArgs)
+
+Friend Delegate Sub FileEntryHandler(ByVal sender As Object, ByVal e As FileEntryEventArgs)
+
+Friend Delegate Sub FileEntryDoneHandler(ByVal sender As Object, ByVal e As FileEntryEventArgs)
+
+Friend Delegate Sub ItemHandler(ByVal sender As Object, ByVal e As ItemEventArgs)
+
+Friend Delegate Sub ChunkHandler(ByVal sender As Object, ByVal e As ChunkEventArgs)
+
+Friend Delegate Sub ChunkDoneHandler(ByVal sender As Object, ByVal e As ChunkEventArgs)

@@ -1,0 +1,34 @@
+''' <summary>
+'''   Defines methods for opening and creating archive entries.
+''' </summary>
+Friend Interface IEntrySource
+    ''' <summary>
+    '''   Opens an entry for a file given its name.
+    ''' </summary>
+    Function Open(ByVal fileName As String) As ArchiveEntry
+
+    ''' <summary>
+    '''   Opens an entry for a file given its name.
+    ''' </summary>
+    Function Open(ByVal fileName As String, ByVal useFileSystem As Boolean) As ArchiveEntry
+
+    ''' <summary>
+    '''   Creates an entry for the name passed.
+    ''' </summary>
+    Function Create(ByVal directoryName As String) As ArchiveEntry
+
+    ''' <summary>
+    '''   Creates an entry for the name passed.
+    ''' </summary>
+    Function Create(ByVal directoryName As String, ByVal useFileSystem As Boolean) As ArchiveEntry
+
+    ''' <summary>
+    '''   Gets the encoder applied to entry names.
+    ''' </summary>
+    Function GetNameEncoder() As INameEncoder
+
+    ''' <summary>
+    '''   Sets the encoder applied to entry names.
+    ''' </summary>
+    Sub SetNameEncoder(ByVal encoder As INameEncoder)
+End Interface

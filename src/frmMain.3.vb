@@ -1,0 +1,51 @@
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuItemZero As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabelOne As System.Windows.Forms.Label
+    Friend WithEvents LabelTwo As System.Windows.Forms.Label
+    Friend WithEvents LabelThree As System.Windows.Forms.Label
+    Friend WithEvents LabelFour As System.Windows.Forms.Label
+    Friend WithEvents LabelFive As System.Windows.Forms.Label
+    Friend WithEvents LabelSix As System.Windows.Forms.Label
+    Friend WithEvents LabelSeven As System.Windows.Forms.Label
+    Friend WithEvents LabelEight As System.Windows.Forms.Label
+    Friend WithEvents LabelNine As System.Windows.Forms.Label
+    Friend WithEvents LabelTen As System.Windows.Forms.Label
+    Friend WithEvents LabelEleven As System.Windows.Forms.Label
+    Friend WithEvents LabelTwelve As System.Windows.Forms.Label
+    Friend WithEvents MenuItemOne As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeparatorOne As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItemTwo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItemThree As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeparatorTwo As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SeparatorThree As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItemFour As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabelThirteen As System.Windows.Forms.Label
+    Friend WithEvents LabelFourteen As System.Windows.Forms.Label
+    Friend WithEvents LabelFifteen As System.Windows.Forms.Label
+    Friend WithEvents LabelSixteen As System.Windows.Forms.Label
+    Friend WithEvents MenuItemFive As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItemSix As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeparatorFour As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItemSeven As System.Windows.Forms.ToolStripMenuItem
+
+    ''' <summary>
+    ''' ResizeBegin fires before the user moves or resizes, so the flag and size describe the window
+    ''' before the drag.
+    ''' </summary>
+    Private Sub UpdateCenteredFlag(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
+        _cachedSize = Me.Size
+        ' Cleared first so any position outside the band leaves the window marked as not centred.
+        _centerWindow = False
+        ' Centred means Left within 50 px either side of the centred position, and Top between 23
+        ' px above and 33 px below it. Example: working width 1920, form width 800 gives centre
+        ' 560, so Left 510 to 610 counts.
+        If Me.Left >= (My.Computer.Screen.WorkingArea.Width - Me.Width) * 0.5 - 50 And _
+           Me.Left <= (My.Computer.Screen.WorkingArea.Width - Me.Width) * 0.5 + 50 And _
+           Me.Top >= (My.Computer.Screen.WorkingArea.Height - Me.Height) * 0.5 - 23 And _
+           Me.Top <= (My.Computer.Screen.WorkingArea.Height - Me.Height) * 0.5 + 33 Then
+            _centerWindow = True
+        End If
+    End Sub
+End Class

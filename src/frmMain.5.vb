@@ -1,0 +1,264 @@
+Option Explicit On
+Option Strict On
+
+Imports System.Text
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+#Region ""
+
+    ''' <summary>
+    ''' Exports one result to a text file. The result is bound to the shared controls first, and the
+    ''' sections the settings allow are written from them.
+    ''' </summary>
+    Private Sub ExportResults(ByVal e As ResultSet)
+        Try
+            Me.Cursor = Cursors.WaitCursor
+
+            Dim sfd As New SaveFileDialog
+            With sfd
+                .Filter = ResourceStrings.vc(2145154827)
+                ' Every value other than ResultA goes to the second tab.
+                Select Case e
+                    Case ResultSet.ResultA
+                        .Title = ResourceStrings.vc(2145154925)
+                        MainTabs().SelectedIndex = 0
+                    Case Else
+                        .Title = ResourceStrings.vc(2145154887)
+                        MainTabs().SelectedIndex = 1
+                End Select
+                ' The chosen set is kept so later code knows which result the controls show.
+                _currentResultSet = e
+                ' Controls are bound before SourceTextBox is read, so the suggested folder and
+                ' file name come from the chosen result's source file.
+                BindControls(_currentResultSet)
+                If IO.File.Exists(SourceTextBox.Text) Then
+                    .InitialDirectory = IO.Path.GetDirectoryName(SourceTextBox.Text)
+                    .FileName = IO.Path.GetFileNameWithoutExtension(SourceTextBox.Text) & ResourceStrings.vc(2145154737)
+                End If
+                ' Leaving here on cancel still runs the Finally block, which resets the cursor.
+                If .ShowDialog <> DialogResult.OK Then Exit Sub
+                ' The wait cursor is set again for the build and write that follow the dialog.
+                Me.Cursor = Cursors.WaitCursor
+            End With
+
+            Dim lines As String = Application.ProductName & ResourceStrings.vc(2145154726)
+            If Settings.ExportSystemInformation = True Then
+                lines &= ResourceStrings.vc(2145154702)
+                ' Labels are padded to 32 characters to line up the value column. A 9-character
+                ' label gets 23 spaces, but a label longer than 32 characters is not cut and
+                ' shifts its value right.
+                lines &= LabelFourteen.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetInfoLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetPathLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetNormalLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetVertexLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetTextureLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= ResourceStrings.vc(2145155367)
+            End If
+
+            If Settings.ExportBenchmarkSettings = True Then
+                lines &= ResourceStrings.vc(2145154785)
+                lines &= LabelSix.Text.PadRight(32) & FrequencyLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= LabelFive.Text.PadRight(32) & VoltageLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= LabelFour.Text.PadRight(32) & CurrentLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= LabelThree.Text.PadRight(32) & PowerLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= LabelTwo.Text.PadRight(32) & EfficiencyLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= LabelOne.Text.PadRight(32) & NoiseLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= (FeatureOneCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureOneCheck.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureTwoCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureTwoCheck.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureThreeCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureThreeCheck.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureFourCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFourCheck.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureFiveCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFiveCheck.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureSixCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureSixCheck.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= ResourceStrings.vc(2145155367)
+            End If
+
+            Dim hasValues As Boolean = False
+            For Each lvg As ListViewGroup In GetModelList().Groups
+                ' The flag is reset for every group, so each group is judged only on its own
+                ' items.
+                hasValues = False
+                For Each lvi As ListViewItem In lvg.Items
+                    ' ValueColumn must be a valid subitem index for every item, or the outer
+                    ' handler reports the exception.
+                    If lvi.SubItems(ValueColumn).Text <> ResourceStrings.vc(2145154838) Then hasValues = True : Exit For
+                Next
+                ' With ExportEmptyFields off, a group whose items all hold the empty marker is
+                ' left out, heading included.
+                If Settings.ExportEmptyFields = True OrElse hasValues Then
+                    lines &= ResourceStrings.vc(2145154763) & lvg.Header & ResourceStrings.vc(2145154611)
+                    For Each lvi As ListViewItem In lvg.Items
+                        If Settings.ExportEmptyFields = True OrElse lvi.SubItems(ValueColumn).Text <> ResourceStrings.vc(2145154838) Then
+                            lines &= (lvi.Text & ResourceStrings.vc(2145154617)).PadRight(32) & lvi.SubItems(ValueColumn).Text & ResourceStrings.vc(2145155367)
+                        End If
+                    Next
+                    lines &= ResourceStrings.vc(2145155367)
+                End If
+            Next
+
+            Try
+                ' Trim removes the trailing blank line written after the last section.
+                ' Encoding.Default is the system ANSI code page on .NET Framework.
+                IO.File.WriteAllText(sfd.FileName, lines.Trim, Encoding.Default)
+            Catch ex As Exception
+                MsgBox(ResourceStrings.vc(2145154593) & ex.Message, MsgBoxStyle.Critical)
+            End Try
+        Catch ex As Exception
+            MsgBox(ResourceStrings.vc(2145154672) & ex.Message, MsgBoxStyle.Critical)
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes a comparison report with side-by-side columns, each padded to 28 characters after the
+    ''' 32-character label column.
+    ''' </summary>
+    Private Sub ExportReport()
+        Try
+            Me.Cursor = Cursors.WaitCursor
+            Dim sfd As New SaveFileDialog
+            With sfd
+                .Filter = ResourceStrings.vc(2145154827)
+                .Title = ResourceStrings.vc(2145154629)
+                ' The suggested name joins the ResultA source name and the output file name, so
+                ' ResultA must be bound first.
+                BindControls(ResultSet.ResultA)
+                If IO.File.Exists(SourceTextBox.Text) Then
+                    .InitialDirectory = IO.Path.GetDirectoryName(SourceTextBox.Text)
+                    .FileName = IO.Path.GetFileNameWithoutExtension(SourceTextBox.Text) & ResourceStrings.vc(2145154470) & IO.Path.GetFileNameWithoutExtension(GetOutputTextBox().Text) & ResourceStrings.vc(2145154737)
+                End If
+                If .ShowDialog <> DialogResult.OK Then Exit Sub
+                Me.Cursor = Cursors.WaitCursor
+            End With
+
+            Dim lines As String = Application.ProductName & ResourceStrings.vc(2145154475)
+
+            If Settings.ExportSystemInformation = True Then
+                ' The system, path and other summary labels are shared by both results, so each
+                ' block must bind its result just before it is read. This block leaves ResultB
+                ' bound.
+                BindControls(ResultSet.ResultA)
+                lines &= ResourceStrings.vc(2145154553).PadRight(32) & ResourceStrings.vc(2145154526)
+                lines &= LabelFourteen.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetInfoLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetPathLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetNormalLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetVertexLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetTextureLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= ResourceStrings.vc(2145155367)
+
+                BindControls(ResultSet.ResultB)
+                lines &= ResourceStrings.vc(2145154553).PadRight(32) & ResourceStrings.vc(2145154507)
+                lines &= LabelFourteen.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetInfoLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetPathLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetNormalLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetVertexLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= GetTextureLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= ResourceStrings.vc(2145155367)
+            End If
+
+            If Settings.ExportBenchmarkSettings = True Then
+                ' ResultA is bound again because the system block may have left ResultB bound. The
+                ' first value column reads the bound ResultA; the second column reads a separate
+                ' set of labels and check boxes.
+                BindControls(ResultSet.ResultA)
+                lines &= ResourceStrings.vc(2145154360).PadRight(32) & ResourceStrings.vc(2145154333).PadRight(28) & ResourceStrings.vc(2145154507)
+                lines &= LabelSix.Text.PadRight(32) & FrequencyLabel.Text.PadRight(28) & GetTertiaryLabel().Text & ResourceStrings.vc(2145155367)
+                lines &= LabelFive.Text.PadRight(32) & VoltageLabel.Text.PadRight(28) & GetSecondaryLabel().Text & ResourceStrings.vc(2145155367)
+                lines &= LabelFour.Text.PadRight(32) & CurrentLabel.Text.PadRight(28) & ErrorLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= LabelThree.Text.PadRight(32) & PowerLabel.Text.PadRight(28) & ProgressLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= LabelTwo.Text.PadRight(32) & EfficiencyLabel.Text.PadRight(28) & HintLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= LabelOne.Text.PadRight(32) & NoiseLabel.Text.PadRight(28) & ZoomLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= (FeatureOneCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureOneCheck.Checked.ToString.PadRight(28) & GridCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureTwoCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureTwoCheck.Checked.ToString.PadRight(28) & NormalsCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureThreeCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureThreeCheck.Checked.ToString.PadRight(28) & BoundsCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureFourCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFourCheck.Checked.ToString.PadRight(28) & TexturedCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureFiveCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFiveCheck.Checked.ToString.PadRight(28) & ShadedCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureSixCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureSixCheck.Checked.ToString.PadRight(28) & WireframeCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= ResourceStrings.vc(2145155367)
+            End If
+
+            Dim hasValues As Boolean = False
+            For Each lvg As ListViewGroup In GetModelList().Groups
+                hasValues = False
+                For Each lvi As ListViewItem In lvg.Items
+                    ' A row counts as having values if either column 1 or column 2 differs from
+                    ' the empty marker. Column 3 is never checked.
+                    If lvi.SubItems(1).Text = ResourceStrings.vc(2145154838) AndAlso lvi.SubItems(2).Text = ResourceStrings.vc(2145154838) Then Continue For
+                    hasValues = True
+                    Exit For
+                Next
+                If Settings.ExportEmptyFields = True OrElse hasValues Then
+                    lines &= (ResourceStrings.vc(2145154763) & lvg.Header & ResourceStrings.vc(2145154316)).PadRight(32)
+                    ' The column header row is written only after the first group's heading. If
+                    ' the first group is skipped for having no values, the report has no header
+                    ' row.
+                    If lvg.Equals(GetModelList().Groups(0)) Then lines &= ResourceStrings.vc(2145154333).PadRight(28) & ResourceStrings.vc(2145154420).PadRight(28) & ResourceStrings.vc(2145154403)
+                    lines &= ResourceStrings.vc(2145155367)
+                    For Each lvi As ListViewItem In lvg.Items
+                        ' A row is dropped only when ExportEmptyFields is off and both column 1
+                        ' and column 2 hold the empty marker.
+                        If Settings.ExportEmptyFields = False AndAlso lvi.SubItems(1).Text = ResourceStrings.vc(2145154838) Then
+                            If lvi.SubItems(2).Text = ResourceStrings.vc(2145154838) Then Continue For
+                        End If
+
+                        ' Each item must have at least four subitems, or the outer handler reports
+                        ' the exception.
+                        lines &= (lvi.Text & ResourceStrings.vc(2145154617)).PadRight(32) & lvi.SubItems(1).Text.PadRight(28) & lvi.SubItems(2).Text.PadRight(28) & lvi.SubItems(3).Text & ResourceStrings.vc(2145155367)
+                    Next
+                    lines &= ResourceStrings.vc(2145155367)
+                End If
+            Next
+
+            Try
+                IO.File.WriteAllText(sfd.FileName, lines.Trim, Encoding.Default)
+            Catch ex As Exception
+                MsgBox(ResourceStrings.vc(2145154593) & ex.Message, MsgBoxStyle.Critical)
+            End Try
+        Catch ex As Exception
+            MsgBox(ResourceStrings.vc(2145154672) & ex.Message, MsgBoxStyle.Critical)
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
+    End Sub
+
+#End Region
+
+#Region ""
+
+    Private Sub ShowFormSize(ByVal sender As Object, ByVal e As EventArgs)
+        Dim res As MsgBoxResult = MsgBox(Me.Size.ToString)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the widths of columns 0 to 3, each followed by the separator resource string.
+    ''' </summary>
+    Private Sub ShowColumnWidths(ByVal sender As Object, ByVal e As EventArgs)
+        Dim size(6) As String
+        For i As Integer = 0 To 0
+            size(i) = CStr(GetModelList().Columns(i).Width)
+        Next
+        size(1) = ResourceStrings.vc(2145155367)
+        size(2) = CStr(GetModelList().Columns(1).Width)
+        size(3) = ResourceStrings.vc(2145155367)
+        size(4) = CStr(GetModelList().Columns(2).Width)
+        size(5) = ResourceStrings.vc(2145155367)
+        size(6) = CStr(GetModelList().Columns(3).Width)
+        MsgBox(String.Concat(size))
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' The values match the main tab indexes used when exporting a single result.
+    ''' </summary>
+    Public Enum ResultSet
+        ResultA = 0
+        ResultB = 1
+    End Enum
+
+End Class
