@@ -9,4 +9,22 @@ Friend Module Resources2
     Private resourceMan As Global.System.Resources.ResourceManager
     
     Private resourceCulture As Global.System.Globalization.CultureInfo
+    
+    '''<summary>
+    '''  Blank placeholder for the open image: the art is missing.
+    '''</summary>
+    Friend ReadOnly Property ImageOpen() As System.Drawing.Bitmap
+        Get
+            Return New Global.System.Drawing.Bitmap(16, 16)
+        End Get
+    End Property
+    
+    '''<summary>
+    '''  Blank placeholder for the menu image: the art is missing.
+    '''</summary>
+    Friend ReadOnly Property ImageMenu() As System.Drawing.Bitmap
+        Get
+            Return New Global.System.Drawing.Bitmap(16, 16)
+        End Get
+    End Property
 End Module

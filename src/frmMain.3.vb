@@ -31,6 +31,21 @@ Partial Public Class frmMain
     Friend WithEvents MenuItemSeven As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
+    ''' The updater's names for Help's online documentation and check for updates items.
+    ''' </summary>
+    Friend ReadOnly Property mnuHelpEmergencyDocumentation() As System.Windows.Forms.ToolStripMenuItem
+        Get
+            Return Me.MenuItemFive
+        End Get
+    End Property
+
+    Friend ReadOnly Property mnuHelpCheckUpdates() As System.Windows.Forms.ToolStripMenuItem
+        Get
+            Return Me.MenuItemSix
+        End Get
+    End Property
+
+    ''' <summary>
     ''' ResizeBegin fires before the user moves or resizes, so the flag and size describe the window
     ''' before the drag.
     ''' </summary>

@@ -122,7 +122,7 @@ Partial Public Class frmMain
         Me.TypeLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
-                      Me.GetTypeLabel, _
+                      Me.GetStatusLabel, _
                       Me.LightLabel), _
                       Label)
 
@@ -214,7 +214,7 @@ Partial Public Class frmMain
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.GetGridCheck, _
-                  Me.SmoothingCheckBox), _
+                  Me.LightingCheckBox), _
                   CheckBox)
 
         Me.FeatureFourCheck = _

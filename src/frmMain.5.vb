@@ -175,7 +175,7 @@ Partial Public Class frmMain
                 lines &= LabelOne.Text.PadRight(32) & NoiseLabel.Text.PadRight(28) & ZoomLabel.Text & ResourceStrings.vc(2145155367)
                 lines &= (FeatureOneCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureOneCheck.Checked.ToString.PadRight(28) & GridCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
                 lines &= (FeatureTwoCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureTwoCheck.Checked.ToString.PadRight(28) & NormalsCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureThreeCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureThreeCheck.Checked.ToString.PadRight(28) & BoundsCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureThreeCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureThreeCheck.Checked.ToString.PadRight(28) & LightingCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
                 lines &= (FeatureFourCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFourCheck.Checked.ToString.PadRight(28) & TexturedCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
                 lines &= (FeatureFiveCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFiveCheck.Checked.ToString.PadRight(28) & ShadedCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
                 lines &= (FeatureSixCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureSixCheck.Checked.ToString.PadRight(28) & WireframeCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)

@@ -10,88 +10,40 @@ Partial Public Class frmMain
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents _fixedFramerateALabel As System.Windows.Forms.Label
-    Friend WithEvents _processCountALabel As System.Windows.Forms.Label
-    Friend WithEvents _mainWindowSizeMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _tabControl As System.Windows.Forms.TabControl
-    Friend WithEvents _tabPage1 As System.Windows.Forms.TabPage
-    Friend WithEvents _tabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents _columnHeader3 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents _groupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents _processCountBLabel As System.Windows.Forms.Label
-    Friend WithEvents _label6 As System.Windows.Forms.Label
-    Friend WithEvents _memoryBLabel As System.Windows.Forms.Label
-    Friend WithEvents _label8 As System.Windows.Forms.Label
-    Friend WithEvents _operatingSystemBLabel As System.Windows.Forms.Label
-    Friend WithEvents _label10 As System.Windows.Forms.Label
-    Friend WithEvents _videoCardBLabel As System.Windows.Forms.Label
-    Friend WithEvents _processorBLabel As System.Windows.Forms.Label
-    Friend WithEvents _label13 As System.Windows.Forms.Label
-    Friend WithEvents _label14 As System.Windows.Forms.Label
-    Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
-    Friend WithEvents _fixedFramerateBLabel As System.Windows.Forms.Label
-    Friend WithEvents _forceSoftwareFPFilteringBCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _colorMipmapsBCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _forceSoftwareVertexShaderBCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _disablePostProcessingBCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _disableHWShadowMappingBCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _forceFullPrecisionBCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _psProfileBLabel As System.Windows.Forms.Label
-    Friend WithEvents _vsProfileBLabel As System.Windows.Forms.Label
-    Friend WithEvents _textureFilteringBLabel As System.Windows.Forms.Label
-    Friend WithEvents _antiAliasingBLabel As System.Windows.Forms.Label
-    Friend WithEvents _resolutionBLabel As System.Windows.Forms.Label
-    Friend WithEvents _openResultBMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _exitMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _listViewColumnSizesMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _columnHeader4 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents _closeResultAMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _closeResultBMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _helpMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _openResultAButton As System.Windows.Forms.Button
-    Friend WithEvents _groupBox5 As System.Windows.Forms.GroupBox
-    Friend WithEvents _resultFileATextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _groupBox6 As System.Windows.Forms.GroupBox
-    Friend WithEvents _resultFileBTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _openResultBButton As System.Windows.Forms.Button
-    Friend WithEvents _exportMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _exportResultAMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _exportResultBMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _exportResultsContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _contextExportResultAMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _contextExportResultBMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _toolsMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _optionsMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _fixedFramerateTitleLabel As System.Windows.Forms.Label
-    Friend WithEvents _psProfileTitleLabel As System.Windows.Forms.Label
-    Friend WithEvents _vsProfileTitleLabel As System.Windows.Forms.Label
-    Friend WithEvents _textureFilteringTitleLabel As System.Windows.Forms.Label
-    Friend WithEvents _antiAliasingTitleLabel As System.Windows.Forms.Label
-    Friend WithEvents _resolutionTitleLabel As System.Windows.Forms.Label
-    Friend WithEvents _label1 As System.Windows.Forms.Label
-    Friend WithEvents _label2 As System.Windows.Forms.Label
-    Friend WithEvents _label3 As System.Windows.Forms.Label
-    Friend WithEvents _label4 As System.Windows.Forms.Label
-    Friend WithEvents _label5 As System.Windows.Forms.Label
-    Friend WithEvents _label7 As System.Windows.Forms.Label
-    Friend WithEvents _documentationMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _aboutMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _exportResultComparisonMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _separator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _contextExportResultComparisonMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _motherboardALabel As System.Windows.Forms.Label
-    Friend WithEvents _motherboardTitleLabel As System.Windows.Forms.Label
-    Friend WithEvents _motherboardBLabel As System.Windows.Forms.Label
-    Friend WithEvents _label11 As System.Windows.Forms.Label
-    Friend WithEvents _onlineDocumentationMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _checkUpdateMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator7 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _feedbackMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSecondaryLabel As System.Windows.Forms.Label
+    Friend WithEvents GetTertiaryLabel As System.Windows.Forms.Label
+    ''' <summary>
+    ''' WithEvents lets Handles clauses bind to these fields, and assigning a new object to a field
+    ''' moves those handlers onto it, so replace controls by assignment to keep their events wired.
+    ''' </summary>
+    Friend WithEvents GetOpenMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetSaveMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetPrintMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetListColumnHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GetEditMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetUndoMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetViewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetRunButton As System.Windows.Forms.Button
+    Friend WithEvents GetOptionsGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents GetInputTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetOutputGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents GetOutputTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetCloseButton As System.Windows.Forms.Button
+    Friend WithEvents GetHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetAboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetTrayContextMenu As System.Windows.Forms.ContextMenuStrip
+    ''' <summary>
+    ''' A ToolStripMenuItem can belong to only one strip at a time, so the context menu needs its
+    ''' own export items rather than sharing GetAboutMenuItem and GetExitMenuItem.
+    ''' </summary>
+    Friend WithEvents GetContextOpenMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetContextSaveMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetContextCloseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetContextExitMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 #Region "Vars/Declares"
     ''' <summary>
