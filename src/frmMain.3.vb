@@ -63,4 +63,27 @@ Partial Public Class frmMain
             _centerWindow = True
         End If
     End Sub
+
+    ''' <summary>
+    ''' A window that sat centred and changed size in the drag is centred again, and the window
+    ''' is kept inside the screen's working area.
+    ''' </summary>
+    Private Sub frmMain_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
+        If _centerWindow AndAlso _cachedSize <> Me.Size Then Me.CenterToScreen()
+
+        With My.Computer.Screen.WorkingArea
+            Me.Left = Math.Max(.Left, Math.Min(Me.Left, .Right - Me.Width))
+            Me.Top = Math.Max(.Top, Math.Min(Me.Top, .Bottom - Me.Height))
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the size while the window is Normal, so a maximised or minimised window still saves
+    ''' the size it is restored to. Settings is Nothing until Load.
+    ''' </summary>
+    Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        If Me.Settings IsNot Nothing AndAlso Me.WindowState = FormWindowState.Normal Then
+            Me.Settings.WindowSize = Me.Size
+        End If
+    End Sub
 End Class

@@ -230,14 +230,14 @@ Partial Public Class frmMain
 
 #Region ""
 
-    Private Sub ShowFormSize(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowFormSize(ByVal sender As Object, ByVal e As EventArgs) Handles FileMenuItem.Click
         Dim res As MsgBoxResult = MsgBox(Me.Size.ToString)
     End Sub
 
     ''' <summary>
     ''' Shows the widths of columns 0 to 3, each followed by the separator resource string.
     ''' </summary>
-    Private Sub ShowColumnWidths(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowColumnWidths(ByVal sender As Object, ByVal e As EventArgs) Handles GetPrintMenuItem.Click
         Dim size(6) As String
         For i As Integer = 0 To 0
             size(i) = CStr(GetModelList().Columns(i).Width)

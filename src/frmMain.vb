@@ -108,6 +108,122 @@ Partial Public Class frmMain
         InitializeComponent()
     End Sub
 
+#Region "Event Handlers"
+
+    ''' <summary>
+    ''' Settings is made and loaded here. Both result slots are cleared, so the designer's sample
+    ''' texts go, and result A is left current.
+    ''' </summary>
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.Settings = New XmlSettings
+        XmlSettings.Load(Me.Settings)
+        If Not Me.Settings.WindowSize.IsEmpty Then Me.Size = Me.Settings.WindowSize
+        Me.WindowState = Me.Settings.WindowState
+
+        ResetControls(ResultSet.ResultB)
+        ResetControls(ResultSet.ResultA)
+
+        If Me.Settings.CheckForUpdates Then AppHost.ParentProgram.Updater.CheckUpdates(False, False)
+    End Sub
+
+    ''' <summary>
+    ''' A window that is not Normal keeps the size that Resize kept while it was.
+    ''' </summary>
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        Me.Settings.WindowState = Me.WindowState
+        If Me.WindowState = FormWindowState.Normal Then Me.Settings.WindowSize = Me.Size
+        Me.Settings.Save()
+    End Sub
+
+    Private Sub OpenResult_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetActionMenuItem.Click, GetOpenMenuItem.Click, GetRunButton.Click, GetCloseButton.Click
+        Dim ofd As New OpenFileDialog
+        If ofd.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+
+        If sender Is Me.GetActionMenuItem OrElse sender Is Me.GetRunButton Then
+            OpenResult(ResultSet.ResultA, ofd.FileName)
+        Else
+            OpenResult(ResultSet.ResultB, ofd.FileName)
+        End If
+    End Sub
+
+    Private Sub Result_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs) Handles ModelTab.DragEnter, TextureTab.DragEnter, GetModelList.DragEnter
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
+    End Sub
+
+    ''' <summary>
+    ''' A file dropped on a tab or on the list goes to the selected tab's slot: a tab page takes
+    ''' drops only while it is the one shown.
+    ''' </summary>
+    Private Sub Result_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles ModelTab.DragDrop, TextureTab.DragDrop, GetModelList.DragDrop
+        OpenResult(CType(Me.MainTabs.SelectedIndex, ResultSet), CType(e.Data.GetData(DataFormats.FileDrop), String())(0))
+    End Sub
+
+    ''' <summary>
+    ''' The slot becomes current and its tab is selected before the file is loaded into it.
+    ''' </summary>
+    Private Sub OpenResult(ByVal Target As ResultSet, ByVal FileName As String)
+        Me._currentResultSet = Target
+        Me.MainTabs.SelectedIndex = Target
+        LoadFile(FileName)
+    End Sub
+
+    Private Sub CloseResultA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetEditMenuItem.Click
+        ResetControls(ResultSet.ResultA)
+        Me.HasResultA = False
+    End Sub
+
+    Private Sub CloseResultB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetUndoMenuItem.Click
+        ResetControls(ResultSet.ResultB)
+        Me.HasResultB = False
+    End Sub
+
+    Private Sub ExportResultA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetAboutMenuItem.Click, GetContextOpenMenuItem.Click
+        ExportResults(ResultSet.ResultA)
+    End Sub
+
+    Private Sub ExportResultB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetExitMenuItem.Click, GetContextSaveMenuItem.Click
+        ExportResults(ResultSet.ResultB)
+    End Sub
+
+    Private Sub ExportComparison_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemThree.Click, MenuItemFour.Click
+        ExportReport()
+    End Sub
+
+    Private Sub Exit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetSaveMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Options_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetContextExitMenuItem.Click
+        AppHost.Main().ToolStrip().ShowDialog(Me)
+    End Sub
+
+    Private Sub CheckUpdates_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemSix.Click
+        AppHost.ParentProgram.Updater.CheckUpdates(True, False)
+    End Sub
+
+    ''' <summary>
+    ''' Documentation opens the README shipped beside the executable, online documentation the
+    ''' address that the update check gave, and feedback a new mail to the contact address.
+    ''' </summary>
+    Private Sub HelpLink_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemOne.Click, MenuItemFive.Click, MenuItemSeven.Click
+        Dim Target As String = IO.Path.Combine(Application.StartupPath, "README.md")
+        If sender Is Me.MenuItemFive Then Target = frmUpdater.strOnlineDocumentationURL
+        If sender Is Me.MenuItemSeven Then Target = "mailto:" & frmUpdater.strContactEmail
+
+        Try
+            Process.Start(Target)
+        Catch ex As Exception
+            MsgBox("There was a problem opening " & Target & "." & _
+                   vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Private Sub About_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemTwo.Click
+        MsgBox(My.Application.Info.Title & " " & My.Application.Info.Version.ToString, MsgBoxStyle.Information)
+    End Sub
+
+#End Region
+
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
