@@ -3,13 +3,12 @@ Imports System.Reflection
 
 Public Class MainWindowTests
 
-    Private Shared Function Loaded(ByVal main As frmMain, ByVal name As String) As Boolean
-        Return CBool(GetType(frmMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main))
+    ''' <summary>
+    ''' The window's private HasResultA or HasResultB: whether the slot counts as loaded.
+    ''' </summary>
+    Private Shared Function Flag(ByVal name As String) As FieldInfo
+        Return GetType(frmMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance)
     End Function
-
-    Private Shared Sub Raise(ByVal main As frmMain, ByVal method As String)
-        GetType(Form).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, New Object() {EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub SettingsAreLoadedAtStartAndSavedAtClose()
@@ -40,14 +39,14 @@ Public Class MainWindowTests
         Ui.WithProgram(Sub(main)
                            main.MainTabs.SelectedIndex = 1
                            main.GetStatusLabel.Text = "sample"
-                           GetType(frmMain).GetField("HasResultA", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(main, True)
+                           Flag("HasResultA").SetValue(main, True)
                            Ui.Answers.Enqueue(Ui.FileAnswer(archive))
                            main.GetActionMenuItem.PerformClick()
 
                            Assert.Equal(0, main.MainTabs.SelectedIndex)
                            Assert.Equal(2, Ui.Messages.Count)
                            Assert.Equal(String.Empty, main.GetStatusLabel.Text)
-                           Assert.False(Loaded(main, "HasResultA"))
+                           Assert.False(CBool(Flag("HasResultA").GetValue(main)))
                        End Sub)
     End Sub
 
@@ -55,15 +54,15 @@ Public Class MainWindowTests
     Public Sub AFileDroppedOnTheListOpensIntoTheSelectedTabsSlot()
         Ui.WithProgram(Sub(main)
                            main.MainTabs.SelectedIndex = 1
-                           GetType(frmMain).GetField("HasResultA", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(main, True)
-                           GetType(frmMain).GetField("HasResultB", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(main, True)
+                           Flag("HasResultA").SetValue(main, True)
+                           Flag("HasResultB").SetValue(main, True)
                            ' Not an archive: the loader's own error message alone.
                            Dim data As New DataObject(DataFormats.FileDrop, New String() {Path.GetTempFileName()})
-                           GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.GetModelList, New Object() {New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+                           Ui.Raise(main.GetModelList, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
 
                            Assert.Equal(1, Ui.Messages.Count)
-                           Assert.True(Loaded(main, "HasResultA"))
-                           Assert.False(Loaded(main, "HasResultB"))
+                           Assert.True(CBool(Flag("HasResultA").GetValue(main)))
+                           Assert.False(CBool(Flag("HasResultB").GetValue(main)))
                        End Sub)
     End Sub
 
@@ -72,12 +71,12 @@ Public Class MainWindowTests
         Ui.WithProgram(Sub(main)
                            main.GetStatusLabel.Text = "result A"
                            main.LightLabel.Text = "result B"
-                           GetType(frmMain).GetField("HasResultB", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(main, True)
+                           Flag("HasResultB").SetValue(main, True)
                            main.GetUndoMenuItem.PerformClick()
 
                            Assert.Equal(String.Empty, main.LightLabel.Text)
                            Assert.Equal("result A", main.GetStatusLabel.Text)
-                           Assert.False(Loaded(main, "HasResultB"))
+                           Assert.False(CBool(Flag("HasResultB").GetValue(main)))
                        End Sub)
     End Sub
 
@@ -127,15 +126,15 @@ Public Class MainWindowTests
                            Dim area As Drawing.Rectangle = Screen.PrimaryScreen.WorkingArea
                            main.Size = New Drawing.Size(700, 560)
                            main.Location = New Drawing.Point((area.Width - 700) \ 2 + 40, (area.Height - 560) \ 2)
-                           Raise(main, "OnResizeBegin")
+                           Ui.Raise(main, "OnResizeBegin", EventArgs.Empty)
                            main.Size = New Drawing.Size(800, 600)
-                           Raise(main, "OnResizeEnd")
+                           Ui.Raise(main, "OnResizeEnd", EventArgs.Empty)
                            Assert.InRange(main.Left, (area.Width - 800) \ 2 - 1, (area.Width - 800) \ 2 + 1)
 
                            main.Location = New Drawing.Point(area.Right - 100, 5)
-                           Raise(main, "OnResizeBegin")
+                           Ui.Raise(main, "OnResizeBegin", EventArgs.Empty)
                            main.Size = New Drawing.Size(700, 560)
-                           Raise(main, "OnResizeEnd")
+                           Ui.Raise(main, "OnResizeEnd", EventArgs.Empty)
                            Assert.Equal(area.Right - 700, main.Left)
                        End Sub)
     End Sub

@@ -50,7 +50,7 @@ Public Class OptionsTests
         Ui.WithProgram(Sub(main)
                            main.Settings.IgnoreUpdateVersions = "2.0.0.0"
                            Ui.Answers.Enqueue(Options(Sub(dialog)
-                                                          Ui.Click(dialog.ClearIgnoredLabel)
+                                                          Ui.Raise(dialog.ClearIgnoredLabel, "OnClick", EventArgs.Empty)
                                                           dialog.CancelOptionsButton.PerformClick()
                                                       End Sub))
                            main.GetContextExitMenuItem.PerformClick()

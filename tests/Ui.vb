@@ -4,8 +4,8 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Starts the program as its Main does, on a thread of its own, runs a test's body on that
-''' thread once the main window shows, and answers the modal dialogs that the body opens.
+''' Starts the program as its Main does, on a thread of the tests' own, runs a test's body on
+''' that thread once the main window shows, and answers the modal dialogs that the body opens.
 ''' </summary>
 Friend Module Ui
 
@@ -84,6 +84,7 @@ Friend Module Ui
         Do Until main IsNot Nothing OrElse Date.Now > until
             Thread.Sleep(50)
         Loop
+        Assert.True(main IsNot Nothing, "the main window did not show")
         main.BeginInvoke(New MethodInvoker(
             Sub()
                 Try
@@ -119,11 +120,10 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Answers a file dialog with the path, or cancels it for Nothing.
+    ''' Answers a file dialog with the path, typed into its file name box.
     ''' </summary>
     Friend Function FileAnswer(ByVal fileName As String) As Action(Of Form)
         Return Sub(dialog)
-                   If fileName Is Nothing Then dialog.CancelButton.PerformClick() : Exit Sub
                    For Each box As ComboBox In Controls(dialog).OfType(Of ComboBox)()
                        If box.DropDownStyle = ComboBoxStyle.DropDown Then box.Text = fileName
                    Next
@@ -131,7 +131,7 @@ Friend Module Ui
                End Sub
     End Function
 
-    Friend Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
+    Private Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
         Dim all As New List(Of Control)
         For Each child As Control In parent.Controls
             all.Add(child)
@@ -140,8 +140,11 @@ Friend Module Ui
         Return all
     End Function
 
-    Friend Sub Click(ByVal target As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
+    ''' <summary>
+    ''' Raises a control's event as the control itself does, through its protected On... method.
+    ''' </summary>
+    Friend Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {e})
     End Sub
 
     Private Sub AnswerDialogs()
