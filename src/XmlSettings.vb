@@ -209,8 +209,10 @@ Public Class XmlSettings
             Dim xSer As New System.Xml.Serialization.XmlSerializer(Settings.GetType())
             ' ByRef replaces the caller's instance. XmlSerializer builds it with the
             ' parameterless constructor. _FilePath is not a property and is not stored in the
-            ' file, so the new instance has the default path.
+            ' file, so the new instance is given the path it was loaded from.
+            Dim strFilePath As String = Settings.GetFilePath()
             Settings = CType(xSer.Deserialize(oReader), XmlSettings)
+            Settings.SetFilePath(strFilePath)
             ' The new instance's setters set _Changed while reading, so it is reset here.
             Settings.SetChanged(False)
 

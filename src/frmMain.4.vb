@@ -344,12 +344,12 @@ Partial Public Class frmMain
 
             Dim BlockA As DataRow = dsData.Tables(ResourceStrings.vc(2145153776)).Rows(0)
 
-            ' The text is trimmed of '0' characters at both ends, converted, scaled by 1024 and
-            ' rounded to a whole number. Example: "0.5000" becomes ".5", then 0.5 * 1024 = 512.
+            ' The text is trimmed of spaces, converted, scaled by 1024 and rounded to a whole
+            ' number. Example: "0.5000" becomes 0.5 * 1024 = 512, "10" 10240 and "0" 0.
             Me.WeightLabel.Text = _
                 CStr(Math.Round(CSng(BlockA.GetChildRows(ResourceStrings.vc(2145153774))(0). _
                 GetChildRows(ResourceStrings.vc(2145153590))(0)(ResourceStrings.vc(2145153566)).ToString. _
-                Trim("0"c)) * 1024, 0)) & ResourceStrings.vc(2145153655)
+                Trim) * 1024, 0)) & ResourceStrings.vc(2145153655)
 
             BlockA = Nothing
 

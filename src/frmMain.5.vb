@@ -183,6 +183,7 @@ Partial Public Class frmMain
             End If
 
             Dim hasValues As Boolean = False
+            Dim hasHeader As Boolean = False
             For Each lvg As ListViewGroup In GetModelList().Groups
                 hasValues = False
                 For Each lvi As ListViewItem In lvg.Items
@@ -194,10 +195,9 @@ Partial Public Class frmMain
                 Next
                 If Settings.ExportEmptyFields = True OrElse hasValues Then
                     lines &= (ResourceStrings.vc(2145154763) & lvg.Header & ResourceStrings.vc(2145154316)).PadRight(32)
-                    ' The column header row is written only after the first group's heading. If
-                    ' the first group is skipped for having no values, the report has no header
-                    ' row.
-                    If lvg.Equals(GetModelList().Groups(0)) Then lines &= ResourceStrings.vc(2145154333).PadRight(28) & ResourceStrings.vc(2145154420).PadRight(28) & ResourceStrings.vc(2145154403)
+                    ' The column header row is written once, after the first heading that is
+                    ' written, so a skipped first group does not take it along.
+                    If Not hasHeader Then lines &= ResourceStrings.vc(2145154333).PadRight(28) & ResourceStrings.vc(2145154420).PadRight(28) & ResourceStrings.vc(2145154403) : hasHeader = True
                     lines &= ResourceStrings.vc(2145155367)
                     For Each lvi As ListViewItem In lvg.Items
                         ' A row is dropped only when ExportEmptyFields is off and both column 1

@@ -36,6 +36,7 @@ Public Class frmUpdater
             AppHost.Main().MainMenu().mnuHelpCheckUpdates.Text = ResourceStrings.GetString(2145144439)
             AppHost.Main().ToolStrip().tsbCheckForUpdates.Enabled = False
             AppHost.Main().ToolStrip().tsbCheckForUpdates.Text = ResourceStrings.GetString(2145144426)
+            blnUpgraderOK = False
             Me.UpdateWorker.RunWorkerAsync()
         Else
             If bUserAction Then MsgBox(ResourceStrings.GetString(2145144408), MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
@@ -98,7 +99,7 @@ Public Class frmUpdater
     End Sub
 
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        If Me.IgnoreVersionCheckBox.Checked AndAlso Not AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions.Contains(strNewVersionString) Then
+        If Me.IgnoreVersionCheckBox.Checked AndAlso Array.IndexOf(AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions.Split(New String() {ResourceStrings.GetString(2145153706)}, StringSplitOptions.None), strNewVersionString) < 0 Then
             If AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions = String.Empty Then
                 AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions = strNewVersionString
             Else
@@ -253,7 +254,7 @@ Public Class frmUpdater
                 End If
                 Exit Sub
             Else
-                If Not blnForce AndAlso AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions.Contains(strNewVersionString) Then Exit Sub
+                If Not blnForce AndAlso Array.IndexOf(AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions.Split(New String() {ResourceStrings.GetString(2145153706)}, StringSplitOptions.None), strNewVersionString) >= 0 Then Exit Sub
                 If blnOnlyInfo Then Exit Sub
                 Beep()
                 If strNewVersionInfo.Trim = String.Empty Then

@@ -27,6 +27,12 @@ Public Class MainWindowTests
         XmlSettings.Load(saved)
         Assert.Equal(New Drawing.Size(720, 590), saved.WindowSize)
         File.Delete(Ui.SettingsFile())
+
+        ' Settings loaded from a file of their own are saved back to it.
+        Dim other As String = Path.Combine(Ui.ConfigHome, "other.xml")
+        saved = New XmlSettings(other)
+        XmlSettings.Load(saved)
+        Assert.Equal(other, saved.GetFilePath())
     End Sub
 
     <Fact>

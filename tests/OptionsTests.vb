@@ -65,11 +65,14 @@ Public Class OptionsTests
     Public Sub AForcedUpdateCheckDisablesTheHelpItemUntilItEnds()
         Ui.WithProgram(Sub(main)
                            Ui.WaitFor(Function() main.mnuHelpCheckUpdates.Enabled)
+                           ' As an earlier check that found this version current leaves it.
+                           GetType(frmUpdater).GetField("blnUpgraderOK", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, True)
                            main.MenuItemSix.PerformClick()
                            Assert.False(main.mnuHelpCheckUpdates.Enabled)
                            Assert.False(AppHost.Main().ToolStrip().tsbCheckForUpdates.Enabled)
                            Ui.WaitFor(Function() main.mnuHelpCheckUpdates.Enabled)
-                           Assert.Equal(1, Ui.Messages.Count)
+                           ' "No update information", not "the latest version of 3D06 Viewer".
+                           Assert.Equal(New String() {String.Empty}, Ui.Messages.ToArray())
                        End Sub)
     End Sub
 
