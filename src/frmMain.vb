@@ -123,7 +123,7 @@ Partial Public Class frmMain
         ResetControls(ResultSet.ResultB)
         ResetControls(ResultSet.ResultA)
 
-        If Me.Settings.CheckForUpdates Then AppHost.ParentProgram.Updater.CheckUpdates(False, False)
+        If Me.Settings.CheckForUpdates Then My.Forms.frmUpdater.CheckUpdates(False, False)
     End Sub
 
     ''' <summary>
@@ -194,11 +194,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Options_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetContextExitMenuItem.Click
-        AppHost.Main().ToolStrip().ShowDialog(Me)
+        My.Forms.frmOptions.ShowDialog(Me)
     End Sub
 
     Private Sub CheckUpdates_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemSix.Click
-        AppHost.ParentProgram.Updater.CheckUpdates(True, False)
+        My.Forms.frmUpdater.CheckUpdates(True, False)
     End Sub
 
     ''' <summary>

@@ -20,7 +20,7 @@ Public Class frmOptions
             _Open_Windows.Add(New WeakReference(Me))
         End SyncLock
 
-        _Settings = AppHost.ParentProgram.UserSettings.Settings
+        _Settings = My.Forms.frmMain.Settings
         InitializeComponent()
     End Sub
 
@@ -92,7 +92,7 @@ Public Class frmOptions
     End Sub
 
     Private Sub CheckUpdateLabel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckUpdateLabel.Click
-        AppHost.ParentProgram.Updater.CheckUpdates(True, False)
+        My.Forms.frmUpdater.CheckUpdates(True, False)
     End Sub
 
     Private Sub ClearIgnoredLabel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearIgnoredLabel.Click

@@ -32,10 +32,10 @@ Public Class frmUpdater
         blnForce = bUserAction
         blnOnlyInfo = bOnlyInfo
         If Not UpdateWorker.IsBusy Then
-            AppHost.Main().MainMenu().mnuHelpCheckUpdates.Enabled = False
-            AppHost.Main().MainMenu().mnuHelpCheckUpdates.Text = ResourceStrings.GetString(2145144439)
-            AppHost.Main().ToolStrip().tsbCheckForUpdates.Enabled = False
-            AppHost.Main().ToolStrip().tsbCheckForUpdates.Text = ResourceStrings.GetString(2145144426)
+            My.Forms.frmMain.mnuHelpCheckUpdates.Enabled = False
+            My.Forms.frmMain.mnuHelpCheckUpdates.Text = ResourceStrings.GetString(2145144439)
+            My.Forms.frmOptions.tsbCheckForUpdates.Enabled = False
+            My.Forms.frmOptions.tsbCheckForUpdates.Text = ResourceStrings.GetString(2145144426)
             blnUpgraderOK = False
             Me.UpdateWorker.RunWorkerAsync()
         Else
@@ -49,7 +49,7 @@ Public Class frmUpdater
     Private Sub Resize_Begin(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ResizeBegin
         _sizeBeforeResize = Size
         _wasCentered = False
-        If Left >= (AppHost.Computer().Screen.WorkingArea.Width - Width) * 0.5 - 50 And Left <= (AppHost.Computer().Screen.WorkingArea.Width - Width) * 0.5 + 50 And Top >= (AppHost.Computer().Screen.WorkingArea.Height - Height) * 0.5 - 23 And Top <= (AppHost.Computer().Screen.WorkingArea.Height - Height) * 0.5 + 33 Then _wasCentered = True
+        If Left >= (My.Computer.Screen.WorkingArea.Width - Width) * 0.5 - 50 And Left <= (My.Computer.Screen.WorkingArea.Width - Width) * 0.5 + 50 And Top >= (My.Computer.Screen.WorkingArea.Height - Height) * 0.5 - 23 And Top <= (My.Computer.Screen.WorkingArea.Height - Height) * 0.5 + 33 Then _wasCentered = True
     End Sub
 
     Private Sub Resize_End(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ResizeEnd
@@ -65,17 +65,17 @@ Public Class frmUpdater
     End Sub
 
     Private Sub CheckForFormOutside()
-        If Left + Width > AppHost.Computer().Screen.WorkingArea.Width Then
-            Left = AppHost.Computer().Screen.WorkingArea.Width - Width
+        If Left + Width > My.Computer.Screen.WorkingArea.Width Then
+            Left = My.Computer.Screen.WorkingArea.Width - Width
         End If
-        If Top + Height > AppHost.Computer().Screen.WorkingArea.Height Then
-            Top = AppHost.Computer().Screen.WorkingArea.Height - Height
+        If Top + Height > My.Computer.Screen.WorkingArea.Height Then
+            Top = My.Computer.Screen.WorkingArea.Height - Height
         End If
-        If Left < AppHost.Computer().Screen.WorkingArea.Left Then
-            Left = AppHost.Computer().Screen.WorkingArea.Left
+        If Left < My.Computer.Screen.WorkingArea.Left Then
+            Left = My.Computer.Screen.WorkingArea.Left
         End If
-        If Top < AppHost.Computer().Screen.WorkingArea.Top Then
-            Top = AppHost.Computer().Screen.WorkingArea.Top
+        If Top < My.Computer.Screen.WorkingArea.Top Then
+            Top = My.Computer.Screen.WorkingArea.Top
         End If
     End Sub
 
@@ -84,7 +84,7 @@ Public Class frmUpdater
         Me.Text = Application.ProductName & ResourceStrings.GetString(2145144237)
 
         ' This Version
-        Me.ThisVersionLabel.Text = AppHost.MyApp().Info.Version.ToString(4)
+        Me.ThisVersionLabel.Text = My.Application.Info.Version.ToString(4)
         ' New Version
         Me.NewVersionLabel.Text = strNewVersionString
 
@@ -99,11 +99,11 @@ Public Class frmUpdater
     End Sub
 
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        If Me.IgnoreVersionCheckBox.Checked AndAlso Array.IndexOf(AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions.Split(New String() {ResourceStrings.GetString(2145153706)}, StringSplitOptions.None), strNewVersionString) < 0 Then
-            If AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions = String.Empty Then
-                AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions = strNewVersionString
+        If Me.IgnoreVersionCheckBox.Checked AndAlso Array.IndexOf(My.Forms.frmMain.Settings.IgnoreUpdateVersions.Split(New String() {ResourceStrings.GetString(2145153706)}, StringSplitOptions.None), strNewVersionString) < 0 Then
+            If My.Forms.frmMain.Settings.IgnoreUpdateVersions = String.Empty Then
+                My.Forms.frmMain.Settings.IgnoreUpdateVersions = strNewVersionString
             Else
-                AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions &= ResourceStrings.GetString(2145153706) & strNewVersionString
+                My.Forms.frmMain.Settings.IgnoreUpdateVersions &= ResourceStrings.GetString(2145153706) & strNewVersionString
             End If
         End If
 
@@ -111,7 +111,7 @@ Public Class frmUpdater
 
     Private Sub DownloadButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DownloadButton.Click
         Try
-            Me.SaveDialog.Title = ResourceStrings.GetString(2145144223) & AppHost.MyApp().Info.Title & ResourceStrings.GetString(2145157085) & strNewVersionString
+            Me.SaveDialog.Title = ResourceStrings.GetString(2145144223) & My.Application.Info.Title & ResourceStrings.GetString(2145157085) & strNewVersionString
             Me.SaveDialog.FileName = Application.ProductName & ResourceStrings.GetString(2145157085) & strNewVersionString & ResourceStrings.GetString(2145144207)
             Me.SaveDialog.Filter = ResourceStrings.GetString(2145144308)
             If SaveDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -139,7 +139,7 @@ Public Class frmUpdater
                 Dim response As WebResponse
                 Dim data As Stream
                 Dim reader As StreamReader
-                CurrentURL = CurrentURL & AppHost.MyApp().Info.Title.Replace(ResourceStrings.GetString(2145153706), ResourceStrings.GetString(2145144269)) & ResourceStrings.GetString(2145154737)
+                CurrentURL = CurrentURL & My.Application.Info.Title.Replace(ResourceStrings.GetString(2145153706), ResourceStrings.GetString(2145144269)) & ResourceStrings.GetString(2145154737)
 
                 request = WebRequest.Create(CurrentURL)
                 response = request.GetResponse()
@@ -195,7 +195,7 @@ Public Class frmUpdater
                                 While Not sUpdateSteps(iINFO).StartsWith(ResourceStrings.GetString(2145154763)) And Not sUpdateSteps(iINFO).EndsWith(ResourceStrings.GetString(2145154316))
                                     If sUpdateSteps(iINFO).StartsWith(ResourceStrings.GetString(2145143862)) Then
                                         Try
-                                            If New Version(sUpdateSteps(iINFO).Replace(ResourceStrings.GetString(2145143862), String.Empty)) <= AppHost.MyApp().Info.Version Then
+                                            If New Version(sUpdateSteps(iINFO).Replace(ResourceStrings.GetString(2145143862), String.Empty)) <= My.Application.Info.Version Then
                                                 bCheck = False
                                                 Exit While
                                             End If
@@ -229,8 +229,8 @@ Public Class frmUpdater
                 End Try
 
 
-                If AppHost.MyApp().Info.Title = strNewVersionTitle Then
-                    If AppHost.MyApp().Info.Version >= New Version(strNewVersionString) Then
+                If My.Application.Info.Title = strNewVersionTitle Then
+                    If My.Application.Info.Version >= New Version(strNewVersionString) Then
                         blnUpgraderOK = True
                     Else
                         e.Result = True
@@ -254,7 +254,7 @@ Public Class frmUpdater
                 End If
                 Exit Sub
             Else
-                If Not blnForce AndAlso Array.IndexOf(AppHost.Main().MainMenu().Settings.IgnoreUpdateVersions.Split(New String() {ResourceStrings.GetString(2145153706)}, StringSplitOptions.None), strNewVersionString) >= 0 Then Exit Sub
+                If Not blnForce AndAlso Array.IndexOf(My.Forms.frmMain.Settings.IgnoreUpdateVersions.Split(New String() {ResourceStrings.GetString(2145153706)}, StringSplitOptions.None), strNewVersionString) >= 0 Then Exit Sub
                 If blnOnlyInfo Then Exit Sub
                 Beep()
                 If strNewVersionInfo.Trim = String.Empty Then
@@ -281,7 +281,7 @@ Public Class frmUpdater
             End If
 
             Try
-                AppHost.Computer().Network.DownloadFile(strNewDownloadURL, strNewFileSaveName, String.Empty, String.Empty, True, 30000, True)
+                My.Computer.Network.DownloadFile(strNewDownloadURL, strNewFileSaveName, String.Empty, String.Empty, True, 30000, True)
             Catch ex As Exception
                 Try
                     System.IO.File.Delete(strNewFileSaveName)
@@ -344,7 +344,7 @@ GoOn:
                         If Not Directory.Exists(Path.GetDirectoryName(strNewUpgraderSaveName)) Then
                             Directory.CreateDirectory(Path.GetDirectoryName(strNewUpgraderSaveName))
                         End If
-                        AppHost.Computer().Network.DownloadFile(strNewUpgraderURL, strNewUpgraderSaveName, String.Empty, String.Empty, True, 30000, True)
+                        My.Computer.Network.DownloadFile(strNewUpgraderURL, strNewUpgraderSaveName, String.Empty, String.Empty, True, 30000, True)
                     Catch ex As Exception
                         Try
                             System.IO.File.Delete(strNewUpgraderSaveName)
@@ -369,7 +369,7 @@ Checked:
 
                         Dim parameters As String = String.Empty
                         Dim para As String
-                        For Each para In AppHost.MyApp().CommandLineArgs
+                        For Each para In My.Application.CommandLineArgs
                             If para.Contains(ResourceStrings.GetString(2145153706)) Then
                                 parameters &= ResourceStrings.GetString(2145140884) & para & ResourceStrings.GetString(2145140891)
                             Else
@@ -395,11 +395,11 @@ Checked:
         Catch ex As Exception
             MsgBox(ResourceStrings.GetString(2145140940) & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
         Finally
-            AppHost.Main().MainMenu().mnuHelpEmergencyDocumentation.Visible = strOnlineDocumentationURL <> String.Empty
-            AppHost.Main().MainMenu().mnuHelpCheckUpdates.Enabled = True
-            AppHost.Main().MainMenu().mnuHelpCheckUpdates.Text = ResourceStrings.GetString(2145140764)
-            AppHost.Main().ToolStrip().tsbCheckForUpdates.Enabled = True
-            AppHost.Main().ToolStrip().tsbCheckForUpdates.Text = ResourceStrings.GetString(2145154061)
+            My.Forms.frmMain.mnuHelpEmergencyDocumentation.Visible = strOnlineDocumentationURL <> String.Empty
+            My.Forms.frmMain.mnuHelpCheckUpdates.Enabled = True
+            My.Forms.frmMain.mnuHelpCheckUpdates.Text = ResourceStrings.GetString(2145140764)
+            My.Forms.frmOptions.tsbCheckForUpdates.Enabled = True
+            My.Forms.frmOptions.tsbCheckForUpdates.Text = ResourceStrings.GetString(2145154061)
         End Try
     End Sub
 

@@ -69,7 +69,7 @@ Public Class OptionsTests
                            GetType(frmUpdater).GetField("blnUpgraderOK", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, True)
                            main.MenuItemSix.PerformClick()
                            Assert.False(main.mnuHelpCheckUpdates.Enabled)
-                           Assert.False(AppHost.Main().ToolStrip().tsbCheckForUpdates.Enabled)
+                           Assert.False(ThreeD06_Viewer.My.MyProject.Forms.frmOptions.tsbCheckForUpdates.Enabled)
                            Ui.WaitFor(Function() main.mnuHelpCheckUpdates.Enabled)
                            ' "No update information", not "the latest version of 3D06 Viewer".
                            Assert.Equal(New String() {String.Empty}, Ui.Messages.ToArray())

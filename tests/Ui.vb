@@ -89,7 +89,7 @@ Friend Module Ui
             Sub()
                 Try
                     body(main)
-                    WaitFor(Function() Not AppHost.ParentProgram.Updater.UpdateWorker.IsBusy)
+                    WaitFor(Function() Not ThreeD06_Viewer.My.MyProject.Forms.frmUpdater.UpdateWorker.IsBusy)
                 Catch ex As Exception
                     failure = ex
                 End Try
