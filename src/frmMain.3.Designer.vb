@@ -1,34 +1,34 @@
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents TitleLabel As System.Windows.Forms.Label
-    Friend WithEvents SubtitleLabel As System.Windows.Forms.Label
-    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MainTabs As System.Windows.Forms.TabControl
-    Friend WithEvents ModelTab As System.Windows.Forms.TabPage
-    Friend WithEvents TextureTab As System.Windows.Forms.TabPage
-    Friend WithEvents NameColumnHeader As System.Windows.Forms.ColumnHeader
-    Friend WithEvents MeshGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents StatusLabel As System.Windows.Forms.Label
-    Friend WithEvents VertexCountLabel As System.Windows.Forms.Label
-    Friend WithEvents FaceCountLabel As System.Windows.Forms.Label
-    Friend WithEvents BoundsLabel As System.Windows.Forms.Label
-    Friend WithEvents NormalsLabel As System.Windows.Forms.Label
-    Friend WithEvents UvLabel As System.Windows.Forms.Label
-    Friend WithEvents MaterialLabel As System.Windows.Forms.Label
-    Friend WithEvents LightLabel As System.Windows.Forms.Label
-    Friend WithEvents CameraLabel As System.Windows.Forms.Label
-    Friend WithEvents RotationLabel As System.Windows.Forms.Label
-    Friend WithEvents ViewGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents ZoomLabel As System.Windows.Forms.Label
-    Friend WithEvents WireframeCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents ShadedCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents TexturedCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents LightingCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents NormalsCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents GridCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents HintLabel As System.Windows.Forms.Label
-    Friend WithEvents ProgressLabel As System.Windows.Forms.Label
-    Friend WithEvents ErrorLabel As System.Windows.Forms.Label
+    Friend WithEvents fixedFramerateALabel As System.Windows.Forms.Label
+    Friend WithEvents processCountALabel As System.Windows.Forms.Label
+    Friend WithEvents mainWindowSizeMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tabControl As System.Windows.Forms.TabControl
+    Friend WithEvents tabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents tabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents columnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents groupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents processCountBLabel As System.Windows.Forms.Label
+    Friend WithEvents label6 As System.Windows.Forms.Label
+    Friend WithEvents memoryBLabel As System.Windows.Forms.Label
+    Friend WithEvents label8 As System.Windows.Forms.Label
+    Friend WithEvents operatingSystemBLabel As System.Windows.Forms.Label
+    Friend WithEvents label10 As System.Windows.Forms.Label
+    Friend WithEvents videoCardBLabel As System.Windows.Forms.Label
+    Friend WithEvents processorBLabel As System.Windows.Forms.Label
+    Friend WithEvents label13 As System.Windows.Forms.Label
+    Friend WithEvents label14 As System.Windows.Forms.Label
+    Friend WithEvents groupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents fixedFramerateBLabel As System.Windows.Forms.Label
+    Friend WithEvents forceSoftwareFPFilteringBCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents colorMipmapsBCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents forceSoftwareVertexShaderBCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents disablePostProcessingBCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents disableHWShadowMappingBCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents forceFullPrecisionBCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents psProfileBLabel As System.Windows.Forms.Label
+    Friend WithEvents vsProfileBLabel As System.Windows.Forms.Label
+    Friend WithEvents textureFilteringBLabel As System.Windows.Forms.Label
 
 End Class

@@ -2,48 +2,33 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents MenuItemZero As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LabelOne As System.Windows.Forms.Label
-    Friend WithEvents LabelTwo As System.Windows.Forms.Label
-    Friend WithEvents LabelThree As System.Windows.Forms.Label
-    Friend WithEvents LabelFour As System.Windows.Forms.Label
-    Friend WithEvents LabelFive As System.Windows.Forms.Label
-    Friend WithEvents LabelSix As System.Windows.Forms.Label
-    Friend WithEvents LabelSeven As System.Windows.Forms.Label
-    Friend WithEvents LabelEight As System.Windows.Forms.Label
-    Friend WithEvents LabelNine As System.Windows.Forms.Label
-    Friend WithEvents LabelTen As System.Windows.Forms.Label
-    Friend WithEvents LabelEleven As System.Windows.Forms.Label
-    Friend WithEvents LabelTwelve As System.Windows.Forms.Label
-    Friend WithEvents MenuItemOne As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SeparatorOne As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents MenuItemTwo As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItemThree As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SeparatorTwo As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SeparatorThree As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents MenuItemFour As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LabelThirteen As System.Windows.Forms.Label
-    Friend WithEvents LabelFourteen As System.Windows.Forms.Label
-    Friend WithEvents LabelFifteen As System.Windows.Forms.Label
-    Friend WithEvents LabelSixteen As System.Windows.Forms.Label
-    Friend WithEvents MenuItemFive As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItemSix As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SeparatorFour As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents MenuItemSeven As System.Windows.Forms.ToolStripMenuItem
-
-    ''' <summary>
-    ''' The updater's names for Help's online documentation and check for updates items.
-    ''' </summary>
-    Friend ReadOnly Property mnuHelpEmergencyDocumentation() As System.Windows.Forms.ToolStripMenuItem
-        Get
-            Return Me.MenuItemFive
-        End Get
-    End Property
-
-    Friend ReadOnly Property mnuHelpCheckUpdates() As System.Windows.Forms.ToolStripMenuItem
-        Get
-            Return Me.MenuItemSix
-        End Get
-    End Property
+    Friend WithEvents fixedFramerateTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents psProfileTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents vsProfileTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents textureFilteringTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents antiAliasingTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents resolutionTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents label1 As System.Windows.Forms.Label
+    Friend WithEvents label2 As System.Windows.Forms.Label
+    Friend WithEvents label3 As System.Windows.Forms.Label
+    Friend WithEvents label4 As System.Windows.Forms.Label
+    Friend WithEvents label5 As System.Windows.Forms.Label
+    Friend WithEvents label7 As System.Windows.Forms.Label
+    Friend WithEvents documentationMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents aboutMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents exportResultComparisonMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents separator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents contextExportResultComparisonMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents motherboardALabel As System.Windows.Forms.Label
+    Friend WithEvents motherboardTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents motherboardBLabel As System.Windows.Forms.Label
+    Friend WithEvents label11 As System.Windows.Forms.Label
+    Friend WithEvents onlineDocumentationMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents checkUpdateMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents feedbackMenu As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
     ''' ResizeBegin fires before the user moves or resizes, so the flag and size describe the window

@@ -101,8 +101,8 @@ Partial Public Class frmMain
         Me.SourceTextBox = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetInputTextBox, _
-                  Me.GetOutputTextBox), _
+                  Me.resultFileATextBox, _
+                  Me.resultFileBTextBox), _
                   TextBox)
 
         ' Slot A writes list column 1 and slot B column 2. Column 3 holds the shared difference.
@@ -115,127 +115,127 @@ Partial Public Class frmMain
         Me.SummaryLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
-                      Me.LabelThirteen, _
-                      Me.LabelFifteen), _
+                      Me.motherboardALabel, _
+                      Me.motherboardBLabel), _
                       Label)
 
         Me.TypeLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
-                      Me.GetStatusLabel, _
-                      Me.LightLabel), _
+                      Me.processorALabel, _
+                      Me.processorBLabel), _
                       Label)
 
         Me.DescriptionLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
-                      Me.GetTitleLabel, _
-                      Me.MaterialLabel), _
+                      Me.videoCardALabel, _
+                      Me.videoCardBLabel), _
                       Label)
 
         Me.DimensionsLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
-                      Me.GetSizeLabel, _
-                      Me.NormalsLabel), _
+                      Me.operatingSystemALabel, _
+                      Me.operatingSystemBLabel), _
                       Label)
 
         Me.WeightLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
-                      Me.GetFaceLabel, _
-                      Me.FaceCountLabel), _
+                      Me.memoryALabel, _
+                      Me.memoryBLabel), _
                       Label)
 
         Me.CountLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.SubtitleLabel, _
-                  Me.StatusLabel), _
+                  Me.processCountALabel, _
+                  Me.processCountBLabel), _
                   Label)
 
         Me.FrequencyLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetAngleLabel, _
-                  Me.GetTertiaryLabel), _
+                  Me.resolutionALabel, _
+                  Me.resolutionBLabel), _
                   Label)
 
         Me.VoltageLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetScaleLabel, _
-                  Me.GetSecondaryLabel), _
+                  Me.antiAliasingALabel, _
+                  Me.antiAliasingBLabel), _
                   Label)
 
         Me.CurrentLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetRotationLabel, _
-                  Me.ErrorLabel), _
+                  Me.textureFilteringALabel, _
+                  Me.textureFilteringBLabel), _
                   Label)
 
         Me.PowerLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetPositionLabel, _
-                  Me.ProgressLabel), _
+                  Me.vsProfileALabel, _
+                  Me.vsProfileBLabel), _
                   Label)
 
         Me.EfficiencyLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetZoomLabel, _
-                  Me.HintLabel), _
+                  Me.psProfileALabel, _
+                  Me.psProfileBLabel), _
                   Label)
 
         Me.NoiseLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.TitleLabel, _
-                  Me.ZoomLabel), _
+                  Me.fixedFramerateALabel, _
+                  Me.fixedFramerateBLabel), _
                   Label)
 
         Me.FeatureOneCheck = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetBoundsCheck, _
-                  Me.GridCheckBox), _
+                  Me.forceFullPrecisionACheckBox, _
+                  Me.forceFullPrecisionBCheckBox), _
                   CheckBox)
 
         Me.FeatureTwoCheck = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetAxesCheck, _
-                  Me.NormalsCheckBox), _
+                  Me.disableHWShadowMappingACheckBox, _
+                  Me.disableHWShadowMappingBCheckBox), _
                   CheckBox)
 
         Me.FeatureThreeCheck = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetGridCheck, _
-                  Me.LightingCheckBox), _
+                  Me.disablePostProcessingACheckBox, _
+                  Me.disablePostProcessingBCheckBox), _
                   CheckBox)
 
         Me.FeatureFourCheck = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetNormalsCheck, _
-                  Me.TexturedCheckBox), _
+                  Me.forceSoftwareVertexShaderACheckBox, _
+                  Me.forceSoftwareVertexShaderBCheckBox), _
                   CheckBox)
 
         Me.FeatureFiveCheck = _
             CType(IIf(Target = _
                 ResultSet.ResultA, _
-                Me.GetShadingCheck, _
-                Me.ShadedCheckBox), _
+                Me.colorMipmapsACheckBox, _
+                Me.colorMipmapsBCheckBox), _
                 CheckBox)
 
         Me.FeatureSixCheck = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
-                  Me.GetWireframeCheck, _
-                  Me.WireframeCheckBox), _
+                  Me.forceSoftwareFPFilteringACheckBox, _
+                  Me.forceSoftwareFPFilteringBCheckBox), _
                   CheckBox)
 
     End Sub
@@ -266,7 +266,7 @@ Partial Public Class frmMain
 
         ' Every list item must have at least four sub-items. Column 3 is cleared for either slot,
         ' because a difference is meaningless once one side changes.
-        For Each Item As ListViewItem In Me.GetModelList.Items
+        For Each Item As ListViewItem In Me.resultsList.Items
 
             Item.SubItems(Me.ValueColumn).Text = String.Empty
             Item.SubItems(3).Text = String.Empty
@@ -395,7 +395,7 @@ Partial Public Class frmMain
             ' at least as many items as the table has rows, or Items(RowCount) throws.
             For Each ChildRow As DataRow In BlockB.Rows
 
-                ItemRow = Me.GetModelList.Items(RowCount)
+                ItemRow = Me.resultsList.Items(RowCount)
                 ItemRow.SubItems(ValueColumn).Text = _
                     FormatValue( _
                     ChildRow(ResourceStrings.vc(2145153295)).ToString, _
@@ -598,7 +598,7 @@ Partial Public Class frmMain
             0
 
         For Each Struct As ListViewItem In _
-            Me.GetModelList.Items
+            Me.resultsList.Items
 
             amount_A = Struct.SubItems(1).Text
             amount_B = Struct.SubItems(2).Text

@@ -23,10 +23,10 @@ Partial Public Class frmMain
                 Select Case e
                     Case ResultSet.ResultA
                         .Title = ResourceStrings.vc(2145154925)
-                        MainTabs().SelectedIndex = 0
+                        tabControl().SelectedIndex = 0
                     Case Else
                         .Title = ResourceStrings.vc(2145154887)
-                        MainTabs().SelectedIndex = 1
+                        tabControl().SelectedIndex = 1
                 End Select
                 ' The chosen set is kept so later code knows which result the controls show.
                 _currentResultSet = e
@@ -49,23 +49,23 @@ Partial Public Class frmMain
                 ' Labels are padded to 32 characters to line up the value column. A 9-character
                 ' label gets 23 spaces, but a label longer than 32 characters is not cut and
                 ' shifts its value right.
-                lines &= LabelFourteen.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetInfoLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetPathLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetNormalLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetVertexLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetTextureLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= motherboardTitleLabel.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= videoCardTitleLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processorTitleLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= memoryTitleLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= operatingSystemTitleLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processCountTitleLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
                 lines &= ResourceStrings.vc(2145155367)
             End If
 
             If Settings.ExportBenchmarkSettings = True Then
                 lines &= ResourceStrings.vc(2145154785)
-                lines &= LabelSix.Text.PadRight(32) & FrequencyLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= LabelFive.Text.PadRight(32) & VoltageLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= LabelFour.Text.PadRight(32) & CurrentLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= LabelThree.Text.PadRight(32) & PowerLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= LabelTwo.Text.PadRight(32) & EfficiencyLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= LabelOne.Text.PadRight(32) & NoiseLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= resolutionTitleLabel.Text.PadRight(32) & FrequencyLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= antiAliasingTitleLabel.Text.PadRight(32) & VoltageLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= textureFilteringTitleLabel.Text.PadRight(32) & CurrentLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= vsProfileTitleLabel.Text.PadRight(32) & PowerLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= psProfileTitleLabel.Text.PadRight(32) & EfficiencyLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= fixedFramerateTitleLabel.Text.PadRight(32) & NoiseLabel.Text & ResourceStrings.vc(2145155367)
                 lines &= (FeatureOneCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureOneCheck.Checked.ToString & ResourceStrings.vc(2145155367)
                 lines &= (FeatureTwoCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureTwoCheck.Checked.ToString & ResourceStrings.vc(2145155367)
                 lines &= (FeatureThreeCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureThreeCheck.Checked.ToString & ResourceStrings.vc(2145155367)
@@ -76,7 +76,7 @@ Partial Public Class frmMain
             End If
 
             Dim hasValues As Boolean = False
-            For Each lvg As ListViewGroup In GetModelList().Groups
+            For Each lvg As ListViewGroup In resultsList().Groups
                 ' The flag is reset for every group, so each group is judged only on its own
                 ' items.
                 hasValues = False
@@ -128,7 +128,7 @@ Partial Public Class frmMain
                 BindControls(ResultSet.ResultA)
                 If IO.File.Exists(SourceTextBox.Text) Then
                     .InitialDirectory = IO.Path.GetDirectoryName(SourceTextBox.Text)
-                    .FileName = IO.Path.GetFileNameWithoutExtension(SourceTextBox.Text) & ResourceStrings.vc(2145154470) & IO.Path.GetFileNameWithoutExtension(GetOutputTextBox().Text) & ResourceStrings.vc(2145154737)
+                    .FileName = IO.Path.GetFileNameWithoutExtension(SourceTextBox.Text) & ResourceStrings.vc(2145154470) & IO.Path.GetFileNameWithoutExtension(resultFileBTextBox().Text) & ResourceStrings.vc(2145154737)
                 End If
                 If .ShowDialog <> DialogResult.OK Then Exit Sub
                 Me.Cursor = Cursors.WaitCursor
@@ -142,22 +142,22 @@ Partial Public Class frmMain
                 ' bound.
                 BindControls(ResultSet.ResultA)
                 lines &= ResourceStrings.vc(2145154553).PadRight(32) & ResourceStrings.vc(2145154526)
-                lines &= LabelFourteen.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetInfoLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetPathLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetNormalLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetVertexLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetTextureLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= motherboardTitleLabel.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= videoCardTitleLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processorTitleLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= memoryTitleLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= operatingSystemTitleLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processCountTitleLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
                 lines &= ResourceStrings.vc(2145155367)
 
                 BindControls(ResultSet.ResultB)
                 lines &= ResourceStrings.vc(2145154553).PadRight(32) & ResourceStrings.vc(2145154507)
-                lines &= LabelFourteen.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetInfoLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetPathLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetNormalLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetVertexLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= GetTextureLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= motherboardTitleLabel.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= videoCardTitleLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processorTitleLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= memoryTitleLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= operatingSystemTitleLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processCountTitleLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
                 lines &= ResourceStrings.vc(2145155367)
             End If
 
@@ -167,24 +167,24 @@ Partial Public Class frmMain
                 ' set of labels and check boxes.
                 BindControls(ResultSet.ResultA)
                 lines &= ResourceStrings.vc(2145154360).PadRight(32) & ResourceStrings.vc(2145154333).PadRight(28) & ResourceStrings.vc(2145154507)
-                lines &= LabelSix.Text.PadRight(32) & FrequencyLabel.Text.PadRight(28) & GetTertiaryLabel().Text & ResourceStrings.vc(2145155367)
-                lines &= LabelFive.Text.PadRight(32) & VoltageLabel.Text.PadRight(28) & GetSecondaryLabel().Text & ResourceStrings.vc(2145155367)
-                lines &= LabelFour.Text.PadRight(32) & CurrentLabel.Text.PadRight(28) & ErrorLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= LabelThree.Text.PadRight(32) & PowerLabel.Text.PadRight(28) & ProgressLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= LabelTwo.Text.PadRight(32) & EfficiencyLabel.Text.PadRight(28) & HintLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= LabelOne.Text.PadRight(32) & NoiseLabel.Text.PadRight(28) & ZoomLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= (FeatureOneCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureOneCheck.Checked.ToString.PadRight(28) & GridCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureTwoCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureTwoCheck.Checked.ToString.PadRight(28) & NormalsCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureThreeCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureThreeCheck.Checked.ToString.PadRight(28) & LightingCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureFourCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFourCheck.Checked.ToString.PadRight(28) & TexturedCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureFiveCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFiveCheck.Checked.ToString.PadRight(28) & ShadedCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureSixCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureSixCheck.Checked.ToString.PadRight(28) & WireframeCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= resolutionTitleLabel.Text.PadRight(32) & FrequencyLabel.Text.PadRight(28) & resolutionBLabel().Text & ResourceStrings.vc(2145155367)
+                lines &= antiAliasingTitleLabel.Text.PadRight(32) & VoltageLabel.Text.PadRight(28) & antiAliasingBLabel().Text & ResourceStrings.vc(2145155367)
+                lines &= textureFilteringTitleLabel.Text.PadRight(32) & CurrentLabel.Text.PadRight(28) & textureFilteringBLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= vsProfileTitleLabel.Text.PadRight(32) & PowerLabel.Text.PadRight(28) & vsProfileBLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= psProfileTitleLabel.Text.PadRight(32) & EfficiencyLabel.Text.PadRight(28) & psProfileBLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= fixedFramerateTitleLabel.Text.PadRight(32) & NoiseLabel.Text.PadRight(28) & fixedFramerateBLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= (FeatureOneCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureOneCheck.Checked.ToString.PadRight(28) & forceFullPrecisionBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureTwoCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureTwoCheck.Checked.ToString.PadRight(28) & disableHWShadowMappingBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureThreeCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureThreeCheck.Checked.ToString.PadRight(28) & disablePostProcessingBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureFourCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFourCheck.Checked.ToString.PadRight(28) & forceSoftwareVertexShaderBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureFiveCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFiveCheck.Checked.ToString.PadRight(28) & colorMipmapsBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (FeatureSixCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureSixCheck.Checked.ToString.PadRight(28) & forceSoftwareFPFilteringBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
                 lines &= ResourceStrings.vc(2145155367)
             End If
 
             Dim hasValues As Boolean = False
             Dim hasHeader As Boolean = False
-            For Each lvg As ListViewGroup In GetModelList().Groups
+            For Each lvg As ListViewGroup In resultsList().Groups
                 hasValues = False
                 For Each lvi As ListViewItem In lvg.Items
                     ' A row counts as having values if either column 1 or column 2 differs from
@@ -230,24 +230,24 @@ Partial Public Class frmMain
 
 #Region ""
 
-    Private Sub ShowFormSize(ByVal sender As Object, ByVal e As EventArgs) Handles FileMenuItem.Click
+    Private Sub ShowFormSize(ByVal sender As Object, ByVal e As EventArgs) Handles mainWindowSizeMenu.Click
         Dim res As MsgBoxResult = MsgBox(Me.Size.ToString)
     End Sub
 
     ''' <summary>
     ''' Shows the widths of columns 0 to 3, each followed by the separator resource string.
     ''' </summary>
-    Private Sub ShowColumnWidths(ByVal sender As Object, ByVal e As EventArgs) Handles GetPrintMenuItem.Click
+    Private Sub ShowColumnWidths(ByVal sender As Object, ByVal e As EventArgs) Handles listViewColumnSizesMenu.Click
         Dim size(6) As String
         For i As Integer = 0 To 0
-            size(i) = CStr(GetModelList().Columns(i).Width)
+            size(i) = CStr(resultsList().Columns(i).Width)
         Next
         size(1) = ResourceStrings.vc(2145155367)
-        size(2) = CStr(GetModelList().Columns(1).Width)
+        size(2) = CStr(resultsList().Columns(1).Width)
         size(3) = ResourceStrings.vc(2145155367)
-        size(4) = CStr(GetModelList().Columns(2).Width)
+        size(4) = CStr(resultsList().Columns(2).Width)
         size(5) = ResourceStrings.vc(2145155367)
-        size(6) = CStr(GetModelList().Columns(3).Width)
+        size(6) = CStr(resultsList().Columns(3).Width)
         MsgBox(String.Concat(size))
     End Sub
 

@@ -155,318 +155,318 @@ Partial Class frmMain
         lvLevel_ID(2) = ""
         lvLevel_ID(3) = ""
         Dim LvGeneral_Item22 As New System.Windows.Forms.ListViewItem(lvLevel_ID, -1)
-        Me.GetMainMenu = New System.Windows.Forms.MenuStrip()
-        Me.GetFileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetActionMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetOpenMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetMenuSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.GetEditMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetUndoMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetMenuSeparator2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.GetHelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetAboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SeparatorTwo = New System.Windows.Forms.ToolStripSeparator()
-        Me.MenuItemThree = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetMenuSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.GetSaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetExportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetPrintMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetContextCloseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetContextExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetViewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItemOne = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItemFive = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SeparatorOne = New System.Windows.Forms.ToolStripSeparator()
-        Me.MenuItemSix = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItemSeven = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SeparatorFour = New System.Windows.Forms.ToolStripSeparator()
-        Me.MenuItemTwo = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetModelList = New System.Windows.Forms.ListView()
-        Me.GetNameColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.GetValueColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.NameColumnHeader = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.GetListColumnHeader = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.GetTrayContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.GetContextOpenMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetContextSaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SeparatorThree = New System.Windows.Forms.ToolStripSeparator()
-        Me.MenuItemFour = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetOptionsGroup = New System.Windows.Forms.GroupBox()
-        Me.LabelThirteen = New System.Windows.Forms.Label()
-        Me.LabelFourteen = New System.Windows.Forms.Label()
-        Me.SubtitleLabel = New System.Windows.Forms.Label()
-        Me.GetTextureLabel = New System.Windows.Forms.Label()
-        Me.GetFaceLabel = New System.Windows.Forms.Label()
-        Me.GetNormalLabel = New System.Windows.Forms.Label()
-        Me.GetSizeLabel = New System.Windows.Forms.Label()
-        Me.GetVertexLabel = New System.Windows.Forms.Label()
-        Me.GetTitleLabel = New System.Windows.Forms.Label()
-        Me.GetStatusLabel = New System.Windows.Forms.Label()
-        Me.GetInfoLabel = New System.Windows.Forms.Label()
-        Me.GetPathLabel = New System.Windows.Forms.Label()
-        Me.GetRenderGroup = New System.Windows.Forms.GroupBox()
-        Me.LabelOne = New System.Windows.Forms.Label()
-        Me.LabelTwo = New System.Windows.Forms.Label()
-        Me.LabelThree = New System.Windows.Forms.Label()
-        Me.LabelFour = New System.Windows.Forms.Label()
-        Me.LabelFive = New System.Windows.Forms.Label()
-        Me.LabelSix = New System.Windows.Forms.Label()
-        Me.TitleLabel = New System.Windows.Forms.Label()
-        Me.GetWireframeCheck = New System.Windows.Forms.CheckBox()
-        Me.GetShadingCheck = New System.Windows.Forms.CheckBox()
-        Me.GetNormalsCheck = New System.Windows.Forms.CheckBox()
-        Me.GetGridCheck = New System.Windows.Forms.CheckBox()
-        Me.GetAxesCheck = New System.Windows.Forms.CheckBox()
-        Me.GetBoundsCheck = New System.Windows.Forms.CheckBox()
-        Me.GetZoomLabel = New System.Windows.Forms.Label()
-        Me.GetPositionLabel = New System.Windows.Forms.Label()
-        Me.GetRotationLabel = New System.Windows.Forms.Label()
-        Me.GetScaleLabel = New System.Windows.Forms.Label()
-        Me.GetAngleLabel = New System.Windows.Forms.Label()
-        Me.MainTabs = New System.Windows.Forms.TabControl()
-        Me.ModelTab = New System.Windows.Forms.TabPage()
-        Me.GetOptionsGroupBox = New System.Windows.Forms.GroupBox()
-        Me.GetInputTextBox = New System.Windows.Forms.TextBox()
-        Me.GetRunButton = New System.Windows.Forms.Button()
-        Me.TextureTab = New System.Windows.Forms.TabPage()
-        Me.GetOutputGroupBox = New System.Windows.Forms.GroupBox()
-        Me.GetOutputTextBox = New System.Windows.Forms.TextBox()
-        Me.GetCloseButton = New System.Windows.Forms.Button()
-        Me.MeshGroupBox = New System.Windows.Forms.GroupBox()
-        Me.LabelFifteen = New System.Windows.Forms.Label()
-        Me.LabelSixteen = New System.Windows.Forms.Label()
-        Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.VertexCountLabel = New System.Windows.Forms.Label()
-        Me.FaceCountLabel = New System.Windows.Forms.Label()
-        Me.BoundsLabel = New System.Windows.Forms.Label()
-        Me.NormalsLabel = New System.Windows.Forms.Label()
-        Me.UvLabel = New System.Windows.Forms.Label()
-        Me.MaterialLabel = New System.Windows.Forms.Label()
-        Me.LightLabel = New System.Windows.Forms.Label()
-        Me.CameraLabel = New System.Windows.Forms.Label()
-        Me.RotationLabel = New System.Windows.Forms.Label()
-        Me.ViewGroupBox = New System.Windows.Forms.GroupBox()
-        Me.LabelSeven = New System.Windows.Forms.Label()
-        Me.LabelEight = New System.Windows.Forms.Label()
-        Me.LabelNine = New System.Windows.Forms.Label()
-        Me.LabelTen = New System.Windows.Forms.Label()
-        Me.LabelEleven = New System.Windows.Forms.Label()
-        Me.LabelTwelve = New System.Windows.Forms.Label()
-        Me.ZoomLabel = New System.Windows.Forms.Label()
-        Me.WireframeCheckBox = New System.Windows.Forms.CheckBox()
-        Me.ShadedCheckBox = New System.Windows.Forms.CheckBox()
-        Me.TexturedCheckBox = New System.Windows.Forms.CheckBox()
-        Me.LightingCheckBox = New System.Windows.Forms.CheckBox()
-        Me.NormalsCheckBox = New System.Windows.Forms.CheckBox()
-        Me.GridCheckBox = New System.Windows.Forms.CheckBox()
-        Me.HintLabel = New System.Windows.Forms.Label()
-        Me.ProgressLabel = New System.Windows.Forms.Label()
-        Me.ErrorLabel = New System.Windows.Forms.Label()
-        Me.GetSecondaryLabel = New System.Windows.Forms.Label()
-        Me.GetTertiaryLabel = New System.Windows.Forms.Label()
-        Me.GetMainMenu.SuspendLayout()
-        Me.GetTrayContextMenu.SuspendLayout()
-        Me.GetOptionsGroup.SuspendLayout()
-        Me.GetRenderGroup.SuspendLayout()
-        Me.MainTabs.SuspendLayout()
-        Me.ModelTab.SuspendLayout()
-        Me.GetOptionsGroupBox.SuspendLayout()
-        Me.TextureTab.SuspendLayout()
-        Me.GetOutputGroupBox.SuspendLayout()
-        Me.MeshGroupBox.SuspendLayout()
-        Me.ViewGroupBox.SuspendLayout()
+        Me.menuStrip = New System.Windows.Forms.MenuStrip()
+        Me.fileMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.openResultAMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.openResultBMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.separator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.closeResultAMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.closeResultBMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.separator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.exportMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.exportResultAMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.exportResultBMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.separator5 = New System.Windows.Forms.ToolStripSeparator()
+        Me.exportResultComparisonMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.separator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.exitMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.testMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mainWindowSizeMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.listViewColumnSizesMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.toolsMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.optionsMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.helpMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.documentationMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.onlineDocumentationMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.separator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.checkUpdateMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.feedbackMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.separator7 = New System.Windows.Forms.ToolStripSeparator()
+        Me.aboutMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.resultsList = New System.Windows.Forms.ListView()
+        Me.columnHeader1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.columnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.columnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.columnHeader4 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.exportResultsContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.contextExportResultAMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.contextExportResultBMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.separator6 = New System.Windows.Forms.ToolStripSeparator()
+        Me.contextExportResultComparisonMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.groupBox1 = New System.Windows.Forms.GroupBox()
+        Me.motherboardALabel = New System.Windows.Forms.Label()
+        Me.motherboardTitleLabel = New System.Windows.Forms.Label()
+        Me.processCountALabel = New System.Windows.Forms.Label()
+        Me.processCountTitleLabel = New System.Windows.Forms.Label()
+        Me.memoryALabel = New System.Windows.Forms.Label()
+        Me.memoryTitleLabel = New System.Windows.Forms.Label()
+        Me.operatingSystemALabel = New System.Windows.Forms.Label()
+        Me.operatingSystemTitleLabel = New System.Windows.Forms.Label()
+        Me.videoCardALabel = New System.Windows.Forms.Label()
+        Me.processorALabel = New System.Windows.Forms.Label()
+        Me.videoCardTitleLabel = New System.Windows.Forms.Label()
+        Me.processorTitleLabel = New System.Windows.Forms.Label()
+        Me.groupBox2 = New System.Windows.Forms.GroupBox()
+        Me.fixedFramerateTitleLabel = New System.Windows.Forms.Label()
+        Me.psProfileTitleLabel = New System.Windows.Forms.Label()
+        Me.vsProfileTitleLabel = New System.Windows.Forms.Label()
+        Me.textureFilteringTitleLabel = New System.Windows.Forms.Label()
+        Me.antiAliasingTitleLabel = New System.Windows.Forms.Label()
+        Me.resolutionTitleLabel = New System.Windows.Forms.Label()
+        Me.fixedFramerateALabel = New System.Windows.Forms.Label()
+        Me.forceSoftwareFPFilteringACheckBox = New System.Windows.Forms.CheckBox()
+        Me.colorMipmapsACheckBox = New System.Windows.Forms.CheckBox()
+        Me.forceSoftwareVertexShaderACheckBox = New System.Windows.Forms.CheckBox()
+        Me.disablePostProcessingACheckBox = New System.Windows.Forms.CheckBox()
+        Me.disableHWShadowMappingACheckBox = New System.Windows.Forms.CheckBox()
+        Me.forceFullPrecisionACheckBox = New System.Windows.Forms.CheckBox()
+        Me.psProfileALabel = New System.Windows.Forms.Label()
+        Me.vsProfileALabel = New System.Windows.Forms.Label()
+        Me.textureFilteringALabel = New System.Windows.Forms.Label()
+        Me.antiAliasingALabel = New System.Windows.Forms.Label()
+        Me.resolutionALabel = New System.Windows.Forms.Label()
+        Me.tabControl = New System.Windows.Forms.TabControl()
+        Me.tabPage1 = New System.Windows.Forms.TabPage()
+        Me.groupBox5 = New System.Windows.Forms.GroupBox()
+        Me.resultFileATextBox = New System.Windows.Forms.TextBox()
+        Me.openResultAButton = New System.Windows.Forms.Button()
+        Me.tabPage2 = New System.Windows.Forms.TabPage()
+        Me.groupBox6 = New System.Windows.Forms.GroupBox()
+        Me.resultFileBTextBox = New System.Windows.Forms.TextBox()
+        Me.openResultBButton = New System.Windows.Forms.Button()
+        Me.groupBox3 = New System.Windows.Forms.GroupBox()
+        Me.motherboardBLabel = New System.Windows.Forms.Label()
+        Me.label11 = New System.Windows.Forms.Label()
+        Me.processCountBLabel = New System.Windows.Forms.Label()
+        Me.label6 = New System.Windows.Forms.Label()
+        Me.memoryBLabel = New System.Windows.Forms.Label()
+        Me.label8 = New System.Windows.Forms.Label()
+        Me.operatingSystemBLabel = New System.Windows.Forms.Label()
+        Me.label10 = New System.Windows.Forms.Label()
+        Me.videoCardBLabel = New System.Windows.Forms.Label()
+        Me.processorBLabel = New System.Windows.Forms.Label()
+        Me.label13 = New System.Windows.Forms.Label()
+        Me.label14 = New System.Windows.Forms.Label()
+        Me.groupBox4 = New System.Windows.Forms.GroupBox()
+        Me.label1 = New System.Windows.Forms.Label()
+        Me.label2 = New System.Windows.Forms.Label()
+        Me.label3 = New System.Windows.Forms.Label()
+        Me.label4 = New System.Windows.Forms.Label()
+        Me.label5 = New System.Windows.Forms.Label()
+        Me.label7 = New System.Windows.Forms.Label()
+        Me.fixedFramerateBLabel = New System.Windows.Forms.Label()
+        Me.forceSoftwareFPFilteringBCheckBox = New System.Windows.Forms.CheckBox()
+        Me.colorMipmapsBCheckBox = New System.Windows.Forms.CheckBox()
+        Me.forceSoftwareVertexShaderBCheckBox = New System.Windows.Forms.CheckBox()
+        Me.disablePostProcessingBCheckBox = New System.Windows.Forms.CheckBox()
+        Me.disableHWShadowMappingBCheckBox = New System.Windows.Forms.CheckBox()
+        Me.forceFullPrecisionBCheckBox = New System.Windows.Forms.CheckBox()
+        Me.psProfileBLabel = New System.Windows.Forms.Label()
+        Me.vsProfileBLabel = New System.Windows.Forms.Label()
+        Me.textureFilteringBLabel = New System.Windows.Forms.Label()
+        Me.antiAliasingBLabel = New System.Windows.Forms.Label()
+        Me.resolutionBLabel = New System.Windows.Forms.Label()
+        Me.menuStrip.SuspendLayout()
+        Me.exportResultsContextMenu.SuspendLayout()
+        Me.groupBox1.SuspendLayout()
+        Me.groupBox2.SuspendLayout()
+        Me.tabControl.SuspendLayout()
+        Me.tabPage1.SuspendLayout()
+        Me.groupBox5.SuspendLayout()
+        Me.tabPage2.SuspendLayout()
+        Me.groupBox6.SuspendLayout()
+        Me.groupBox3.SuspendLayout()
+        Me.groupBox4.SuspendLayout()
         Me.SuspendLayout()
         '
-        'GetMainMenu
+        'menuStrip
         '
-        Me.GetMainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetFileMenuItem, Me.GetExportMenuItem, Me.GetContextCloseMenuItem, Me.GetViewMenuItem})
-        Me.GetMainMenu.Location = New System.Drawing.Point(0, 0)
-        Me.GetMainMenu.Name = ResourceStrings.vc(2145151203)
-        Me.GetMainMenu.Size = New System.Drawing.Size(552, 24)
-        Me.GetMainMenu.TabIndex = 0
-        Me.GetMainMenu.Text = ResourceStrings.vc(2145151203)
+        Me.menuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.fileMenu, Me.testMenu, Me.toolsMenu, Me.helpMenu})
+        Me.menuStrip.Location = New System.Drawing.Point(0, 0)
+        Me.menuStrip.Name = ResourceStrings.vc(2145151203)
+        Me.menuStrip.Size = New System.Drawing.Size(552, 24)
+        Me.menuStrip.TabIndex = 0
+        Me.menuStrip.Text = ResourceStrings.vc(2145151203)
         '
-        'GetFileMenuItem
+        'fileMenu
         '
-        Me.GetFileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetActionMenuItem, Me.GetOpenMenuItem, Me.GetMenuSeparator1, Me.GetEditMenuItem, Me.GetUndoMenuItem, Me.GetMenuSeparator2, Me.GetHelpMenuItem, Me.GetMenuSeparator3, Me.GetSaveMenuItem})
-        Me.GetFileMenuItem.Name = "mnuFile"
-        Me.GetFileMenuItem.Size = New System.Drawing.Size(37, 20)
-        Me.GetFileMenuItem.Text = "&File"
+        Me.fileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.openResultAMenu, Me.openResultBMenu, Me.separator1, Me.closeResultAMenu, Me.closeResultBMenu, Me.separator2, Me.exportMenu, Me.separator3, Me.exitMenu})
+        Me.fileMenu.Name = "mnuFile"
+        Me.fileMenu.Size = New System.Drawing.Size(37, 20)
+        Me.fileMenu.Text = "&File"
         '
-        'GetActionMenuItem
+        'openResultAMenu
         '
-        Me.GetActionMenuItem.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
-        Me.GetActionMenuItem.Name = "mnuFile_Load"
-        Me.GetActionMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.GetActionMenuItem.Text = "&Load Level"
+        Me.openResultAMenu.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
+        Me.openResultAMenu.Name = "mnuFile_Load"
+        Me.openResultAMenu.Size = New System.Drawing.Size(149, 22)
+        Me.openResultAMenu.Text = "&Load Level"
         '
-        'GetOpenMenuItem
+        'openResultBMenu
         '
-        Me.GetOpenMenuItem.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
-        Me.GetOpenMenuItem.Name = "mnuFile_ListRecentFiles"
-        Me.GetOpenMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.GetOpenMenuItem.Text = "Recent Files"
+        Me.openResultBMenu.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
+        Me.openResultBMenu.Name = "mnuFile_ListRecentFiles"
+        Me.openResultBMenu.Size = New System.Drawing.Size(149, 22)
+        Me.openResultBMenu.Text = "Recent Files"
         '
-        'GetMenuSeparator1
+        'separator1
         '
-        Me.GetMenuSeparator1.Name = "mnuFile_Seperator00"
-        Me.GetMenuSeparator1.Size = New System.Drawing.Size(146, 6)
+        Me.separator1.Name = "mnuFile_Seperator00"
+        Me.separator1.Size = New System.Drawing.Size(146, 6)
         '
-        'GetEditMenuItem
+        'closeResultAMenu
         '
-        Me.GetEditMenuItem.Name = "mnuFile_Save"
-        Me.GetEditMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.GetEditMenuItem.Text = "&Save Level"
+        Me.closeResultAMenu.Name = "mnuFile_Save"
+        Me.closeResultAMenu.Size = New System.Drawing.Size(149, 22)
+        Me.closeResultAMenu.Text = "&Save Level"
         '
-        'GetUndoMenuItem
+        'closeResultBMenu
         '
-        Me.GetUndoMenuItem.Name = "mnuFile_SaveAs"
-        Me.GetUndoMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.GetUndoMenuItem.Text = "&Save As..."
+        Me.closeResultBMenu.Name = "mnuFile_SaveAs"
+        Me.closeResultBMenu.Size = New System.Drawing.Size(149, 22)
+        Me.closeResultBMenu.Text = "&Save As..."
         '
-        'GetMenuSeparator2
+        'separator2
         '
-        Me.GetMenuSeparator2.Name = "mnuFile_Seperator01"
-        Me.GetMenuSeparator2.Size = New System.Drawing.Size(146, 6)
+        Me.separator2.Name = "mnuFile_Seperator01"
+        Me.separator2.Size = New System.Drawing.Size(146, 6)
         '
-        'GetHelpMenuItem
+        'exportMenu
         '
-        Me.GetHelpMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetAboutMenuItem, Me.GetExitMenuItem, Me.SeparatorTwo, Me.MenuItemThree})
-        Me.GetHelpMenuItem.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
-        Me.GetHelpMenuItem.Name = "mnuFile_ProgramInformation"
-        Me.GetHelpMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.GetHelpMenuItem.Text = "Program Information"
+        Me.exportMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.exportResultAMenu, Me.exportResultBMenu, Me.separator5, Me.exportResultComparisonMenu})
+        Me.exportMenu.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
+        Me.exportMenu.Name = "mnuFile_ProgramInformation"
+        Me.exportMenu.Size = New System.Drawing.Size(149, 22)
+        Me.exportMenu.Text = "Program Information"
         '
-        'GetAboutMenuItem
+        'exportResultAMenu
         '
-        Me.GetAboutMenuItem.Name = ResourceStrings.vc(2145152972)
-        Me.GetAboutMenuItem.Size = New System.Drawing.Size(174, 22)
-        Me.GetAboutMenuItem.Text = ResourceStrings.vc(2145152805)
+        Me.exportResultAMenu.Name = ResourceStrings.vc(2145152972)
+        Me.exportResultAMenu.Size = New System.Drawing.Size(174, 22)
+        Me.exportResultAMenu.Text = ResourceStrings.vc(2145152805)
         '
-        'GetExitMenuItem
+        'exportResultBMenu
         '
-        Me.GetExitMenuItem.Name = ResourceStrings.vc(2145152789)
-        Me.GetExitMenuItem.Size = New System.Drawing.Size(174, 22)
-        Me.GetExitMenuItem.Text = ResourceStrings.vc(2145152782)
+        Me.exportResultBMenu.Name = ResourceStrings.vc(2145152789)
+        Me.exportResultBMenu.Size = New System.Drawing.Size(174, 22)
+        Me.exportResultBMenu.Text = ResourceStrings.vc(2145152782)
         '
-        'SeparatorTwo
+        'separator5
         '
-        Me.SeparatorTwo.Name = ResourceStrings.vc(2145152894)
-        Me.SeparatorTwo.Size = New System.Drawing.Size(171, 6)
+        Me.separator5.Name = ResourceStrings.vc(2145152894)
+        Me.separator5.Size = New System.Drawing.Size(171, 6)
         '
-        'MenuItemThree
+        'exportResultComparisonMenu
         '
-        Me.MenuItemThree.Name = ResourceStrings.vc(2145152852)
-        Me.MenuItemThree.Size = New System.Drawing.Size(174, 22)
-        Me.MenuItemThree.Text = ResourceStrings.vc(2145152692)
+        Me.exportResultComparisonMenu.Name = ResourceStrings.vc(2145152852)
+        Me.exportResultComparisonMenu.Size = New System.Drawing.Size(174, 22)
+        Me.exportResultComparisonMenu.Text = ResourceStrings.vc(2145152692)
         '
-        'GetMenuSeparator3
+        'separator3
         '
-        Me.GetMenuSeparator3.Name = "ts"
-        Me.GetMenuSeparator3.Size = New System.Drawing.Size(146, 6)
+        Me.separator3.Name = "ts"
+        Me.separator3.Size = New System.Drawing.Size(146, 6)
         '
-        'GetSaveMenuItem
+        'exitMenu
         '
-        Me.GetSaveMenuItem.Name = "mnuFile_Exit"
-        Me.GetSaveMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.GetSaveMenuItem.Text = "Exit"
+        Me.exitMenu.Name = "mnuFile_Exit"
+        Me.exitMenu.Size = New System.Drawing.Size(149, 22)
+        Me.exitMenu.Text = "Exit"
         '
-        'GetExportMenuItem
+        'testMenu
         '
-        Me.GetExportMenuItem.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.GetExportMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.GetPrintMenuItem})
-        Me.GetExportMenuItem.Name = "mnuOptions"
-        Me.GetExportMenuItem.Size = New System.Drawing.Size(54, 20)
-        Me.GetExportMenuItem.Text = "Options"
-        Me.GetExportMenuItem.Visible = False
+        Me.testMenu.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.testMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mainWindowSizeMenu, Me.listViewColumnSizesMenu})
+        Me.testMenu.Name = "mnuOptions"
+        Me.testMenu.Size = New System.Drawing.Size(54, 20)
+        Me.testMenu.Text = "Options"
+        Me.testMenu.Visible = False
         '
-        'FileMenuItem
+        'mainWindowSizeMenu
         '
-        Me.FileMenuItem.Name = "mnuOptions_EnabledLogging"
-        Me.FileMenuItem.Size = New System.Drawing.Size(191, 22)
-        Me.FileMenuItem.Text = "Enabled Logging"
+        Me.mainWindowSizeMenu.Name = "mnuOptions_EnabledLogging"
+        Me.mainWindowSizeMenu.Size = New System.Drawing.Size(191, 22)
+        Me.mainWindowSizeMenu.Text = "Enabled Logging"
         '
-        'GetPrintMenuItem
+        'listViewColumnSizesMenu
         '
-        Me.GetPrintMenuItem.Name = "mnuOptions_ShowProgramOutput"
-        Me.GetPrintMenuItem.Size = New System.Drawing.Size(191, 22)
-        Me.GetPrintMenuItem.Text = "Show Program Output"
+        Me.listViewColumnSizesMenu.Name = "mnuOptions_ShowProgramOutput"
+        Me.listViewColumnSizesMenu.Size = New System.Drawing.Size(191, 22)
+        Me.listViewColumnSizesMenu.Text = "Show Program Output"
         '
-        'GetContextCloseMenuItem
+        'toolsMenu
         '
-        Me.GetContextCloseMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetContextExitMenuItem})
-        Me.GetContextCloseMenuItem.Name = "mnuPlugins"
-        Me.GetContextCloseMenuItem.Size = New System.Drawing.Size(48, 20)
-        Me.GetContextCloseMenuItem.Text = "Plugins"
+        Me.toolsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.optionsMenu})
+        Me.toolsMenu.Name = "mnuPlugins"
+        Me.toolsMenu.Size = New System.Drawing.Size(48, 20)
+        Me.toolsMenu.Text = "Plugins"
         '
-        'GetContextExitMenuItem
+        'optionsMenu
         '
-        Me.GetContextExitMenuItem.Name = "mnuPlugins_ListAllPlugins"
-        Me.GetContextExitMenuItem.Size = New System.Drawing.Size(116, 22)
-        Me.GetContextExitMenuItem.Text = "List All Plugins"
+        Me.optionsMenu.Name = "mnuPlugins_ListAllPlugins"
+        Me.optionsMenu.Size = New System.Drawing.Size(116, 22)
+        Me.optionsMenu.Text = "List All Plugins"
         '
-        'GetViewMenuItem
+        'helpMenu
         '
-        Me.GetViewMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItemOne, Me.MenuItemFive, Me.SeparatorOne, Me.MenuItemSix, Me.MenuItemSeven, Me.SeparatorFour, Me.MenuItemTwo})
-        Me.GetViewMenuItem.Name = "mnuAbout"
-        Me.GetViewMenuItem.Size = New System.Drawing.Size(44, 20)
-        Me.GetViewMenuItem.Text = "Help"
+        Me.helpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.documentationMenu, Me.onlineDocumentationMenu, Me.separator4, Me.checkUpdateMenu, Me.feedbackMenu, Me.separator7, Me.aboutMenu})
+        Me.helpMenu.Name = "mnuAbout"
+        Me.helpMenu.Size = New System.Drawing.Size(44, 20)
+        Me.helpMenu.Text = "Help"
         '
-        'MenuItemOne
+        'documentationMenu
         '
-        Me.MenuItemOne.Name = "mnuAbout_AboutProgram"
-        Me.MenuItemOne.Size = New System.Drawing.Size(195, 22)
-        Me.MenuItemOne.Text = "&About Program"
-        Me.MenuItemOne.ToolTipText = "Information About 3D06"
+        Me.documentationMenu.Name = "mnuAbout_AboutProgram"
+        Me.documentationMenu.Size = New System.Drawing.Size(195, 22)
+        Me.documentationMenu.Text = "&About Program"
+        Me.documentationMenu.ToolTipText = "Information About 3D06"
         '
-        'MenuItemFive
+        'onlineDocumentationMenu
         '
-        Me.MenuItemFive.Name = "mnuUnknown"
-        Me.MenuItemFive.Size = New System.Drawing.Size(195, 22)
-        Me.MenuItemFive.Text = "Display Info"
-        Me.MenuItemFive.ToolTipText = "Displays the Info Window"
-        Me.MenuItemFive.Visible = False
+        Me.onlineDocumentationMenu.Name = "mnuUnknown"
+        Me.onlineDocumentationMenu.Size = New System.Drawing.Size(195, 22)
+        Me.onlineDocumentationMenu.Text = "Display Info"
+        Me.onlineDocumentationMenu.ToolTipText = "Displays the Info Window"
+        Me.onlineDocumentationMenu.Visible = False
         '
-        'SeparatorOne
+        'separator4
         '
-        Me.SeparatorOne.Name = "ts9"
-        Me.SeparatorOne.Size = New System.Drawing.Size(192, 6)
+        Me.separator4.Name = "ts9"
+        Me.separator4.Size = New System.Drawing.Size(192, 6)
         '
-        'MenuItemSix
+        'checkUpdateMenu
         '
-        Me.MenuItemSix.Name = ResourceStrings.vc(2145152128)
-        Me.MenuItemSix.Size = New System.Drawing.Size(195, 22)
-        Me.MenuItemSix.Text = ResourceStrings.vc(2145152251)
+        Me.checkUpdateMenu.Name = ResourceStrings.vc(2145152128)
+        Me.checkUpdateMenu.Size = New System.Drawing.Size(195, 22)
+        Me.checkUpdateMenu.Text = ResourceStrings.vc(2145152251)
         '
-        'MenuItemSeven
+        'feedbackMenu
         '
-        Me.MenuItemSeven.Name = ResourceStrings.vc(2145152208)
-        Me.MenuItemSeven.Size = New System.Drawing.Size(195, 22)
-        Me.MenuItemSeven.Text = ResourceStrings.vc(2145152206)
-        Me.MenuItemSeven.ToolTipText = ResourceStrings.vc(2145152059)
+        Me.feedbackMenu.Name = ResourceStrings.vc(2145152208)
+        Me.feedbackMenu.Size = New System.Drawing.Size(195, 22)
+        Me.feedbackMenu.Text = ResourceStrings.vc(2145152206)
+        Me.feedbackMenu.ToolTipText = ResourceStrings.vc(2145152059)
         '
-        'SeparatorFour
+        'separator7
         '
-        Me.SeparatorFour.Name = ResourceStrings.vc(2145152107)
-        Me.SeparatorFour.Size = New System.Drawing.Size(192, 6)
+        Me.separator7.Name = ResourceStrings.vc(2145152107)
+        Me.separator7.Size = New System.Drawing.Size(192, 6)
         '
-        'MenuItemTwo
+        'aboutMenu
         '
-        Me.MenuItemTwo.Name = ResourceStrings.vc(2145152065)
-        Me.MenuItemTwo.Size = New System.Drawing.Size(195, 22)
-        Me.MenuItemTwo.Text = ResourceStrings.vc(2145149874)
+        Me.aboutMenu.Name = ResourceStrings.vc(2145152065)
+        Me.aboutMenu.Size = New System.Drawing.Size(195, 22)
+        Me.aboutMenu.Text = ResourceStrings.vc(2145149874)
         '
-        'GetModelList
+        'resultsList
         '
-        Me.GetModelList.AllowDrop = True
-        Me.GetModelList.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.resultsList.AllowDrop = True
+        Me.resultsList.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetModelList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.GetNameColumn, Me.GetValueColumn, Me.NameColumnHeader, Me.GetListColumnHeader})
-        Me.GetModelList.ContextMenuStrip = Me.GetTrayContextMenu
-        Me.GetModelList.FullRowSelect = True
+        Me.resultsList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.columnHeader1, Me.columnHeader2, Me.columnHeader3, Me.columnHeader4})
+        Me.resultsList.ContextMenuStrip = Me.exportResultsContextMenu
+        Me.resultsList.FullRowSelect = True
         lvGeneral_Misc.Header = "3D06 Viewer"
         lvGeneral_Misc.Name = "ListViewGroup1"
         lvGeneral_Authors.Header = "Authors"
@@ -479,8 +479,8 @@ Partial Class frmMain
         lvGeneral_Thanks.Name = "ListViewGroup5"
         lvGeneral_Not.Header = "Not Liable For"
         lvGeneral_Not.Name = "ListViewGroup6"
-        Me.GetModelList.Groups.AddRange(New System.Windows.Forms.ListViewGroup() {lvGeneral_Misc, lvGeneral_Authors, lvGeneral_Legal, lvGeneral_Links, lvGeneral_Thanks, lvGeneral_Not})
-        Me.GetModelList.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
+        Me.resultsList.Groups.AddRange(New System.Windows.Forms.ListViewGroup() {lvGeneral_Misc, lvGeneral_Authors, lvGeneral_Legal, lvGeneral_Links, lvGeneral_Thanks, lvGeneral_Not})
+        Me.resultsList.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
         LvGeneral_Item.Group = lvGeneral_Misc
         LvGeneral_Item0.Group = lvGeneral_Misc
         LvGeneral_Item1.Group = lvGeneral_Misc
@@ -505,926 +505,926 @@ Partial Class frmMain
         LvGeneral_Item20.Group = lvGeneral_Not
         LvGeneral_Item21.Group = lvGeneral_Not
         LvGeneral_Item22.Group = lvGeneral_Not
-        Me.GetModelList.Items.AddRange(New System.Windows.Forms.ListViewItem() {LvGeneral_Item, LvGeneral_Item0, LvGeneral_Item1, LvGeneral_Item2, LvGeneral_Item3, LvGeneral_Item4, LvGeneral_Item5, LvGeneral_Item6, LvGeneral_Item7, LvGeneral_Item8, LvGeneral_Item9, LvGeneral_Item10, LvGeneral_Item11, LvGeneral_Item12, LvGeneral_Item13, LvGeneral_Item14, LvGeneral_Item15, LvGeneral_Item16, LvGeneral_Item17, LvGeneral_Item18, LvGeneral_Item19, LvGeneral_Item20, LvGeneral_Item21, LvGeneral_Item22})
-        Me.GetModelList.Location = New System.Drawing.Point(8, 309)
-        Me.GetModelList.Name = "lvLevelList"
-        Me.GetModelList.ShowItemToolTips = True
-        Me.GetModelList.Size = New System.Drawing.Size(536, 139)
-        Me.GetModelList.TabIndex = 4
-        Me.GetModelList.UseCompatibleStateImageBehavior = False
-        Me.GetModelList.View = System.Windows.Forms.View.Details
+        Me.resultsList.Items.AddRange(New System.Windows.Forms.ListViewItem() {LvGeneral_Item, LvGeneral_Item0, LvGeneral_Item1, LvGeneral_Item2, LvGeneral_Item3, LvGeneral_Item4, LvGeneral_Item5, LvGeneral_Item6, LvGeneral_Item7, LvGeneral_Item8, LvGeneral_Item9, LvGeneral_Item10, LvGeneral_Item11, LvGeneral_Item12, LvGeneral_Item13, LvGeneral_Item14, LvGeneral_Item15, LvGeneral_Item16, LvGeneral_Item17, LvGeneral_Item18, LvGeneral_Item19, LvGeneral_Item20, LvGeneral_Item21, LvGeneral_Item22})
+        Me.resultsList.Location = New System.Drawing.Point(8, 309)
+        Me.resultsList.Name = "lvLevelList"
+        Me.resultsList.ShowItemToolTips = True
+        Me.resultsList.Size = New System.Drawing.Size(536, 139)
+        Me.resultsList.TabIndex = 4
+        Me.resultsList.UseCompatibleStateImageBehavior = False
+        Me.resultsList.View = System.Windows.Forms.View.Details
         '
-        'GetNameColumn
+        'columnHeader1
         '
-        Me.GetNameColumn.Text = "ID"
-        Me.GetNameColumn.Width = 135
+        Me.columnHeader1.Text = "ID"
+        Me.columnHeader1.Width = 135
         '
-        'GetValueColumn
+        'columnHeader2
         '
-        Me.GetValueColumn.Text = ResourceStrings.vc(2145149696)
-        Me.GetValueColumn.Width = 120
+        Me.columnHeader2.Text = ResourceStrings.vc(2145149696)
+        Me.columnHeader2.Width = 120
         '
-        'NameColumnHeader
+        'columnHeader3
         '
-        Me.NameColumnHeader.Text = ResourceStrings.vc(2145149809)
-        Me.NameColumnHeader.Width = 120
+        Me.columnHeader3.Text = ResourceStrings.vc(2145149809)
+        Me.columnHeader3.Width = 120
         '
-        'GetListColumnHeader
+        'columnHeader4
         '
-        Me.GetListColumnHeader.Text = "Source"
-        Me.GetListColumnHeader.Width = 130
+        Me.columnHeader4.Text = "Source"
+        Me.columnHeader4.Width = 130
         '
-        'GetTrayContextMenu
+        'exportResultsContextMenu
         '
-        Me.GetTrayContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetContextOpenMenuItem, Me.GetContextSaveMenuItem, Me.SeparatorThree, Me.MenuItemFour})
-        Me.GetTrayContextMenu.Name = "Server Context Menu"
-        Me.GetTrayContextMenu.Size = New System.Drawing.Size(204, 76)
+        Me.exportResultsContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextExportResultAMenu, Me.contextExportResultBMenu, Me.separator6, Me.contextExportResultComparisonMenu})
+        Me.exportResultsContextMenu.Name = "Server Context Menu"
+        Me.exportResultsContextMenu.Size = New System.Drawing.Size(204, 76)
         '
-        'GetContextOpenMenuItem
+        'contextExportResultAMenu
         '
-        Me.GetContextOpenMenuItem.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
-        Me.GetContextOpenMenuItem.Name = "lvLevelListMenu_SelectAll"
-        Me.GetContextOpenMenuItem.ShowShortcutKeys = False
-        Me.GetContextOpenMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.GetContextOpenMenuItem.Text = "Rename Level"
+        Me.contextExportResultAMenu.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
+        Me.contextExportResultAMenu.Name = "lvLevelListMenu_SelectAll"
+        Me.contextExportResultAMenu.ShowShortcutKeys = False
+        Me.contextExportResultAMenu.Size = New System.Drawing.Size(203, 22)
+        Me.contextExportResultAMenu.Text = "Rename Level"
         '
-        'GetContextSaveMenuItem
+        'contextExportResultBMenu
         '
-        Me.GetContextSaveMenuItem.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
-        Me.GetContextSaveMenuItem.Name = "lvLevelListMenu_SelectNone"
-        Me.GetContextSaveMenuItem.ShowShortcutKeys = False
-        Me.GetContextSaveMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.GetContextSaveMenuItem.Text = "Unlock For Modifying"
+        Me.contextExportResultBMenu.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
+        Me.contextExportResultBMenu.Name = "lvLevelListMenu_SelectNone"
+        Me.contextExportResultBMenu.ShowShortcutKeys = False
+        Me.contextExportResultBMenu.Size = New System.Drawing.Size(203, 22)
+        Me.contextExportResultBMenu.Text = "Unlock For Modifying"
         '
-        'SeparatorThree
+        'separator6
         '
-        Me.SeparatorThree.Name = "lvLevelListMenu_Seperator01"
-        Me.SeparatorThree.Size = New System.Drawing.Size(200, 6)
+        Me.separator6.Name = "lvLevelListMenu_Seperator01"
+        Me.separator6.Size = New System.Drawing.Size(200, 6)
         '
-        'MenuItemFour
+        'contextExportResultComparisonMenu
         '
-        Me.MenuItemFour.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
-        Me.MenuItemFour.Name = "lvLevelListMenu_Refresh"
-        Me.MenuItemFour.ShowShortcutKeys = False
-        Me.MenuItemFour.Size = New System.Drawing.Size(203, 22)
-        Me.MenuItemFour.Text = "(Re)Import from Archive"
+        Me.contextExportResultComparisonMenu.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
+        Me.contextExportResultComparisonMenu.Name = "lvLevelListMenu_Refresh"
+        Me.contextExportResultComparisonMenu.ShowShortcutKeys = False
+        Me.contextExportResultComparisonMenu.Size = New System.Drawing.Size(203, 22)
+        Me.contextExportResultComparisonMenu.Text = "(Re)Import from Archive"
         '
-        'GetOptionsGroup
+        'groupBox1
         '
-        Me.GetOptionsGroup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.groupBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetOptionsGroup.Controls.Add(Me.LabelThirteen)
-        Me.GetOptionsGroup.Controls.Add(Me.LabelFourteen)
-        Me.GetOptionsGroup.Controls.Add(Me.SubtitleLabel)
-        Me.GetOptionsGroup.Controls.Add(Me.GetTextureLabel)
-        Me.GetOptionsGroup.Controls.Add(Me.GetFaceLabel)
-        Me.GetOptionsGroup.Controls.Add(Me.GetNormalLabel)
-        Me.GetOptionsGroup.Controls.Add(Me.GetSizeLabel)
-        Me.GetOptionsGroup.Controls.Add(Me.GetVertexLabel)
-        Me.GetOptionsGroup.Controls.Add(Me.GetTitleLabel)
-        Me.GetOptionsGroup.Controls.Add(Me.GetStatusLabel)
-        Me.GetOptionsGroup.Controls.Add(Me.GetInfoLabel)
-        Me.GetOptionsGroup.Controls.Add(Me.GetPathLabel)
-        Me.GetOptionsGroup.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetOptionsGroup.Location = New System.Drawing.Point(3, 47)
-        Me.GetOptionsGroup.Name = "grpLevelProperties"
-        Me.GetOptionsGroup.Size = New System.Drawing.Size(519, 100)
-        Me.GetOptionsGroup.TabIndex = 2
-        Me.GetOptionsGroup.TabStop = False
-        Me.GetOptionsGroup.Text = "Basic Level Properties"
+        Me.groupBox1.Controls.Add(Me.motherboardALabel)
+        Me.groupBox1.Controls.Add(Me.motherboardTitleLabel)
+        Me.groupBox1.Controls.Add(Me.processCountALabel)
+        Me.groupBox1.Controls.Add(Me.processCountTitleLabel)
+        Me.groupBox1.Controls.Add(Me.memoryALabel)
+        Me.groupBox1.Controls.Add(Me.memoryTitleLabel)
+        Me.groupBox1.Controls.Add(Me.operatingSystemALabel)
+        Me.groupBox1.Controls.Add(Me.operatingSystemTitleLabel)
+        Me.groupBox1.Controls.Add(Me.videoCardALabel)
+        Me.groupBox1.Controls.Add(Me.processorALabel)
+        Me.groupBox1.Controls.Add(Me.videoCardTitleLabel)
+        Me.groupBox1.Controls.Add(Me.processorTitleLabel)
+        Me.groupBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.groupBox1.Location = New System.Drawing.Point(3, 47)
+        Me.groupBox1.Name = "grpLevelProperties"
+        Me.groupBox1.Size = New System.Drawing.Size(519, 100)
+        Me.groupBox1.TabIndex = 2
+        Me.groupBox1.TabStop = False
+        Me.groupBox1.Text = "Basic Level Properties"
         '
-        'LabelThirteen
+        'motherboardALabel
         '
-        Me.LabelThirteen.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.motherboardALabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.LabelThirteen.AutoEllipsis = True
-        Me.LabelThirteen.Location = New System.Drawing.Point(123, 16)
-        Me.LabelThirteen.Name = "lblLevelProperties_Type"
-        Me.LabelThirteen.Size = New System.Drawing.Size(390, 13)
-        Me.LabelThirteen.TabIndex = 14
-        Me.LabelThirteen.Text = "Data"
+        Me.motherboardALabel.AutoEllipsis = True
+        Me.motherboardALabel.Location = New System.Drawing.Point(123, 16)
+        Me.motherboardALabel.Name = "lblLevelProperties_Type"
+        Me.motherboardALabel.Size = New System.Drawing.Size(390, 13)
+        Me.motherboardALabel.TabIndex = 14
+        Me.motherboardALabel.Text = "Data"
         '
-        'LabelFourteen
+        'motherboardTitleLabel
         '
-        Me.LabelFourteen.AutoSize = True
-        Me.LabelFourteen.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelFourteen.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.LabelFourteen.Location = New System.Drawing.Point(6, 16)
-        Me.LabelFourteen.Name = "lblLevelProperties_Version"
-        Me.LabelFourteen.Size = New System.Drawing.Size(84, 13)
-        Me.LabelFourteen.TabIndex = 13
-        Me.LabelFourteen.Text = "Data Resource: "
+        Me.motherboardTitleLabel.AutoSize = True
+        Me.motherboardTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.motherboardTitleLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.motherboardTitleLabel.Location = New System.Drawing.Point(6, 16)
+        Me.motherboardTitleLabel.Name = "lblLevelProperties_Version"
+        Me.motherboardTitleLabel.Size = New System.Drawing.Size(84, 13)
+        Me.motherboardTitleLabel.TabIndex = 13
+        Me.motherboardTitleLabel.Text = "Data Resource: "
         '
-        'SubtitleLabel
+        'processCountALabel
         '
-        Me.SubtitleLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.processCountALabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.SubtitleLabel.AutoEllipsis = True
-        Me.SubtitleLabel.Location = New System.Drawing.Point(123, 81)
-        Me.SubtitleLabel.Name = "lblLevelProperties_ItemCount3"
-        Me.SubtitleLabel.Size = New System.Drawing.Size(390, 13)
-        Me.SubtitleLabel.TabIndex = 12
-        Me.SubtitleLabel.Text = "0 Items"
+        Me.processCountALabel.AutoEllipsis = True
+        Me.processCountALabel.Location = New System.Drawing.Point(123, 81)
+        Me.processCountALabel.Name = "lblLevelProperties_ItemCount3"
+        Me.processCountALabel.Size = New System.Drawing.Size(390, 13)
+        Me.processCountALabel.TabIndex = 12
+        Me.processCountALabel.Text = "0 Items"
         '
-        'GetTextureLabel
+        'processCountTitleLabel
         '
-        Me.GetTextureLabel.AutoSize = True
-        Me.GetTextureLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetTextureLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.GetTextureLabel.Location = New System.Drawing.Point(6, 81)
-        Me.GetTextureLabel.Name = "lblLevelProperties_Revision"
-        Me.GetTextureLabel.Size = New System.Drawing.Size(116, 13)
-        Me.GetTextureLabel.TabIndex = 11
-        Me.GetTextureLabel.Text = "Complete Item Count:"
+        Me.processCountTitleLabel.AutoSize = True
+        Me.processCountTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.processCountTitleLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.processCountTitleLabel.Location = New System.Drawing.Point(6, 81)
+        Me.processCountTitleLabel.Name = "lblLevelProperties_Revision"
+        Me.processCountTitleLabel.Size = New System.Drawing.Size(116, 13)
+        Me.processCountTitleLabel.TabIndex = 11
+        Me.processCountTitleLabel.Text = "Complete Item Count:"
         '
-        'GetFaceLabel
+        'memoryALabel
         '
-        Me.GetFaceLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.memoryALabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetFaceLabel.AutoEllipsis = True
-        Me.GetFaceLabel.Location = New System.Drawing.Point(123, 55)
-        Me.GetFaceLabel.Name = "lblLevelProperties_Filesize"
-        Me.GetFaceLabel.Size = New System.Drawing.Size(390, 13)
-        Me.GetFaceLabel.TabIndex = 10
-        Me.GetFaceLabel.Text = "File Size / 1MB"
+        Me.memoryALabel.AutoEllipsis = True
+        Me.memoryALabel.Location = New System.Drawing.Point(123, 55)
+        Me.memoryALabel.Name = "lblLevelProperties_Filesize"
+        Me.memoryALabel.Size = New System.Drawing.Size(390, 13)
+        Me.memoryALabel.TabIndex = 10
+        Me.memoryALabel.Text = "File Size / 1MB"
         '
-        'GetNormalLabel
+        'memoryTitleLabel
         '
-        Me.GetNormalLabel.AutoSize = True
-        Me.GetNormalLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetNormalLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.GetNormalLabel.Location = New System.Drawing.Point(6, 55)
-        Me.GetNormalLabel.Name = "lblLevelProperties_Filetype"
-        Me.GetNormalLabel.Size = New System.Drawing.Size(103, 13)
-        Me.GetNormalLabel.TabIndex = 9
-        Me.GetNormalLabel.Text = "Resource Size:"
+        Me.memoryTitleLabel.AutoSize = True
+        Me.memoryTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.memoryTitleLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.memoryTitleLabel.Location = New System.Drawing.Point(6, 55)
+        Me.memoryTitleLabel.Name = "lblLevelProperties_Filetype"
+        Me.memoryTitleLabel.Size = New System.Drawing.Size(103, 13)
+        Me.memoryTitleLabel.TabIndex = 9
+        Me.memoryTitleLabel.Text = "Resource Size:"
         '
-        'GetSizeLabel
+        'operatingSystemALabel
         '
-        Me.GetSizeLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.operatingSystemALabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetSizeLabel.AutoEllipsis = True
-        Me.GetSizeLabel.Location = New System.Drawing.Point(123, 68)
-        Me.GetSizeLabel.Name = "lblLevelProperties_FullPath"
-        Me.GetSizeLabel.Size = New System.Drawing.Size(390, 13)
-        Me.GetSizeLabel.TabIndex = 8
-        Me.GetSizeLabel.Text = "c:1\folder1\file.pcf\folder2\example.container.example"
+        Me.operatingSystemALabel.AutoEllipsis = True
+        Me.operatingSystemALabel.Location = New System.Drawing.Point(123, 68)
+        Me.operatingSystemALabel.Name = "lblLevelProperties_FullPath"
+        Me.operatingSystemALabel.Size = New System.Drawing.Size(390, 13)
+        Me.operatingSystemALabel.TabIndex = 8
+        Me.operatingSystemALabel.Text = "c:1\folder1\file.pcf\folder2\example.container.example"
         '
-        'GetVertexLabel
+        'operatingSystemTitleLabel
         '
-        Me.GetVertexLabel.AutoSize = True
-        Me.GetVertexLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetVertexLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.GetVertexLabel.Location = New System.Drawing.Point(6, 68)
-        Me.GetVertexLabel.Name = "lblLevelProperties_Filename"
-        Me.GetVertexLabel.Size = New System.Drawing.Size(112, 13)
-        Me.GetVertexLabel.TabIndex = 7
-        Me.GetVertexLabel.Text = "Compression Type:"
+        Me.operatingSystemTitleLabel.AutoSize = True
+        Me.operatingSystemTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.operatingSystemTitleLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.operatingSystemTitleLabel.Location = New System.Drawing.Point(6, 68)
+        Me.operatingSystemTitleLabel.Name = "lblLevelProperties_Filename"
+        Me.operatingSystemTitleLabel.Size = New System.Drawing.Size(112, 13)
+        Me.operatingSystemTitleLabel.TabIndex = 7
+        Me.operatingSystemTitleLabel.Text = "Compression Type:"
         '
-        'GetTitleLabel
+        'videoCardALabel
         '
-        Me.GetTitleLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.videoCardALabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetTitleLabel.AutoEllipsis = True
-        Me.GetTitleLabel.Location = New System.Drawing.Point(123, 29)
-        Me.GetTitleLabel.Name = "lblLevelProperties_Checksum"
-        Me.GetTitleLabel.Size = New System.Drawing.Size(390, 13)
-        Me.GetTitleLabel.TabIndex = 6
-        Me.GetTitleLabel.Text = "This File was modded. It should be downloaded on the StarFLoader Platform."
+        Me.videoCardALabel.AutoEllipsis = True
+        Me.videoCardALabel.Location = New System.Drawing.Point(123, 29)
+        Me.videoCardALabel.Name = "lblLevelProperties_Checksum"
+        Me.videoCardALabel.Size = New System.Drawing.Size(390, 13)
+        Me.videoCardALabel.TabIndex = 6
+        Me.videoCardALabel.Text = "This File was modded. It should be downloaded on the StarFLoader Platform."
         '
-        'GetStatusLabel
+        'processorALabel
         '
-        Me.GetStatusLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.processorALabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetStatusLabel.AutoEllipsis = True
-        Me.GetStatusLabel.Location = New System.Drawing.Point(123, 42)
-        Me.GetStatusLabel.Name = "lblLevelProperties_Timestamp"
-        Me.GetStatusLabel.Size = New System.Drawing.Size(390, 13)
-        Me.GetStatusLabel.TabIndex = 5
-        Me.GetStatusLabel.Text = "Sunday, November 21, 2010 ~ 8:00 EST"
+        Me.processorALabel.AutoEllipsis = True
+        Me.processorALabel.Location = New System.Drawing.Point(123, 42)
+        Me.processorALabel.Name = "lblLevelProperties_Timestamp"
+        Me.processorALabel.Size = New System.Drawing.Size(390, 13)
+        Me.processorALabel.TabIndex = 5
+        Me.processorALabel.Text = "Sunday, November 21, 2010 ~ 8:00 EST"
         '
-        'GetInfoLabel
+        'videoCardTitleLabel
         '
-        Me.GetInfoLabel.AutoSize = True
-        Me.GetInfoLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetInfoLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.GetInfoLabel.Location = New System.Drawing.Point(6, 29)
-        Me.GetInfoLabel.Name = "lblLevelProperties_ItemCount1"
-        Me.GetInfoLabel.Size = New System.Drawing.Size(59, 13)
-        Me.GetInfoLabel.TabIndex = 4
-        Me.GetInfoLabel.Text = "Checksum:"
+        Me.videoCardTitleLabel.AutoSize = True
+        Me.videoCardTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.videoCardTitleLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.videoCardTitleLabel.Location = New System.Drawing.Point(6, 29)
+        Me.videoCardTitleLabel.Name = "lblLevelProperties_ItemCount1"
+        Me.videoCardTitleLabel.Size = New System.Drawing.Size(59, 13)
+        Me.videoCardTitleLabel.TabIndex = 4
+        Me.videoCardTitleLabel.Text = "Checksum:"
         '
-        'GetPathLabel
+        'processorTitleLabel
         '
-        Me.GetPathLabel.AutoSize = True
-        Me.GetPathLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetPathLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.GetPathLabel.Location = New System.Drawing.Point(6, 42)
-        Me.GetPathLabel.Name = "lblLevelProperties_ItemCount2"
-        Me.GetPathLabel.Size = New System.Drawing.Size(66, 13)
-        Me.GetPathLabel.TabIndex = 3
-        Me.GetPathLabel.Text = "Edit Date:"
+        Me.processorTitleLabel.AutoSize = True
+        Me.processorTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.processorTitleLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.processorTitleLabel.Location = New System.Drawing.Point(6, 42)
+        Me.processorTitleLabel.Name = "lblLevelProperties_ItemCount2"
+        Me.processorTitleLabel.Size = New System.Drawing.Size(66, 13)
+        Me.processorTitleLabel.TabIndex = 3
+        Me.processorTitleLabel.Text = "Edit Date:"
         '
-        'GetRenderGroup
+        'groupBox2
         '
-        Me.GetRenderGroup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.groupBox2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetRenderGroup.Controls.Add(Me.LabelOne)
-        Me.GetRenderGroup.Controls.Add(Me.LabelTwo)
-        Me.GetRenderGroup.Controls.Add(Me.LabelThree)
-        Me.GetRenderGroup.Controls.Add(Me.LabelFour)
-        Me.GetRenderGroup.Controls.Add(Me.LabelFive)
-        Me.GetRenderGroup.Controls.Add(Me.LabelSix)
-        Me.GetRenderGroup.Controls.Add(Me.TitleLabel)
-        Me.GetRenderGroup.Controls.Add(Me.GetWireframeCheck)
-        Me.GetRenderGroup.Controls.Add(Me.GetShadingCheck)
-        Me.GetRenderGroup.Controls.Add(Me.GetNormalsCheck)
-        Me.GetRenderGroup.Controls.Add(Me.GetGridCheck)
-        Me.GetRenderGroup.Controls.Add(Me.GetAxesCheck)
-        Me.GetRenderGroup.Controls.Add(Me.GetBoundsCheck)
-        Me.GetRenderGroup.Controls.Add(Me.GetZoomLabel)
-        Me.GetRenderGroup.Controls.Add(Me.GetPositionLabel)
-        Me.GetRenderGroup.Controls.Add(Me.GetRotationLabel)
-        Me.GetRenderGroup.Controls.Add(Me.GetScaleLabel)
-        Me.GetRenderGroup.Controls.Add(Me.GetAngleLabel)
-        Me.GetRenderGroup.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetRenderGroup.Location = New System.Drawing.Point(3, 148)
-        Me.GetRenderGroup.Name = "grpLevelQueue"
-        Me.GetRenderGroup.Size = New System.Drawing.Size(519, 101)
-        Me.GetRenderGroup.TabIndex = 3
-        Me.GetRenderGroup.TabStop = False
-        Me.GetRenderGroup.Text = "Level Options"
+        Me.groupBox2.Controls.Add(Me.fixedFramerateTitleLabel)
+        Me.groupBox2.Controls.Add(Me.psProfileTitleLabel)
+        Me.groupBox2.Controls.Add(Me.vsProfileTitleLabel)
+        Me.groupBox2.Controls.Add(Me.textureFilteringTitleLabel)
+        Me.groupBox2.Controls.Add(Me.antiAliasingTitleLabel)
+        Me.groupBox2.Controls.Add(Me.resolutionTitleLabel)
+        Me.groupBox2.Controls.Add(Me.fixedFramerateALabel)
+        Me.groupBox2.Controls.Add(Me.forceSoftwareFPFilteringACheckBox)
+        Me.groupBox2.Controls.Add(Me.colorMipmapsACheckBox)
+        Me.groupBox2.Controls.Add(Me.forceSoftwareVertexShaderACheckBox)
+        Me.groupBox2.Controls.Add(Me.disablePostProcessingACheckBox)
+        Me.groupBox2.Controls.Add(Me.disableHWShadowMappingACheckBox)
+        Me.groupBox2.Controls.Add(Me.forceFullPrecisionACheckBox)
+        Me.groupBox2.Controls.Add(Me.psProfileALabel)
+        Me.groupBox2.Controls.Add(Me.vsProfileALabel)
+        Me.groupBox2.Controls.Add(Me.textureFilteringALabel)
+        Me.groupBox2.Controls.Add(Me.antiAliasingALabel)
+        Me.groupBox2.Controls.Add(Me.resolutionALabel)
+        Me.groupBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.groupBox2.Location = New System.Drawing.Point(3, 148)
+        Me.groupBox2.Name = "grpLevelQueue"
+        Me.groupBox2.Size = New System.Drawing.Size(519, 101)
+        Me.groupBox2.TabIndex = 3
+        Me.groupBox2.TabStop = False
+        Me.groupBox2.Text = "Level Options"
         '
-        'LabelOne
+        'fixedFramerateTitleLabel
         '
-        Me.LabelOne.AutoSize = True
-        Me.LabelOne.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelOne.Location = New System.Drawing.Point(6, 81)
-        Me.LabelOne.Name = "lblLevelQueue_Level21"
-        Me.LabelOne.Size = New System.Drawing.Size(103, 13)
-        Me.LabelOne.TabIndex = 25
-        Me.LabelOne.Text = "Top Level Item:"
+        Me.fixedFramerateTitleLabel.AutoSize = True
+        Me.fixedFramerateTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fixedFramerateTitleLabel.Location = New System.Drawing.Point(6, 81)
+        Me.fixedFramerateTitleLabel.Name = "lblLevelQueue_Level21"
+        Me.fixedFramerateTitleLabel.Size = New System.Drawing.Size(103, 13)
+        Me.fixedFramerateTitleLabel.TabIndex = 25
+        Me.fixedFramerateTitleLabel.Text = "Top Level Item:"
         '
-        'LabelTwo
+        'psProfileTitleLabel
         '
-        Me.LabelTwo.AutoSize = True
-        Me.LabelTwo.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTwo.Location = New System.Drawing.Point(6, 68)
-        Me.LabelTwo.Name = "lblLevelQueue_Level31"
-        Me.LabelTwo.Size = New System.Drawing.Size(63, 13)
-        Me.LabelTwo.TabIndex = 24
-        Me.LabelTwo.Text = "Source file:"
+        Me.psProfileTitleLabel.AutoSize = True
+        Me.psProfileTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.psProfileTitleLabel.Location = New System.Drawing.Point(6, 68)
+        Me.psProfileTitleLabel.Name = "lblLevelQueue_Level31"
+        Me.psProfileTitleLabel.Size = New System.Drawing.Size(63, 13)
+        Me.psProfileTitleLabel.TabIndex = 24
+        Me.psProfileTitleLabel.Text = "Source file:"
         '
-        'LabelThree
+        'vsProfileTitleLabel
         '
-        Me.LabelThree.AutoSize = True
-        Me.LabelThree.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelThree.Location = New System.Drawing.Point(6, 55)
-        Me.LabelThree.Name = "lblLevelQueue_Level32"
-        Me.LabelThree.Size = New System.Drawing.Size(63, 13)
-        Me.LabelThree.TabIndex = 23
-        Me.LabelThree.Text = "Target file:"
+        Me.vsProfileTitleLabel.AutoSize = True
+        Me.vsProfileTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vsProfileTitleLabel.Location = New System.Drawing.Point(6, 55)
+        Me.vsProfileTitleLabel.Name = "lblLevelQueue_Level32"
+        Me.vsProfileTitleLabel.Size = New System.Drawing.Size(63, 13)
+        Me.vsProfileTitleLabel.TabIndex = 23
+        Me.vsProfileTitleLabel.Text = "Target file:"
         '
-        'LabelFour
+        'textureFilteringTitleLabel
         '
-        Me.LabelFour.AutoSize = True
-        Me.LabelFour.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelFour.Location = New System.Drawing.Point(6, 42)
-        Me.LabelFour.Name = "lblLevelQueue_Level41"
-        Me.LabelFour.Size = New System.Drawing.Size(104, 13)
-        Me.LabelFour.TabIndex = 22
-        Me.LabelFour.Text = "File Access Level:"
+        Me.textureFilteringTitleLabel.AutoSize = True
+        Me.textureFilteringTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textureFilteringTitleLabel.Location = New System.Drawing.Point(6, 42)
+        Me.textureFilteringTitleLabel.Name = "lblLevelQueue_Level41"
+        Me.textureFilteringTitleLabel.Size = New System.Drawing.Size(104, 13)
+        Me.textureFilteringTitleLabel.TabIndex = 22
+        Me.textureFilteringTitleLabel.Text = "File Access Level:"
         '
-        'LabelFive
+        'antiAliasingTitleLabel
         '
-        Me.LabelFive.AutoSize = True
-        Me.LabelFive.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelFive.Location = New System.Drawing.Point(6, 29)
-        Me.LabelFive.Name = "lblLevelQueue_Level42"
-        Me.LabelFive.Size = New System.Drawing.Size(82, 13)
-        Me.LabelFive.TabIndex = 21
-        Me.LabelFive.Text = "Compression:"
+        Me.antiAliasingTitleLabel.AutoSize = True
+        Me.antiAliasingTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.antiAliasingTitleLabel.Location = New System.Drawing.Point(6, 29)
+        Me.antiAliasingTitleLabel.Name = "lblLevelQueue_Level42"
+        Me.antiAliasingTitleLabel.Size = New System.Drawing.Size(82, 13)
+        Me.antiAliasingTitleLabel.TabIndex = 21
+        Me.antiAliasingTitleLabel.Text = "Compression:"
         '
-        'LabelSix
+        'resolutionTitleLabel
         '
-        Me.LabelSix.AutoSize = True
-        Me.LabelSix.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelSix.Location = New System.Drawing.Point(6, 16)
-        Me.LabelSix.Name = "lblLevelQueue_Level43"
-        Me.LabelSix.Size = New System.Drawing.Size(70, 13)
-        Me.LabelSix.TabIndex = 20
-        Me.LabelSix.Text = "Description:"
+        Me.resolutionTitleLabel.AutoSize = True
+        Me.resolutionTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.resolutionTitleLabel.Location = New System.Drawing.Point(6, 16)
+        Me.resolutionTitleLabel.Name = "lblLevelQueue_Level43"
+        Me.resolutionTitleLabel.Size = New System.Drawing.Size(70, 13)
+        Me.resolutionTitleLabel.TabIndex = 20
+        Me.resolutionTitleLabel.Text = "Description:"
         '
-        'TitleLabel
+        'fixedFramerateALabel
         '
-        Me.TitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TitleLabel.Location = New System.Drawing.Point(123, 81)
-        Me.TitleLabel.Name = "lblLevelQueue_AllLevels"
-        Me.TitleLabel.Size = New System.Drawing.Size(160, 13)
-        Me.TitleLabel.TabIndex = 19
+        Me.fixedFramerateALabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fixedFramerateALabel.Location = New System.Drawing.Point(123, 81)
+        Me.fixedFramerateALabel.Name = "lblLevelQueue_AllLevels"
+        Me.fixedFramerateALabel.Size = New System.Drawing.Size(160, 13)
+        Me.fixedFramerateALabel.TabIndex = 19
         '
-        'GetWireframeCheck
+        'forceSoftwareFPFilteringACheckBox
         '
-        Me.GetWireframeCheck.AutoSize = True
-        Me.GetWireframeCheck.Location = New System.Drawing.Point(289, 81)
-        Me.GetWireframeCheck.Name = "chkLevelQueue_Level21"
-        Me.GetWireframeCheck.Size = New System.Drawing.Size(153, 17)
-        Me.GetWireframeCheck.TabIndex = 18
-        Me.GetWireframeCheck.TabStop = False
-        Me.GetWireframeCheck.Text = "Display Contents Level"
-        Me.GetWireframeCheck.UseVisualStyleBackColor = True
+        Me.forceSoftwareFPFilteringACheckBox.AutoSize = True
+        Me.forceSoftwareFPFilteringACheckBox.Location = New System.Drawing.Point(289, 81)
+        Me.forceSoftwareFPFilteringACheckBox.Name = "chkLevelQueue_Level21"
+        Me.forceSoftwareFPFilteringACheckBox.Size = New System.Drawing.Size(153, 17)
+        Me.forceSoftwareFPFilteringACheckBox.TabIndex = 18
+        Me.forceSoftwareFPFilteringACheckBox.TabStop = False
+        Me.forceSoftwareFPFilteringACheckBox.Text = "Display Contents Level"
+        Me.forceSoftwareFPFilteringACheckBox.UseVisualStyleBackColor = True
         '
-        'GetShadingCheck
+        'colorMipmapsACheckBox
         '
-        Me.GetShadingCheck.AutoSize = True
-        Me.GetShadingCheck.Location = New System.Drawing.Point(289, 67)
-        Me.GetShadingCheck.Name = "chkLevelQueue_Level31"
-        Me.GetShadingCheck.Size = New System.Drawing.Size(95, 17)
-        Me.GetShadingCheck.TabIndex = 17
-        Me.GetShadingCheck.TabStop = False
-        Me.GetShadingCheck.Text = "Any Level Type"
-        Me.GetShadingCheck.UseVisualStyleBackColor = True
+        Me.colorMipmapsACheckBox.AutoSize = True
+        Me.colorMipmapsACheckBox.Location = New System.Drawing.Point(289, 67)
+        Me.colorMipmapsACheckBox.Name = "chkLevelQueue_Level31"
+        Me.colorMipmapsACheckBox.Size = New System.Drawing.Size(95, 17)
+        Me.colorMipmapsACheckBox.TabIndex = 17
+        Me.colorMipmapsACheckBox.TabStop = False
+        Me.colorMipmapsACheckBox.Text = "Any Level Type"
+        Me.colorMipmapsACheckBox.UseVisualStyleBackColor = True
         '
-        'GetNormalsCheck
+        'forceSoftwareVertexShaderACheckBox
         '
-        Me.GetNormalsCheck.AutoSize = True
-        Me.GetNormalsCheck.Location = New System.Drawing.Point(289, 53)
-        Me.GetNormalsCheck.Name = "chkLevelQueue_Level32"
-        Me.GetNormalsCheck.Size = New System.Drawing.Size(170, 17)
-        Me.GetNormalsCheck.TabIndex = 16
-        Me.GetNormalsCheck.TabStop = False
-        Me.GetNormalsCheck.Text = "Display All Levels in Output"
-        Me.GetNormalsCheck.UseVisualStyleBackColor = True
+        Me.forceSoftwareVertexShaderACheckBox.AutoSize = True
+        Me.forceSoftwareVertexShaderACheckBox.Location = New System.Drawing.Point(289, 53)
+        Me.forceSoftwareVertexShaderACheckBox.Name = "chkLevelQueue_Level32"
+        Me.forceSoftwareVertexShaderACheckBox.Size = New System.Drawing.Size(170, 17)
+        Me.forceSoftwareVertexShaderACheckBox.TabIndex = 16
+        Me.forceSoftwareVertexShaderACheckBox.TabStop = False
+        Me.forceSoftwareVertexShaderACheckBox.Text = "Display All Levels in Output"
+        Me.forceSoftwareVertexShaderACheckBox.UseVisualStyleBackColor = True
         '
-        'GetGridCheck
+        'disablePostProcessingACheckBox
         '
-        Me.GetGridCheck.AutoSize = True
-        Me.GetGridCheck.Location = New System.Drawing.Point(289, 39)
-        Me.GetGridCheck.Name = "chkLevelQueue_Level41"
-        Me.GetGridCheck.Size = New System.Drawing.Size(139, 17)
-        Me.GetGridCheck.TabIndex = 15
-        Me.GetGridCheck.TabStop = False
-        Me.GetGridCheck.Text = "Level Compression"
-        Me.GetGridCheck.UseVisualStyleBackColor = True
+        Me.disablePostProcessingACheckBox.AutoSize = True
+        Me.disablePostProcessingACheckBox.Location = New System.Drawing.Point(289, 39)
+        Me.disablePostProcessingACheckBox.Name = "chkLevelQueue_Level41"
+        Me.disablePostProcessingACheckBox.Size = New System.Drawing.Size(139, 17)
+        Me.disablePostProcessingACheckBox.TabIndex = 15
+        Me.disablePostProcessingACheckBox.TabStop = False
+        Me.disablePostProcessingACheckBox.Text = "Level Compression"
+        Me.disablePostProcessingACheckBox.UseVisualStyleBackColor = True
         '
-        'GetAxesCheck
+        'disableHWShadowMappingACheckBox
         '
-        Me.GetAxesCheck.AutoSize = True
-        Me.GetAxesCheck.Location = New System.Drawing.Point(289, 25)
-        Me.GetAxesCheck.Name = "chkLevelQueue_Level42"
-        Me.GetAxesCheck.Size = New System.Drawing.Size(163, 17)
-        Me.GetAxesCheck.TabIndex = 14
-        Me.GetAxesCheck.TabStop = False
-        Me.GetAxesCheck.Text = "Allow Level Description"
-        Me.GetAxesCheck.UseVisualStyleBackColor = True
+        Me.disableHWShadowMappingACheckBox.AutoSize = True
+        Me.disableHWShadowMappingACheckBox.Location = New System.Drawing.Point(289, 25)
+        Me.disableHWShadowMappingACheckBox.Name = "chkLevelQueue_Level42"
+        Me.disableHWShadowMappingACheckBox.Size = New System.Drawing.Size(163, 17)
+        Me.disableHWShadowMappingACheckBox.TabIndex = 14
+        Me.disableHWShadowMappingACheckBox.TabStop = False
+        Me.disableHWShadowMappingACheckBox.Text = "Allow Level Description"
+        Me.disableHWShadowMappingACheckBox.UseVisualStyleBackColor = True
         '
-        'GetBoundsCheck
+        'forceFullPrecisionACheckBox
         '
-        Me.GetBoundsCheck.AutoSize = True
-        Me.GetBoundsCheck.Location = New System.Drawing.Point(289, 11)
-        Me.GetBoundsCheck.Name = "chkLevelQueue_Level43"
-        Me.GetBoundsCheck.Size = New System.Drawing.Size(115, 17)
-        Me.GetBoundsCheck.TabIndex = 4
-        Me.GetBoundsCheck.TabStop = False
-        Me.GetBoundsCheck.Text = "Level List Join"
-        Me.GetBoundsCheck.UseVisualStyleBackColor = True
+        Me.forceFullPrecisionACheckBox.AutoSize = True
+        Me.forceFullPrecisionACheckBox.Location = New System.Drawing.Point(289, 11)
+        Me.forceFullPrecisionACheckBox.Name = "chkLevelQueue_Level43"
+        Me.forceFullPrecisionACheckBox.Size = New System.Drawing.Size(115, 17)
+        Me.forceFullPrecisionACheckBox.TabIndex = 4
+        Me.forceFullPrecisionACheckBox.TabStop = False
+        Me.forceFullPrecisionACheckBox.Text = "Level List Join"
+        Me.forceFullPrecisionACheckBox.UseVisualStyleBackColor = True
         '
-        'GetZoomLabel
+        'psProfileALabel
         '
-        Me.GetZoomLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetZoomLabel.Location = New System.Drawing.Point(123, 68)
-        Me.GetZoomLabel.Name = "lblLevelQueue_Level11"
-        Me.GetZoomLabel.Size = New System.Drawing.Size(160, 13)
-        Me.GetZoomLabel.TabIndex = 7
+        Me.psProfileALabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.psProfileALabel.Location = New System.Drawing.Point(123, 68)
+        Me.psProfileALabel.Name = "lblLevelQueue_Level11"
+        Me.psProfileALabel.Size = New System.Drawing.Size(160, 13)
+        Me.psProfileALabel.TabIndex = 7
         '
-        'GetPositionLabel
+        'vsProfileALabel
         '
-        Me.GetPositionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetPositionLabel.Location = New System.Drawing.Point(123, 55)
-        Me.GetPositionLabel.Name = "lblLevelQueue_Level12"
-        Me.GetPositionLabel.Size = New System.Drawing.Size(160, 13)
-        Me.GetPositionLabel.TabIndex = 6
+        Me.vsProfileALabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vsProfileALabel.Location = New System.Drawing.Point(123, 55)
+        Me.vsProfileALabel.Name = "lblLevelQueue_Level12"
+        Me.vsProfileALabel.Size = New System.Drawing.Size(160, 13)
+        Me.vsProfileALabel.TabIndex = 6
         '
-        'GetRotationLabel
+        'textureFilteringALabel
         '
-        Me.GetRotationLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetRotationLabel.Location = New System.Drawing.Point(123, 42)
-        Me.GetRotationLabel.Name = "lblLevelQueue_Level13"
-        Me.GetRotationLabel.Size = New System.Drawing.Size(160, 13)
-        Me.GetRotationLabel.TabIndex = 5
+        Me.textureFilteringALabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textureFilteringALabel.Location = New System.Drawing.Point(123, 42)
+        Me.textureFilteringALabel.Name = "lblLevelQueue_Level13"
+        Me.textureFilteringALabel.Size = New System.Drawing.Size(160, 13)
+        Me.textureFilteringALabel.TabIndex = 5
         '
-        'GetScaleLabel
+        'antiAliasingALabel
         '
-        Me.GetScaleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetScaleLabel.Location = New System.Drawing.Point(123, 29)
-        Me.GetScaleLabel.Name = "lblLevelQueue_Level14"
-        Me.GetScaleLabel.Size = New System.Drawing.Size(160, 13)
-        Me.GetScaleLabel.TabIndex = 4
+        Me.antiAliasingALabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.antiAliasingALabel.Location = New System.Drawing.Point(123, 29)
+        Me.antiAliasingALabel.Name = "lblLevelQueue_Level14"
+        Me.antiAliasingALabel.Size = New System.Drawing.Size(160, 13)
+        Me.antiAliasingALabel.TabIndex = 4
         '
-        'GetAngleLabel
+        'resolutionALabel
         '
-        Me.GetAngleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetAngleLabel.Location = New System.Drawing.Point(123, 16)
-        Me.GetAngleLabel.Name = "lblLevelQueue_Level01"
-        Me.GetAngleLabel.Size = New System.Drawing.Size(160, 13)
-        Me.GetAngleLabel.TabIndex = 3
+        Me.resolutionALabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.resolutionALabel.Location = New System.Drawing.Point(123, 16)
+        Me.resolutionALabel.Name = "lblLevelQueue_Level01"
+        Me.resolutionALabel.Size = New System.Drawing.Size(160, 13)
+        Me.resolutionALabel.TabIndex = 3
         '
-        'MainTabs
+        'tabControl
         '
-        Me.MainTabs.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.tabControl.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MainTabs.Controls.Add(Me.ModelTab)
-        Me.MainTabs.Controls.Add(Me.TextureTab)
-        Me.MainTabs.Location = New System.Drawing.Point(8, 29)
-        Me.MainTabs.Name = "TabControl"
-        Me.MainTabs.SelectedIndex = 0
-        Me.MainTabs.Size = New System.Drawing.Size(536, 278)
-        Me.MainTabs.SizeMode = System.Windows.Forms.TabSizeMode.Fixed
-        Me.MainTabs.TabIndex = 0
+        Me.tabControl.Controls.Add(Me.tabPage1)
+        Me.tabControl.Controls.Add(Me.tabPage2)
+        Me.tabControl.Location = New System.Drawing.Point(8, 29)
+        Me.tabControl.Name = "TabControl"
+        Me.tabControl.SelectedIndex = 0
+        Me.tabControl.Size = New System.Drawing.Size(536, 278)
+        Me.tabControl.SizeMode = System.Windows.Forms.TabSizeMode.Fixed
+        Me.tabControl.TabIndex = 0
         '
-        'ModelTab
+        'tabPage1
         '
-        Me.ModelTab.AllowDrop = True
-        Me.ModelTab.Controls.Add(Me.GetOptionsGroupBox)
-        Me.ModelTab.Controls.Add(Me.GetOptionsGroup)
-        Me.ModelTab.Controls.Add(Me.GetRenderGroup)
-        Me.ModelTab.Location = New System.Drawing.Point(4, 22)
-        Me.ModelTab.Name = "tabOpenSaveLevel"
-        Me.ModelTab.Padding = New System.Windows.Forms.Padding(3)
-        Me.ModelTab.Size = New System.Drawing.Size(528, 252)
-        Me.ModelTab.TabIndex = 0
-        Me.ModelTab.Text = ResourceStrings.vc(2145149696)
-        Me.ModelTab.UseVisualStyleBackColor = True
+        Me.tabPage1.AllowDrop = True
+        Me.tabPage1.Controls.Add(Me.groupBox5)
+        Me.tabPage1.Controls.Add(Me.groupBox1)
+        Me.tabPage1.Controls.Add(Me.groupBox2)
+        Me.tabPage1.Location = New System.Drawing.Point(4, 22)
+        Me.tabPage1.Name = "tabOpenSaveLevel"
+        Me.tabPage1.Padding = New System.Windows.Forms.Padding(3)
+        Me.tabPage1.Size = New System.Drawing.Size(528, 252)
+        Me.tabPage1.TabIndex = 0
+        Me.tabPage1.Text = ResourceStrings.vc(2145149696)
+        Me.tabPage1.UseVisualStyleBackColor = True
         '
-        'GetOptionsGroupBox
+        'groupBox5
         '
-        Me.GetOptionsGroupBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.groupBox5.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetOptionsGroupBox.Controls.Add(Me.GetInputTextBox)
-        Me.GetOptionsGroupBox.Controls.Add(Me.GetRunButton)
-        Me.GetOptionsGroupBox.Location = New System.Drawing.Point(3, 2)
-        Me.GetOptionsGroupBox.Name = "grpLevelSavePath"
-        Me.GetOptionsGroupBox.Size = New System.Drawing.Size(519, 44)
-        Me.GetOptionsGroupBox.TabIndex = 1
-        Me.GetOptionsGroupBox.TabStop = False
-        Me.GetOptionsGroupBox.Text = "Other Options"
+        Me.groupBox5.Controls.Add(Me.resultFileATextBox)
+        Me.groupBox5.Controls.Add(Me.openResultAButton)
+        Me.groupBox5.Location = New System.Drawing.Point(3, 2)
+        Me.groupBox5.Name = "grpLevelSavePath"
+        Me.groupBox5.Size = New System.Drawing.Size(519, 44)
+        Me.groupBox5.TabIndex = 1
+        Me.groupBox5.TabStop = False
+        Me.groupBox5.Text = "Other Options"
         '
-        'GetInputTextBox
+        'resultFileATextBox
         '
-        Me.GetInputTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.resultFileATextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetInputTextBox.Location = New System.Drawing.Point(30, 17)
-        Me.GetInputTextBox.Name = "txtLevelSavePath"
-        Me.GetInputTextBox.ReadOnly = True
-        Me.GetInputTextBox.Size = New System.Drawing.Size(483, 20)
-        Me.GetInputTextBox.TabIndex = 3
+        Me.resultFileATextBox.Location = New System.Drawing.Point(30, 17)
+        Me.resultFileATextBox.Name = "txtLevelSavePath"
+        Me.resultFileATextBox.ReadOnly = True
+        Me.resultFileATextBox.Size = New System.Drawing.Size(483, 20)
+        Me.resultFileATextBox.TabIndex = 3
         '
-        'GetRunButton
+        'openResultAButton
         '
-        Me.GetRunButton.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
-        Me.GetRunButton.Location = New System.Drawing.Point(4, 15)
-        Me.GetRunButton.Name = "cmdLevelSavebrowse"
-        Me.GetRunButton.Size = New System.Drawing.Size(24, 24)
-        Me.GetRunButton.TabIndex = 2
-        Me.GetRunButton.UseVisualStyleBackColor = True
+        Me.openResultAButton.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
+        Me.openResultAButton.Location = New System.Drawing.Point(4, 15)
+        Me.openResultAButton.Name = "cmdLevelSavebrowse"
+        Me.openResultAButton.Size = New System.Drawing.Size(24, 24)
+        Me.openResultAButton.TabIndex = 2
+        Me.openResultAButton.UseVisualStyleBackColor = True
         '
-        'TextureTab
+        'tabPage2
         '
-        Me.TextureTab.AllowDrop = True
-        Me.TextureTab.Controls.Add(Me.GetOutputGroupBox)
-        Me.TextureTab.Controls.Add(Me.MeshGroupBox)
-        Me.TextureTab.Controls.Add(Me.ViewGroupBox)
-        Me.TextureTab.Location = New System.Drawing.Point(4, 22)
-        Me.TextureTab.Name = "tabOpenSaveModel"
-        Me.TextureTab.Padding = New System.Windows.Forms.Padding(3)
-        Me.TextureTab.Size = New System.Drawing.Size(528, 252)
-        Me.TextureTab.TabIndex = 1
-        Me.TextureTab.Text = ResourceStrings.vc(2145149809)
-        Me.TextureTab.UseVisualStyleBackColor = True
+        Me.tabPage2.AllowDrop = True
+        Me.tabPage2.Controls.Add(Me.groupBox6)
+        Me.tabPage2.Controls.Add(Me.groupBox3)
+        Me.tabPage2.Controls.Add(Me.groupBox4)
+        Me.tabPage2.Location = New System.Drawing.Point(4, 22)
+        Me.tabPage2.Name = "tabOpenSaveModel"
+        Me.tabPage2.Padding = New System.Windows.Forms.Padding(3)
+        Me.tabPage2.Size = New System.Drawing.Size(528, 252)
+        Me.tabPage2.TabIndex = 1
+        Me.tabPage2.Text = ResourceStrings.vc(2145149809)
+        Me.tabPage2.UseVisualStyleBackColor = True
         '
-        'GetOutputGroupBox
+        'groupBox6
         '
-        Me.GetOutputGroupBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.groupBox6.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetOutputGroupBox.Controls.Add(Me.GetOutputTextBox)
-        Me.GetOutputGroupBox.Controls.Add(Me.GetCloseButton)
-        Me.GetOutputGroupBox.Location = New System.Drawing.Point(3, 2)
-        Me.GetOutputGroupBox.Name = "grpModelSavePath"
-        Me.GetOutputGroupBox.Size = New System.Drawing.Size(519, 44)
-        Me.GetOutputGroupBox.TabIndex = 1
-        Me.GetOutputGroupBox.TabStop = False
-        Me.GetOutputGroupBox.Text = "Other Options"
+        Me.groupBox6.Controls.Add(Me.resultFileBTextBox)
+        Me.groupBox6.Controls.Add(Me.openResultBButton)
+        Me.groupBox6.Location = New System.Drawing.Point(3, 2)
+        Me.groupBox6.Name = "grpModelSavePath"
+        Me.groupBox6.Size = New System.Drawing.Size(519, 44)
+        Me.groupBox6.TabIndex = 1
+        Me.groupBox6.TabStop = False
+        Me.groupBox6.Text = "Other Options"
         '
-        'GetOutputTextBox
+        'resultFileBTextBox
         '
-        Me.GetOutputTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.resultFileBTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetOutputTextBox.Location = New System.Drawing.Point(30, 17)
-        Me.GetOutputTextBox.Name = "txtModelSavePath"
-        Me.GetOutputTextBox.ReadOnly = True
-        Me.GetOutputTextBox.Size = New System.Drawing.Size(483, 20)
-        Me.GetOutputTextBox.TabIndex = 3
+        Me.resultFileBTextBox.Location = New System.Drawing.Point(30, 17)
+        Me.resultFileBTextBox.Name = "txtModelSavePath"
+        Me.resultFileBTextBox.ReadOnly = True
+        Me.resultFileBTextBox.Size = New System.Drawing.Size(483, 20)
+        Me.resultFileBTextBox.TabIndex = 3
         '
-        'GetCloseButton
+        'openResultBButton
         '
-        Me.GetCloseButton.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
-        Me.GetCloseButton.Location = New System.Drawing.Point(4, 15)
-        Me.GetCloseButton.Name = "cmdModelSaveBrowse"
-        Me.GetCloseButton.Size = New System.Drawing.Size(24, 24)
-        Me.GetCloseButton.TabIndex = 2
-        Me.GetCloseButton.UseVisualStyleBackColor = True
+        Me.openResultBButton.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
+        Me.openResultBButton.Location = New System.Drawing.Point(4, 15)
+        Me.openResultBButton.Name = "cmdModelSaveBrowse"
+        Me.openResultBButton.Size = New System.Drawing.Size(24, 24)
+        Me.openResultBButton.TabIndex = 2
+        Me.openResultBButton.UseVisualStyleBackColor = True
         '
-        'MeshGroupBox
+        'groupBox3
         '
-        Me.MeshGroupBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.groupBox3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MeshGroupBox.Controls.Add(Me.LabelFifteen)
-        Me.MeshGroupBox.Controls.Add(Me.LabelSixteen)
-        Me.MeshGroupBox.Controls.Add(Me.StatusLabel)
-        Me.MeshGroupBox.Controls.Add(Me.VertexCountLabel)
-        Me.MeshGroupBox.Controls.Add(Me.FaceCountLabel)
-        Me.MeshGroupBox.Controls.Add(Me.BoundsLabel)
-        Me.MeshGroupBox.Controls.Add(Me.NormalsLabel)
-        Me.MeshGroupBox.Controls.Add(Me.UvLabel)
-        Me.MeshGroupBox.Controls.Add(Me.MaterialLabel)
-        Me.MeshGroupBox.Controls.Add(Me.LightLabel)
-        Me.MeshGroupBox.Controls.Add(Me.CameraLabel)
-        Me.MeshGroupBox.Controls.Add(Me.RotationLabel)
-        Me.MeshGroupBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MeshGroupBox.Location = New System.Drawing.Point(3, 47)
-        Me.MeshGroupBox.Name = "grpGeneral"
-        Me.MeshGroupBox.Size = New System.Drawing.Size(519, 100)
-        Me.MeshGroupBox.TabIndex = 4
-        Me.MeshGroupBox.TabStop = False
-        Me.MeshGroupBox.Text = "Basic Level Properties"
+        Me.groupBox3.Controls.Add(Me.motherboardBLabel)
+        Me.groupBox3.Controls.Add(Me.label11)
+        Me.groupBox3.Controls.Add(Me.processCountBLabel)
+        Me.groupBox3.Controls.Add(Me.label6)
+        Me.groupBox3.Controls.Add(Me.memoryBLabel)
+        Me.groupBox3.Controls.Add(Me.label8)
+        Me.groupBox3.Controls.Add(Me.operatingSystemBLabel)
+        Me.groupBox3.Controls.Add(Me.label10)
+        Me.groupBox3.Controls.Add(Me.videoCardBLabel)
+        Me.groupBox3.Controls.Add(Me.processorBLabel)
+        Me.groupBox3.Controls.Add(Me.label13)
+        Me.groupBox3.Controls.Add(Me.label14)
+        Me.groupBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.groupBox3.Location = New System.Drawing.Point(3, 47)
+        Me.groupBox3.Name = "grpGeneral"
+        Me.groupBox3.Size = New System.Drawing.Size(519, 100)
+        Me.groupBox3.TabIndex = 4
+        Me.groupBox3.TabStop = False
+        Me.groupBox3.Text = "Basic Level Properties"
         '
-        'LabelFifteen
+        'motherboardBLabel
         '
-        Me.LabelFifteen.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.motherboardBLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.LabelFifteen.AutoEllipsis = True
-        Me.LabelFifteen.Location = New System.Drawing.Point(123, 16)
-        Me.LabelFifteen.Name = "TextBox1"
-        Me.LabelFifteen.Size = New System.Drawing.Size(390, 13)
-        Me.LabelFifteen.TabIndex = 16
-        Me.LabelFifteen.Text = "Data"
+        Me.motherboardBLabel.AutoEllipsis = True
+        Me.motherboardBLabel.Location = New System.Drawing.Point(123, 16)
+        Me.motherboardBLabel.Name = "TextBox1"
+        Me.motherboardBLabel.Size = New System.Drawing.Size(390, 13)
+        Me.motherboardBLabel.TabIndex = 16
+        Me.motherboardBLabel.Text = "Data"
         '
-        'LabelSixteen
+        'label11
         '
-        Me.LabelSixteen.AutoSize = True
-        Me.LabelSixteen.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelSixteen.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.LabelSixteen.Location = New System.Drawing.Point(6, 16)
-        Me.LabelSixteen.Name = "lblGeneral7"
-        Me.LabelSixteen.Size = New System.Drawing.Size(84, 13)
-        Me.LabelSixteen.TabIndex = 15
-        Me.LabelSixteen.Text = "Data Resource: "
+        Me.label11.AutoSize = True
+        Me.label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label11.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.label11.Location = New System.Drawing.Point(6, 16)
+        Me.label11.Name = "lblGeneral7"
+        Me.label11.Size = New System.Drawing.Size(84, 13)
+        Me.label11.TabIndex = 15
+        Me.label11.Text = "Data Resource: "
         '
-        'StatusLabel
+        'processCountBLabel
         '
-        Me.StatusLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.processCountBLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.StatusLabel.AutoEllipsis = True
-        Me.StatusLabel.Location = New System.Drawing.Point(123, 81)
-        Me.StatusLabel.Name = "lblGeneral6b"
-        Me.StatusLabel.Size = New System.Drawing.Size(390, 13)
-        Me.StatusLabel.TabIndex = 12
-        Me.StatusLabel.Text = "0 Items"
+        Me.processCountBLabel.AutoEllipsis = True
+        Me.processCountBLabel.Location = New System.Drawing.Point(123, 81)
+        Me.processCountBLabel.Name = "lblGeneral6b"
+        Me.processCountBLabel.Size = New System.Drawing.Size(390, 13)
+        Me.processCountBLabel.TabIndex = 12
+        Me.processCountBLabel.Text = "0 Items"
         '
-        'VertexCountLabel
+        'label6
         '
-        Me.VertexCountLabel.AutoSize = True
-        Me.VertexCountLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VertexCountLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.VertexCountLabel.Location = New System.Drawing.Point(6, 81)
-        Me.VertexCountLabel.Name = "lblGeneral6"
-        Me.VertexCountLabel.Size = New System.Drawing.Size(116, 13)
-        Me.VertexCountLabel.TabIndex = 11
-        Me.VertexCountLabel.Text = "Complete Item Count:"
+        Me.label6.AutoSize = True
+        Me.label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label6.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.label6.Location = New System.Drawing.Point(6, 81)
+        Me.label6.Name = "lblGeneral6"
+        Me.label6.Size = New System.Drawing.Size(116, 13)
+        Me.label6.TabIndex = 11
+        Me.label6.Text = "Complete Item Count:"
         '
-        'FaceCountLabel
+        'memoryBLabel
         '
-        Me.FaceCountLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.memoryBLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.FaceCountLabel.AutoEllipsis = True
-        Me.FaceCountLabel.Location = New System.Drawing.Point(123, 55)
-        Me.FaceCountLabel.Name = "lblGeneral4b"
-        Me.FaceCountLabel.Size = New System.Drawing.Size(390, 13)
-        Me.FaceCountLabel.TabIndex = 10
-        Me.FaceCountLabel.Text = "File Size / 1MB"
+        Me.memoryBLabel.AutoEllipsis = True
+        Me.memoryBLabel.Location = New System.Drawing.Point(123, 55)
+        Me.memoryBLabel.Name = "lblGeneral4b"
+        Me.memoryBLabel.Size = New System.Drawing.Size(390, 13)
+        Me.memoryBLabel.TabIndex = 10
+        Me.memoryBLabel.Text = "File Size / 1MB"
         '
-        'BoundsLabel
+        'label8
         '
-        Me.BoundsLabel.AutoSize = True
-        Me.BoundsLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BoundsLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.BoundsLabel.Location = New System.Drawing.Point(6, 55)
-        Me.BoundsLabel.Name = "lblGeneral8b"
-        Me.BoundsLabel.Size = New System.Drawing.Size(103, 13)
-        Me.BoundsLabel.TabIndex = 9
-        Me.BoundsLabel.Text = "Resource Size:"
+        Me.label8.AutoSize = True
+        Me.label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label8.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.label8.Location = New System.Drawing.Point(6, 55)
+        Me.label8.Name = "lblGeneral8b"
+        Me.label8.Size = New System.Drawing.Size(103, 13)
+        Me.label8.TabIndex = 9
+        Me.label8.Text = "Resource Size:"
         '
-        'NormalsLabel
+        'operatingSystemBLabel
         '
-        Me.NormalsLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.operatingSystemBLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.NormalsLabel.AutoEllipsis = True
-        Me.NormalsLabel.Location = New System.Drawing.Point(123, 68)
-        Me.NormalsLabel.Name = "lblGeneral5b"
-        Me.NormalsLabel.Size = New System.Drawing.Size(390, 13)
-        Me.NormalsLabel.TabIndex = 8
-        Me.NormalsLabel.Text = "c:1\folder1\file.pcf\folder2\example.container.example"
+        Me.operatingSystemBLabel.AutoEllipsis = True
+        Me.operatingSystemBLabel.Location = New System.Drawing.Point(123, 68)
+        Me.operatingSystemBLabel.Name = "lblGeneral5b"
+        Me.operatingSystemBLabel.Size = New System.Drawing.Size(390, 13)
+        Me.operatingSystemBLabel.TabIndex = 8
+        Me.operatingSystemBLabel.Text = "c:1\folder1\file.pcf\folder2\example.container.example"
         '
-        'UvLabel
+        'label10
         '
-        Me.UvLabel.AutoSize = True
-        Me.UvLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UvLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.UvLabel.Location = New System.Drawing.Point(6, 68)
-        Me.UvLabel.Name = "lblGeneral4"
-        Me.UvLabel.Size = New System.Drawing.Size(112, 13)
-        Me.UvLabel.TabIndex = 7
-        Me.UvLabel.Text = "Compression Type:"
+        Me.label10.AutoSize = True
+        Me.label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label10.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.label10.Location = New System.Drawing.Point(6, 68)
+        Me.label10.Name = "lblGeneral4"
+        Me.label10.Size = New System.Drawing.Size(112, 13)
+        Me.label10.TabIndex = 7
+        Me.label10.Text = "Compression Type:"
         '
-        'MaterialLabel
+        'videoCardBLabel
         '
-        Me.MaterialLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.videoCardBLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MaterialLabel.AutoEllipsis = True
-        Me.MaterialLabel.Location = New System.Drawing.Point(123, 29)
-        Me.MaterialLabel.Name = "lblGeneral1b"
-        Me.MaterialLabel.Size = New System.Drawing.Size(390, 13)
-        Me.MaterialLabel.TabIndex = 6
-        Me.MaterialLabel.Text = "This File was modded. It should be downloaded on the StarFLoader Platform."
+        Me.videoCardBLabel.AutoEllipsis = True
+        Me.videoCardBLabel.Location = New System.Drawing.Point(123, 29)
+        Me.videoCardBLabel.Name = "lblGeneral1b"
+        Me.videoCardBLabel.Size = New System.Drawing.Size(390, 13)
+        Me.videoCardBLabel.TabIndex = 6
+        Me.videoCardBLabel.Text = "This File was modded. It should be downloaded on the StarFLoader Platform."
         '
-        'LightLabel
+        'processorBLabel
         '
-        Me.LightLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.processorBLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.LightLabel.AutoEllipsis = True
-        Me.LightLabel.Location = New System.Drawing.Point(123, 42)
-        Me.LightLabel.Name = "lblGeneral2b"
-        Me.LightLabel.Size = New System.Drawing.Size(390, 13)
-        Me.LightLabel.TabIndex = 5
-        Me.LightLabel.Text = "Sunday, November 21, 2010 ~ 8:00 EST"
+        Me.processorBLabel.AutoEllipsis = True
+        Me.processorBLabel.Location = New System.Drawing.Point(123, 42)
+        Me.processorBLabel.Name = "lblGeneral2b"
+        Me.processorBLabel.Size = New System.Drawing.Size(390, 13)
+        Me.processorBLabel.TabIndex = 5
+        Me.processorBLabel.Text = "Sunday, November 21, 2010 ~ 8:00 EST"
         '
-        'CameraLabel
+        'label13
         '
-        Me.CameraLabel.AutoSize = True
-        Me.CameraLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CameraLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CameraLabel.Location = New System.Drawing.Point(6, 29)
-        Me.CameraLabel.Name = "lblGeneral1"
-        Me.CameraLabel.Size = New System.Drawing.Size(59, 13)
-        Me.CameraLabel.TabIndex = 4
-        Me.CameraLabel.Text = "Checksum:"
+        Me.label13.AutoSize = True
+        Me.label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label13.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.label13.Location = New System.Drawing.Point(6, 29)
+        Me.label13.Name = "lblGeneral1"
+        Me.label13.Size = New System.Drawing.Size(59, 13)
+        Me.label13.TabIndex = 4
+        Me.label13.Text = "Checksum:"
         '
-        'RotationLabel
+        'label14
         '
-        Me.RotationLabel.AutoSize = True
-        Me.RotationLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RotationLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RotationLabel.Location = New System.Drawing.Point(6, 42)
-        Me.RotationLabel.Name = "lblGeneral3b"
-        Me.RotationLabel.Size = New System.Drawing.Size(66, 13)
-        Me.RotationLabel.TabIndex = 3
-        Me.RotationLabel.Text = "Edit Date:"
+        Me.label14.AutoSize = True
+        Me.label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label14.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.label14.Location = New System.Drawing.Point(6, 42)
+        Me.label14.Name = "lblGeneral3b"
+        Me.label14.Size = New System.Drawing.Size(66, 13)
+        Me.label14.TabIndex = 3
+        Me.label14.Text = "Edit Date:"
         '
-        'ViewGroupBox
+        'groupBox4
         '
-        Me.ViewGroupBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.groupBox4.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ViewGroupBox.Controls.Add(Me.LabelSeven)
-        Me.ViewGroupBox.Controls.Add(Me.LabelEight)
-        Me.ViewGroupBox.Controls.Add(Me.LabelNine)
-        Me.ViewGroupBox.Controls.Add(Me.LabelTen)
-        Me.ViewGroupBox.Controls.Add(Me.LabelEleven)
-        Me.ViewGroupBox.Controls.Add(Me.LabelTwelve)
-        Me.ViewGroupBox.Controls.Add(Me.ZoomLabel)
-        Me.ViewGroupBox.Controls.Add(Me.WireframeCheckBox)
-        Me.ViewGroupBox.Controls.Add(Me.ShadedCheckBox)
-        Me.ViewGroupBox.Controls.Add(Me.TexturedCheckBox)
-        Me.ViewGroupBox.Controls.Add(Me.LightingCheckBox)
-        Me.ViewGroupBox.Controls.Add(Me.NormalsCheckBox)
-        Me.ViewGroupBox.Controls.Add(Me.GridCheckBox)
-        Me.ViewGroupBox.Controls.Add(Me.HintLabel)
-        Me.ViewGroupBox.Controls.Add(Me.ProgressLabel)
-        Me.ViewGroupBox.Controls.Add(Me.ErrorLabel)
-        Me.ViewGroupBox.Controls.Add(Me.GetSecondaryLabel)
-        Me.ViewGroupBox.Controls.Add(Me.GetTertiaryLabel)
-        Me.ViewGroupBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ViewGroupBox.Location = New System.Drawing.Point(3, 148)
-        Me.ViewGroupBox.Name = "grpDataLevel"
-        Me.ViewGroupBox.Size = New System.Drawing.Size(519, 101)
-        Me.ViewGroupBox.TabIndex = 5
-        Me.ViewGroupBox.TabStop = False
-        Me.ViewGroupBox.Text = "Level Options"
+        Me.groupBox4.Controls.Add(Me.label1)
+        Me.groupBox4.Controls.Add(Me.label2)
+        Me.groupBox4.Controls.Add(Me.label3)
+        Me.groupBox4.Controls.Add(Me.label4)
+        Me.groupBox4.Controls.Add(Me.label5)
+        Me.groupBox4.Controls.Add(Me.label7)
+        Me.groupBox4.Controls.Add(Me.fixedFramerateBLabel)
+        Me.groupBox4.Controls.Add(Me.forceSoftwareFPFilteringBCheckBox)
+        Me.groupBox4.Controls.Add(Me.colorMipmapsBCheckBox)
+        Me.groupBox4.Controls.Add(Me.forceSoftwareVertexShaderBCheckBox)
+        Me.groupBox4.Controls.Add(Me.disablePostProcessingBCheckBox)
+        Me.groupBox4.Controls.Add(Me.disableHWShadowMappingBCheckBox)
+        Me.groupBox4.Controls.Add(Me.forceFullPrecisionBCheckBox)
+        Me.groupBox4.Controls.Add(Me.psProfileBLabel)
+        Me.groupBox4.Controls.Add(Me.vsProfileBLabel)
+        Me.groupBox4.Controls.Add(Me.textureFilteringBLabel)
+        Me.groupBox4.Controls.Add(Me.antiAliasingBLabel)
+        Me.groupBox4.Controls.Add(Me.resolutionBLabel)
+        Me.groupBox4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.groupBox4.Location = New System.Drawing.Point(3, 148)
+        Me.groupBox4.Name = "grpDataLevel"
+        Me.groupBox4.Size = New System.Drawing.Size(519, 101)
+        Me.groupBox4.TabIndex = 5
+        Me.groupBox4.TabStop = False
+        Me.groupBox4.Text = "Level Options"
         '
-        'LabelSeven
+        'label1
         '
-        Me.LabelSeven.AutoSize = True
-        Me.LabelSeven.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelSeven.Location = New System.Drawing.Point(6, 81)
-        Me.LabelSeven.Name = "lblDataLevel12b"
-        Me.LabelSeven.Size = New System.Drawing.Size(103, 13)
-        Me.LabelSeven.TabIndex = 25
-        Me.LabelSeven.Text = "Top Level Item:"
+        Me.label1.AutoSize = True
+        Me.label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label1.Location = New System.Drawing.Point(6, 81)
+        Me.label1.Name = "lblDataLevel12b"
+        Me.label1.Size = New System.Drawing.Size(103, 13)
+        Me.label1.TabIndex = 25
+        Me.label1.Text = "Top Level Item:"
         '
-        'LabelEight
+        'label2
         '
-        Me.LabelEight.AutoSize = True
-        Me.LabelEight.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelEight.Location = New System.Drawing.Point(6, 68)
-        Me.LabelEight.Name = "lblDataLevel11b"
-        Me.LabelEight.Size = New System.Drawing.Size(63, 13)
-        Me.LabelEight.TabIndex = 24
-        Me.LabelEight.Text = "Source file:"
+        Me.label2.AutoSize = True
+        Me.label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label2.Location = New System.Drawing.Point(6, 68)
+        Me.label2.Name = "lblDataLevel11b"
+        Me.label2.Size = New System.Drawing.Size(63, 13)
+        Me.label2.TabIndex = 24
+        Me.label2.Text = "Source file:"
         '
-        'LabelNine
+        'label3
         '
-        Me.LabelNine.AutoSize = True
-        Me.LabelNine.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelNine.Location = New System.Drawing.Point(6, 55)
-        Me.LabelNine.Name = "lblDataLevel10b"
-        Me.LabelNine.Size = New System.Drawing.Size(63, 13)
-        Me.LabelNine.TabIndex = 23
-        Me.LabelNine.Text = "Target file:"
+        Me.label3.AutoSize = True
+        Me.label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label3.Location = New System.Drawing.Point(6, 55)
+        Me.label3.Name = "lblDataLevel10b"
+        Me.label3.Size = New System.Drawing.Size(63, 13)
+        Me.label3.TabIndex = 23
+        Me.label3.Text = "Target file:"
         '
-        'LabelTen
+        'label4
         '
-        Me.LabelTen.AutoSize = True
-        Me.LabelTen.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTen.Location = New System.Drawing.Point(6, 42)
-        Me.LabelTen.Name = "lblDataLevel9b"
-        Me.LabelTen.Size = New System.Drawing.Size(104, 13)
-        Me.LabelTen.TabIndex = 22
-        Me.LabelTen.Text = "File Access Level:"
+        Me.label4.AutoSize = True
+        Me.label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label4.Location = New System.Drawing.Point(6, 42)
+        Me.label4.Name = "lblDataLevel9b"
+        Me.label4.Size = New System.Drawing.Size(104, 13)
+        Me.label4.TabIndex = 22
+        Me.label4.Text = "File Access Level:"
         '
-        'LabelEleven
+        'label5
         '
-        Me.LabelEleven.AutoSize = True
-        Me.LabelEleven.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelEleven.Location = New System.Drawing.Point(6, 29)
-        Me.LabelEleven.Name = "lblDataLevel8b"
-        Me.LabelEleven.Size = New System.Drawing.Size(82, 13)
-        Me.LabelEleven.TabIndex = 21
-        Me.LabelEleven.Text = "Compression:"
+        Me.label5.AutoSize = True
+        Me.label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label5.Location = New System.Drawing.Point(6, 29)
+        Me.label5.Name = "lblDataLevel8b"
+        Me.label5.Size = New System.Drawing.Size(82, 13)
+        Me.label5.TabIndex = 21
+        Me.label5.Text = "Compression:"
         '
-        'LabelTwelve
+        'label7
         '
-        Me.LabelTwelve.AutoSize = True
-        Me.LabelTwelve.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTwelve.Location = New System.Drawing.Point(6, 16)
-        Me.LabelTwelve.Name = "lblDataLevel7b"
-        Me.LabelTwelve.Size = New System.Drawing.Size(70, 13)
-        Me.LabelTwelve.TabIndex = 20
-        Me.LabelTwelve.Text = "Description:"
+        Me.label7.AutoSize = True
+        Me.label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label7.Location = New System.Drawing.Point(6, 16)
+        Me.label7.Name = "lblDataLevel7b"
+        Me.label7.Size = New System.Drawing.Size(70, 13)
+        Me.label7.TabIndex = 20
+        Me.label7.Text = "Description:"
         '
-        'ZoomLabel
+        'fixedFramerateBLabel
         '
-        Me.ZoomLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ZoomLabel.Location = New System.Drawing.Point(123, 81)
-        Me.ZoomLabel.Name = "lblDataLevel13"
-        Me.ZoomLabel.Size = New System.Drawing.Size(160, 13)
-        Me.ZoomLabel.TabIndex = 19
+        Me.fixedFramerateBLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fixedFramerateBLabel.Location = New System.Drawing.Point(123, 81)
+        Me.fixedFramerateBLabel.Name = "lblDataLevel13"
+        Me.fixedFramerateBLabel.Size = New System.Drawing.Size(160, 13)
+        Me.fixedFramerateBLabel.TabIndex = 19
         '
-        'WireframeCheckBox
+        'forceSoftwareFPFilteringBCheckBox
         '
-        Me.WireframeCheckBox.AutoSize = True
-        Me.WireframeCheckBox.Location = New System.Drawing.Point(289, 81)
-        Me.WireframeCheckBox.Name = "lblDataLevel12"
-        Me.WireframeCheckBox.Size = New System.Drawing.Size(153, 17)
-        Me.WireframeCheckBox.TabIndex = 18
-        Me.WireframeCheckBox.TabStop = False
-        Me.WireframeCheckBox.Text = "Display Contents Level"
-        Me.WireframeCheckBox.UseVisualStyleBackColor = True
+        Me.forceSoftwareFPFilteringBCheckBox.AutoSize = True
+        Me.forceSoftwareFPFilteringBCheckBox.Location = New System.Drawing.Point(289, 81)
+        Me.forceSoftwareFPFilteringBCheckBox.Name = "lblDataLevel12"
+        Me.forceSoftwareFPFilteringBCheckBox.Size = New System.Drawing.Size(153, 17)
+        Me.forceSoftwareFPFilteringBCheckBox.TabIndex = 18
+        Me.forceSoftwareFPFilteringBCheckBox.TabStop = False
+        Me.forceSoftwareFPFilteringBCheckBox.Text = "Display Contents Level"
+        Me.forceSoftwareFPFilteringBCheckBox.UseVisualStyleBackColor = True
         '
-        'ShadedCheckBox
+        'colorMipmapsBCheckBox
         '
-        Me.ShadedCheckBox.AutoSize = True
-        Me.ShadedCheckBox.Location = New System.Drawing.Point(289, 67)
-        Me.ShadedCheckBox.Name = "lblDataLevel11"
-        Me.ShadedCheckBox.Size = New System.Drawing.Size(95, 17)
-        Me.ShadedCheckBox.TabIndex = 17
-        Me.ShadedCheckBox.TabStop = False
-        Me.ShadedCheckBox.Text = "Any Level Type"
-        Me.ShadedCheckBox.UseVisualStyleBackColor = True
+        Me.colorMipmapsBCheckBox.AutoSize = True
+        Me.colorMipmapsBCheckBox.Location = New System.Drawing.Point(289, 67)
+        Me.colorMipmapsBCheckBox.Name = "lblDataLevel11"
+        Me.colorMipmapsBCheckBox.Size = New System.Drawing.Size(95, 17)
+        Me.colorMipmapsBCheckBox.TabIndex = 17
+        Me.colorMipmapsBCheckBox.TabStop = False
+        Me.colorMipmapsBCheckBox.Text = "Any Level Type"
+        Me.colorMipmapsBCheckBox.UseVisualStyleBackColor = True
         '
-        'TexturedCheckBox
+        'forceSoftwareVertexShaderBCheckBox
         '
-        Me.TexturedCheckBox.AutoSize = True
-        Me.TexturedCheckBox.Location = New System.Drawing.Point(289, 53)
-        Me.TexturedCheckBox.Name = "lblDataLevel10"
-        Me.TexturedCheckBox.Size = New System.Drawing.Size(170, 17)
-        Me.TexturedCheckBox.TabIndex = 16
-        Me.TexturedCheckBox.TabStop = False
-        Me.TexturedCheckBox.Text = "Display All Levels in Output"
-        Me.TexturedCheckBox.UseVisualStyleBackColor = True
+        Me.forceSoftwareVertexShaderBCheckBox.AutoSize = True
+        Me.forceSoftwareVertexShaderBCheckBox.Location = New System.Drawing.Point(289, 53)
+        Me.forceSoftwareVertexShaderBCheckBox.Name = "lblDataLevel10"
+        Me.forceSoftwareVertexShaderBCheckBox.Size = New System.Drawing.Size(170, 17)
+        Me.forceSoftwareVertexShaderBCheckBox.TabIndex = 16
+        Me.forceSoftwareVertexShaderBCheckBox.TabStop = False
+        Me.forceSoftwareVertexShaderBCheckBox.Text = "Display All Levels in Output"
+        Me.forceSoftwareVertexShaderBCheckBox.UseVisualStyleBackColor = True
         '
-        'LightingCheckBox
+        'disablePostProcessingBCheckBox
         '
-        Me.LightingCheckBox.AutoSize = True
-        Me.LightingCheckBox.Location = New System.Drawing.Point(289, 39)
-        Me.LightingCheckBox.Name = "lblDataLevel9"
-        Me.LightingCheckBox.Size = New System.Drawing.Size(139, 17)
-        Me.LightingCheckBox.TabIndex = 15
-        Me.LightingCheckBox.TabStop = False
-        Me.LightingCheckBox.Text = "Level Compression"
-        Me.LightingCheckBox.UseVisualStyleBackColor = True
+        Me.disablePostProcessingBCheckBox.AutoSize = True
+        Me.disablePostProcessingBCheckBox.Location = New System.Drawing.Point(289, 39)
+        Me.disablePostProcessingBCheckBox.Name = "lblDataLevel9"
+        Me.disablePostProcessingBCheckBox.Size = New System.Drawing.Size(139, 17)
+        Me.disablePostProcessingBCheckBox.TabIndex = 15
+        Me.disablePostProcessingBCheckBox.TabStop = False
+        Me.disablePostProcessingBCheckBox.Text = "Level Compression"
+        Me.disablePostProcessingBCheckBox.UseVisualStyleBackColor = True
         '
-        'NormalsCheckBox
+        'disableHWShadowMappingBCheckBox
         '
-        Me.NormalsCheckBox.AutoSize = True
-        Me.NormalsCheckBox.Location = New System.Drawing.Point(289, 25)
-        Me.NormalsCheckBox.Name = "lblDataLevel8"
-        Me.NormalsCheckBox.Size = New System.Drawing.Size(163, 17)
-        Me.NormalsCheckBox.TabIndex = 14
-        Me.NormalsCheckBox.TabStop = False
-        Me.NormalsCheckBox.Text = "Allow Level Description"
-        Me.NormalsCheckBox.UseVisualStyleBackColor = True
+        Me.disableHWShadowMappingBCheckBox.AutoSize = True
+        Me.disableHWShadowMappingBCheckBox.Location = New System.Drawing.Point(289, 25)
+        Me.disableHWShadowMappingBCheckBox.Name = "lblDataLevel8"
+        Me.disableHWShadowMappingBCheckBox.Size = New System.Drawing.Size(163, 17)
+        Me.disableHWShadowMappingBCheckBox.TabIndex = 14
+        Me.disableHWShadowMappingBCheckBox.TabStop = False
+        Me.disableHWShadowMappingBCheckBox.Text = "Allow Level Description"
+        Me.disableHWShadowMappingBCheckBox.UseVisualStyleBackColor = True
         '
-        'GridCheckBox
+        'forceFullPrecisionBCheckBox
         '
-        Me.GridCheckBox.AutoSize = True
-        Me.GridCheckBox.Location = New System.Drawing.Point(289, 11)
-        Me.GridCheckBox.Name = "lblDataLevel7"
-        Me.GridCheckBox.Size = New System.Drawing.Size(115, 17)
-        Me.GridCheckBox.TabIndex = 4
-        Me.GridCheckBox.TabStop = False
-        Me.GridCheckBox.Text = "Level List Join"
-        Me.GridCheckBox.UseVisualStyleBackColor = True
+        Me.forceFullPrecisionBCheckBox.AutoSize = True
+        Me.forceFullPrecisionBCheckBox.Location = New System.Drawing.Point(289, 11)
+        Me.forceFullPrecisionBCheckBox.Name = "lblDataLevel7"
+        Me.forceFullPrecisionBCheckBox.Size = New System.Drawing.Size(115, 17)
+        Me.forceFullPrecisionBCheckBox.TabIndex = 4
+        Me.forceFullPrecisionBCheckBox.TabStop = False
+        Me.forceFullPrecisionBCheckBox.Text = "Level List Join"
+        Me.forceFullPrecisionBCheckBox.UseVisualStyleBackColor = True
         '
-        'HintLabel
+        'psProfileBLabel
         '
-        Me.HintLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HintLabel.Location = New System.Drawing.Point(123, 68)
-        Me.HintLabel.Name = "chkDataLevel3"
-        Me.HintLabel.Size = New System.Drawing.Size(160, 13)
-        Me.HintLabel.TabIndex = 7
+        Me.psProfileBLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.psProfileBLabel.Location = New System.Drawing.Point(123, 68)
+        Me.psProfileBLabel.Name = "chkDataLevel3"
+        Me.psProfileBLabel.Size = New System.Drawing.Size(160, 13)
+        Me.psProfileBLabel.TabIndex = 7
         '
-        'ProgressLabel
+        'vsProfileBLabel
         '
-        Me.ProgressLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ProgressLabel.Location = New System.Drawing.Point(123, 55)
-        Me.ProgressLabel.Name = "chkDataLevel5"
-        Me.ProgressLabel.Size = New System.Drawing.Size(160, 13)
-        Me.ProgressLabel.TabIndex = 6
+        Me.vsProfileBLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vsProfileBLabel.Location = New System.Drawing.Point(123, 55)
+        Me.vsProfileBLabel.Name = "chkDataLevel5"
+        Me.vsProfileBLabel.Size = New System.Drawing.Size(160, 13)
+        Me.vsProfileBLabel.TabIndex = 6
         '
-        'ErrorLabel
+        'textureFilteringBLabel
         '
-        Me.ErrorLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ErrorLabel.Location = New System.Drawing.Point(123, 42)
-        Me.ErrorLabel.Name = "chkDataLevel4"
-        Me.ErrorLabel.Size = New System.Drawing.Size(160, 13)
-        Me.ErrorLabel.TabIndex = 5
+        Me.textureFilteringBLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textureFilteringBLabel.Location = New System.Drawing.Point(123, 42)
+        Me.textureFilteringBLabel.Name = "chkDataLevel4"
+        Me.textureFilteringBLabel.Size = New System.Drawing.Size(160, 13)
+        Me.textureFilteringBLabel.TabIndex = 5
         '
-        'GetSecondaryLabel
+        'antiAliasingBLabel
         '
-        Me.GetSecondaryLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetSecondaryLabel.Location = New System.Drawing.Point(123, 29)
-        Me.GetSecondaryLabel.Name = "chkDataLevel2"
-        Me.GetSecondaryLabel.Size = New System.Drawing.Size(160, 13)
-        Me.GetSecondaryLabel.TabIndex = 4
+        Me.antiAliasingBLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.antiAliasingBLabel.Location = New System.Drawing.Point(123, 29)
+        Me.antiAliasingBLabel.Name = "chkDataLevel2"
+        Me.antiAliasingBLabel.Size = New System.Drawing.Size(160, 13)
+        Me.antiAliasingBLabel.TabIndex = 4
         '
-        'GetTertiaryLabel
+        'resolutionBLabel
         '
-        Me.GetTertiaryLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetTertiaryLabel.Location = New System.Drawing.Point(123, 16)
-        Me.GetTertiaryLabel.Name = "chkDataLevel1"
-        Me.GetTertiaryLabel.Size = New System.Drawing.Size(160, 13)
-        Me.GetTertiaryLabel.TabIndex = 3
+        Me.resolutionBLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.resolutionBLabel.Location = New System.Drawing.Point(123, 16)
+        Me.resolutionBLabel.Name = "chkDataLevel1"
+        Me.resolutionBLabel.Size = New System.Drawing.Size(160, 13)
+        Me.resolutionBLabel.TabIndex = 3
         '
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(552, 455)
-        Me.Controls.Add(Me.MainTabs)
-        Me.Controls.Add(Me.GetModelList)
-        Me.Controls.Add(Me.GetMainMenu)
-        Me.MainMenuStrip = Me.GetMainMenu
+        Me.Controls.Add(Me.tabControl)
+        Me.Controls.Add(Me.resultsList)
+        Me.Controls.Add(Me.menuStrip)
+        Me.MainMenuStrip = Me.menuStrip
         Me.MinimumSize = New System.Drawing.Size(560, 493)
         Me.Name = "frmMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "untitled* - 3D06 HR386 Viewer"
-        Me.GetMainMenu.ResumeLayout(False)
-        Me.GetMainMenu.PerformLayout()
-        Me.GetTrayContextMenu.ResumeLayout(False)
-        Me.GetOptionsGroup.ResumeLayout(False)
-        Me.GetOptionsGroup.PerformLayout()
-        Me.GetRenderGroup.ResumeLayout(False)
-        Me.GetRenderGroup.PerformLayout()
-        Me.MainTabs.ResumeLayout(False)
-        Me.ModelTab.ResumeLayout(False)
-        Me.GetOptionsGroupBox.ResumeLayout(False)
-        Me.GetOptionsGroupBox.PerformLayout()
-        Me.TextureTab.ResumeLayout(False)
-        Me.GetOutputGroupBox.ResumeLayout(False)
-        Me.GetOutputGroupBox.PerformLayout()
-        Me.MeshGroupBox.ResumeLayout(False)
-        Me.MeshGroupBox.PerformLayout()
-        Me.ViewGroupBox.ResumeLayout(False)
-        Me.ViewGroupBox.PerformLayout()
+        Me.menuStrip.ResumeLayout(False)
+        Me.menuStrip.PerformLayout()
+        Me.exportResultsContextMenu.ResumeLayout(False)
+        Me.groupBox1.ResumeLayout(False)
+        Me.groupBox1.PerformLayout()
+        Me.groupBox2.ResumeLayout(False)
+        Me.groupBox2.PerformLayout()
+        Me.tabControl.ResumeLayout(False)
+        Me.tabPage1.ResumeLayout(False)
+        Me.groupBox5.ResumeLayout(False)
+        Me.groupBox5.PerformLayout()
+        Me.tabPage2.ResumeLayout(False)
+        Me.groupBox6.ResumeLayout(False)
+        Me.groupBox6.PerformLayout()
+        Me.groupBox3.ResumeLayout(False)
+        Me.groupBox3.PerformLayout()
+        Me.groupBox4.ResumeLayout(False)
+        Me.groupBox4.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

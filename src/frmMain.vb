@@ -10,40 +10,40 @@ Partial Public Class frmMain
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents GetSecondaryLabel As System.Windows.Forms.Label
-    Friend WithEvents GetTertiaryLabel As System.Windows.Forms.Label
+    Friend WithEvents antiAliasingBLabel As System.Windows.Forms.Label
+    Friend WithEvents resolutionBLabel As System.Windows.Forms.Label
     ''' <summary>
     ''' WithEvents lets Handles clauses bind to these fields, and assigning a new object to a field
     ''' moves those handlers onto it, so replace controls by assignment to keep their events wired.
     ''' </summary>
-    Friend WithEvents GetOpenMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetMenuSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents GetSaveMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetPrintMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetListColumnHeader As System.Windows.Forms.ColumnHeader
-    Friend WithEvents GetEditMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetUndoMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetMenuSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents GetViewMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetRunButton As System.Windows.Forms.Button
-    Friend WithEvents GetOptionsGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents GetInputTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents GetOutputGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents GetOutputTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents GetCloseButton As System.Windows.Forms.Button
-    Friend WithEvents GetHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetMenuSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents GetAboutMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetExitMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetTrayContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents openResultBMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents exitMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents listViewColumnSizesMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents columnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents closeResultAMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents closeResultBMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents helpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents openResultAButton As System.Windows.Forms.Button
+    Friend WithEvents groupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents resultFileATextBox As System.Windows.Forms.TextBox
+    Friend WithEvents groupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents resultFileBTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents openResultBButton As System.Windows.Forms.Button
+    Friend WithEvents exportMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents exportResultAMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents exportResultBMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents exportResultsContextMenu As System.Windows.Forms.ContextMenuStrip
     ''' <summary>
     ''' A ToolStripMenuItem can belong to only one strip at a time, so the context menu needs its
-    ''' own export items rather than sharing GetAboutMenuItem and GetExitMenuItem.
+    ''' own export items rather than sharing exportResultAMenu and exportResultBMenu.
     ''' </summary>
-    Friend WithEvents GetContextOpenMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetContextSaveMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetContextCloseMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetContextExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextExportResultAMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextExportResultBMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents optionsMenu As System.Windows.Forms.ToolStripMenuItem
 
 #Region "Vars/Declares"
     ''' <summary>
@@ -135,18 +135,18 @@ Partial Public Class frmMain
         Me.Settings.Save()
     End Sub
 
-    Private Sub OpenResult_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetActionMenuItem.Click, GetOpenMenuItem.Click, GetRunButton.Click, GetCloseButton.Click
+    Private Sub OpenResult_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles openResultAMenu.Click, openResultBMenu.Click, openResultAButton.Click, openResultBButton.Click
         Dim ofd As New OpenFileDialog
         If ofd.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
 
-        If sender Is Me.GetActionMenuItem OrElse sender Is Me.GetRunButton Then
+        If sender Is Me.openResultAMenu OrElse sender Is Me.openResultAButton Then
             OpenResult(ResultSet.ResultA, ofd.FileName)
         Else
             OpenResult(ResultSet.ResultB, ofd.FileName)
         End If
     End Sub
 
-    Private Sub Result_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs) Handles ModelTab.DragEnter, TextureTab.DragEnter, GetModelList.DragEnter
+    Private Sub Result_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs) Handles tabPage1.DragEnter, tabPage2.DragEnter, resultsList.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
     End Sub
 
@@ -154,8 +154,8 @@ Partial Public Class frmMain
     ''' A file dropped on a tab or on the list goes to the selected tab's slot: a tab page takes
     ''' drops only while it is the one shown.
     ''' </summary>
-    Private Sub Result_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles ModelTab.DragDrop, TextureTab.DragDrop, GetModelList.DragDrop
-        OpenResult(CType(Me.MainTabs.SelectedIndex, ResultSet), CType(e.Data.GetData(DataFormats.FileDrop), String())(0))
+    Private Sub Result_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles tabPage1.DragDrop, tabPage2.DragDrop, resultsList.DragDrop
+        OpenResult(CType(Me.tabControl.SelectedIndex, ResultSet), CType(e.Data.GetData(DataFormats.FileDrop), String())(0))
     End Sub
 
     ''' <summary>
@@ -163,41 +163,41 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub OpenResult(ByVal Target As ResultSet, ByVal FileName As String)
         Me._currentResultSet = Target
-        Me.MainTabs.SelectedIndex = Target
+        Me.tabControl.SelectedIndex = Target
         LoadFile(FileName)
     End Sub
 
-    Private Sub CloseResultA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetEditMenuItem.Click
+    Private Sub CloseResultA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles closeResultAMenu.Click
         ResetControls(ResultSet.ResultA)
         Me.HasResultA = False
     End Sub
 
-    Private Sub CloseResultB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetUndoMenuItem.Click
+    Private Sub CloseResultB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles closeResultBMenu.Click
         ResetControls(ResultSet.ResultB)
         Me.HasResultB = False
     End Sub
 
-    Private Sub ExportResultA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetAboutMenuItem.Click, GetContextOpenMenuItem.Click
+    Private Sub ExportResultA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles exportResultAMenu.Click, contextExportResultAMenu.Click
         ExportResults(ResultSet.ResultA)
     End Sub
 
-    Private Sub ExportResultB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetExitMenuItem.Click, GetContextSaveMenuItem.Click
+    Private Sub ExportResultB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles exportResultBMenu.Click, contextExportResultBMenu.Click
         ExportResults(ResultSet.ResultB)
     End Sub
 
-    Private Sub ExportComparison_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemThree.Click, MenuItemFour.Click
+    Private Sub ExportComparison_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles exportResultComparisonMenu.Click, contextExportResultComparisonMenu.Click
         ExportReport()
     End Sub
 
-    Private Sub Exit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetSaveMenuItem.Click
+    Private Sub Exit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles exitMenu.Click
         Me.Close()
     End Sub
 
-    Private Sub Options_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetContextExitMenuItem.Click
+    Private Sub Options_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles optionsMenu.Click
         My.Forms.frmOptions.ShowDialog(Me)
     End Sub
 
-    Private Sub CheckUpdates_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemSix.Click
+    Private Sub CheckUpdates_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles checkUpdateMenu.Click
         My.Forms.frmUpdater.CheckUpdates(True, False)
     End Sub
 
@@ -205,10 +205,10 @@ Partial Public Class frmMain
     ''' Documentation opens the README shipped beside the executable, online documentation the
     ''' address that the update check gave, and feedback a new mail to the contact address.
     ''' </summary>
-    Private Sub HelpLink_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemOne.Click, MenuItemFive.Click, MenuItemSeven.Click
+    Private Sub HelpLink_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles documentationMenu.Click, onlineDocumentationMenu.Click, feedbackMenu.Click
         Dim Target As String = IO.Path.Combine(Application.StartupPath, "README.md")
-        If sender Is Me.MenuItemFive Then Target = frmUpdater.strOnlineDocumentationURL
-        If sender Is Me.MenuItemSeven Then Target = "mailto:" & frmUpdater.strContactEmail
+        If sender Is Me.onlineDocumentationMenu Then Target = frmUpdater.strOnlineDocumentationURL
+        If sender Is Me.feedbackMenu Then Target = "mailto:" & frmUpdater.strContactEmail
 
         Try
             Process.Start(Target)
@@ -218,7 +218,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub About_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemTwo.Click
+    Private Sub About_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles aboutMenu.Click
         MsgBox(My.Application.Info.Title & " " & My.Application.Info.Version.ToString, MsgBoxStyle.Information)
     End Sub
 

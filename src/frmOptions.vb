@@ -5,15 +5,6 @@ Public Class frmOptions
     Shared _Open_Windows As New ArrayList()
     Private _Settings As XmlSettings
 
-    ''' <summary>
-    ''' The updater's name for the "check for updates now" link.
-    ''' </summary>
-    Friend ReadOnly Property tsbCheckForUpdates() As Label
-        Get
-            Return Me.CheckUpdateLabel
-        End Get
-    End Property
-
     Public Sub New()
         MyBase.New()
         SyncLock _Open_Windows.SyncRoot

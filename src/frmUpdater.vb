@@ -32,10 +32,10 @@ Public Class frmUpdater
         blnForce = bUserAction
         blnOnlyInfo = bOnlyInfo
         If Not UpdateWorker.IsBusy Then
-            My.Forms.frmMain.mnuHelpCheckUpdates.Enabled = False
-            My.Forms.frmMain.mnuHelpCheckUpdates.Text = ResourceStrings.GetString(2145144439)
-            My.Forms.frmOptions.tsbCheckForUpdates.Enabled = False
-            My.Forms.frmOptions.tsbCheckForUpdates.Text = ResourceStrings.GetString(2145144426)
+            My.Forms.frmMain.checkUpdateMenu.Enabled = False
+            My.Forms.frmMain.checkUpdateMenu.Text = ResourceStrings.GetString(2145144439)
+            My.Forms.frmOptions.CheckUpdateLabel.Enabled = False
+            My.Forms.frmOptions.CheckUpdateLabel.Text = ResourceStrings.GetString(2145144426)
             blnUpgraderOK = False
             Me.UpdateWorker.RunWorkerAsync()
         Else
@@ -395,11 +395,11 @@ Checked:
         Catch ex As Exception
             MsgBox(ResourceStrings.GetString(2145140940) & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
         Finally
-            My.Forms.frmMain.mnuHelpEmergencyDocumentation.Visible = strOnlineDocumentationURL <> String.Empty
-            My.Forms.frmMain.mnuHelpCheckUpdates.Enabled = True
-            My.Forms.frmMain.mnuHelpCheckUpdates.Text = ResourceStrings.GetString(2145140764)
-            My.Forms.frmOptions.tsbCheckForUpdates.Enabled = True
-            My.Forms.frmOptions.tsbCheckForUpdates.Text = ResourceStrings.GetString(2145154061)
+            My.Forms.frmMain.onlineDocumentationMenu.Visible = strOnlineDocumentationURL <> String.Empty
+            My.Forms.frmMain.checkUpdateMenu.Enabled = True
+            My.Forms.frmMain.checkUpdateMenu.Text = ResourceStrings.GetString(2145140764)
+            My.Forms.frmOptions.CheckUpdateLabel.Enabled = True
+            My.Forms.frmOptions.CheckUpdateLabel.Text = ResourceStrings.GetString(2145154061)
         End Try
     End Sub
 

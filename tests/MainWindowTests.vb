@@ -20,7 +20,7 @@ Public Class MainWindowTests
         Ui.WithProgram(Sub(main)
                            sizeAtStart = main.Size
                            main.Size = New Drawing.Size(720, 590)
-                           main.GetSaveMenuItem.PerformClick()
+                           main.exitMenu.PerformClick()
                        End Sub)
 
         Assert.Equal(New Drawing.Size(700, 560), sizeAtStart)
@@ -43,15 +43,15 @@ Public Class MainWindowTests
         End Using
 
         Ui.WithProgram(Sub(main)
-                           main.MainTabs.SelectedIndex = 1
-                           main.GetStatusLabel.Text = "sample"
+                           main.tabControl.SelectedIndex = 1
+                           main.processorALabel.Text = "sample"
                            Flag("HasResultA").SetValue(main, True)
                            Ui.Answers.Enqueue(Ui.FileAnswer(archive))
-                           main.GetActionMenuItem.PerformClick()
+                           main.openResultAMenu.PerformClick()
 
-                           Assert.Equal(0, main.MainTabs.SelectedIndex)
+                           Assert.Equal(0, main.tabControl.SelectedIndex)
                            Assert.Equal(2, Ui.Messages.Count)
-                           Assert.Equal(String.Empty, main.GetStatusLabel.Text)
+                           Assert.Equal(String.Empty, main.processorALabel.Text)
                            Assert.False(CBool(Flag("HasResultA").GetValue(main)))
                        End Sub)
     End Sub
@@ -59,12 +59,12 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AFileDroppedOnTheListOpensIntoTheSelectedTabsSlot()
         Ui.WithProgram(Sub(main)
-                           main.MainTabs.SelectedIndex = 1
+                           main.tabControl.SelectedIndex = 1
                            Flag("HasResultA").SetValue(main, True)
                            Flag("HasResultB").SetValue(main, True)
                            ' Not an archive: the loader's own error message alone.
                            Dim data As New DataObject(DataFormats.FileDrop, New String() {Path.GetTempFileName()})
-                           Ui.Raise(main.GetModelList, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                           Ui.Raise(main.resultsList, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
 
                            Assert.Equal(1, Ui.Messages.Count)
                            Assert.True(CBool(Flag("HasResultA").GetValue(main)))
@@ -75,13 +75,13 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ClosingResultBClearsOnlyThatSlot()
         Ui.WithProgram(Sub(main)
-                           main.GetStatusLabel.Text = "result A"
-                           main.LightLabel.Text = "result B"
+                           main.processorALabel.Text = "result A"
+                           main.processorBLabel.Text = "result B"
                            Flag("HasResultB").SetValue(main, True)
-                           main.GetUndoMenuItem.PerformClick()
+                           main.closeResultBMenu.PerformClick()
 
-                           Assert.Equal(String.Empty, main.LightLabel.Text)
-                           Assert.Equal("result A", main.GetStatusLabel.Text)
+                           Assert.Equal(String.Empty, main.processorBLabel.Text)
+                           Assert.Equal("result A", main.processorALabel.Text)
                            Assert.False(CBool(Flag("HasResultB").GetValue(main)))
                        End Sub)
     End Sub
@@ -94,13 +94,13 @@ Public Class MainWindowTests
                            main.Settings.ExportBenchmarkSettings = False
                            main.Settings.ExportEmptyFields = True
                            Ui.Answers.Enqueue(Ui.FileAnswer(resultFile))
-                           main.GetAboutMenuItem.PerformClick()
+                           main.exportResultAMenu.PerformClick()
 
                            main.Settings.ExportSystemInformation = False
                            main.Settings.ExportBenchmarkSettings = True
                            main.Settings.ExportEmptyFields = False
                            Ui.Answers.Enqueue(Ui.FileAnswer(comparisonFile))
-                           main.MenuItemFour.PerformClick()
+                           main.contextExportResultComparisonMenu.PerformClick()
                        End Sub)
 
         Dim result As String = File.ReadAllText(resultFile)
@@ -119,8 +119,8 @@ Public Class MainWindowTests
     Public Sub TheTestMenuShowsTheWindowAndColumnSizes()
         Dim expected As String = String.Empty
         Ui.WithProgram(Sub(main)
-                           main.FileMenuItem.PerformClick()
-                           main.GetPrintMenuItem.PerformClick()
+                           main.mainWindowSizeMenu.PerformClick()
+                           main.listViewColumnSizesMenu.PerformClick()
                            expected = main.Size.ToString
                        End Sub)
         Assert.Equal(New String() {expected, "135120120130"}, Ui.Messages.ToArray())

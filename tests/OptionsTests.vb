@@ -12,7 +12,7 @@ Public Class OptionsTests
                                                           dialog.ExportSystemInfoCheckBox.Checked = False
                                                           dialog.OkButton.PerformClick()
                                                       End Sub))
-                           main.GetContextExitMenuItem.PerformClick()
+                           main.optionsMenu.PerformClick()
                            Assert.False(main.Settings.ExportSystemInformation)
 
                            Ui.Answers.Enqueue(Options(Sub(dialog)
@@ -20,7 +20,7 @@ Public Class OptionsTests
                                                           dialog.ExportSystemInfoCheckBox.Checked = True
                                                           dialog.CancelOptionsButton.PerformClick()
                                                       End Sub))
-                           main.GetContextExitMenuItem.PerformClick()
+                           main.optionsMenu.PerformClick()
                            Assert.False(main.Settings.ExportSystemInformation)
                        End Sub)
         XmlSettings.Load(saved)
@@ -39,7 +39,7 @@ Public Class OptionsTests
                                                           restored = dialog.CheckUpdatesCheckBox.Checked AndAlso Not dialog.ExportEmptyFieldsCheckBox.Checked
                                                           dialog.CancelOptionsButton.PerformClick()
                                                       End Sub))
-                           main.GetContextExitMenuItem.PerformClick()
+                           main.optionsMenu.PerformClick()
                        End Sub)
         Assert.True(restored)
     End Sub
@@ -53,7 +53,7 @@ Public Class OptionsTests
                                                           Ui.Raise(dialog.ClearIgnoredLabel, "OnClick", EventArgs.Empty)
                                                           dialog.CancelOptionsButton.PerformClick()
                                                       End Sub))
-                           main.GetContextExitMenuItem.PerformClick()
+                           main.optionsMenu.PerformClick()
                            Assert.Equal("Ignored update versions cleared.", Ui.Messages(0))
                        End Sub)
         XmlSettings.Load(saved)
@@ -64,13 +64,13 @@ Public Class OptionsTests
     <Fact>
     Public Sub AForcedUpdateCheckDisablesTheHelpItemUntilItEnds()
         Ui.WithProgram(Sub(main)
-                           Ui.WaitFor(Function() main.mnuHelpCheckUpdates.Enabled)
+                           Ui.WaitFor(Function() main.checkUpdateMenu.Enabled)
                            ' As an earlier check that found this version current leaves it.
                            GetType(frmUpdater).GetField("blnUpgraderOK", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, True)
-                           main.MenuItemSix.PerformClick()
-                           Assert.False(main.mnuHelpCheckUpdates.Enabled)
-                           Assert.False(ThreeD06_Viewer.My.MyProject.Forms.frmOptions.tsbCheckForUpdates.Enabled)
-                           Ui.WaitFor(Function() main.mnuHelpCheckUpdates.Enabled)
+                           main.checkUpdateMenu.PerformClick()
+                           Assert.False(main.checkUpdateMenu.Enabled)
+                           Assert.False(ThreeD06_Viewer.My.MyProject.Forms.frmOptions.CheckUpdateLabel.Enabled)
+                           Ui.WaitFor(Function() main.checkUpdateMenu.Enabled)
                            ' "No update information", not "the latest version of 3D06 Viewer".
                            Assert.Equal(New String() {String.Empty}, Ui.Messages.ToArray())
                        End Sub)
@@ -78,7 +78,7 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub AboutNamesTheVersion()
-        Ui.WithProgram(Sub(main) main.MenuItemTwo.PerformClick())
+        Ui.WithProgram(Sub(main) main.aboutMenu.PerformClick())
         Assert.Equal("3D06 Viewer 1.0.0.0", Ui.Messages(0))
     End Sub
 
