@@ -31,7 +31,7 @@ Partial Public Class frmMain
             ResetControls(Me._currentResultSet)
 
             ' show the source filename.
-            Me.SourceTextBox.Text = DebugFile
+            Me.ResultFileTextBox.Text = DebugFile
 
             ' create the temp dir if not present.
             If Not Directory.Exists(_tempPath) Then
@@ -98,7 +98,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub BindControls(ByVal Target As ResultSet)
 
-        Me.SourceTextBox = _
+        Me.ResultFileTextBox = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.resultFileATextBox, _
@@ -112,126 +112,126 @@ Partial Public Class frmMain
                      1, _
                      2))
 
-        Me.SummaryLabel = _
+        Me.MotherboardLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
                       Me.motherboardALabel, _
                       Me.motherboardBLabel), _
                       Label)
 
-        Me.TypeLabel = _
+        Me.ProcessorLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
                       Me.processorALabel, _
                       Me.processorBLabel), _
                       Label)
 
-        Me.DescriptionLabel = _
+        Me.VideoCardLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
                       Me.videoCardALabel, _
                       Me.videoCardBLabel), _
                       Label)
 
-        Me.DimensionsLabel = _
+        Me.OperatingSystemLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
                       Me.operatingSystemALabel, _
                       Me.operatingSystemBLabel), _
                       Label)
 
-        Me.WeightLabel = _
+        Me.MemoryLabel = _
             CType(IIf(Target = _
                       ResultSet.ResultA, _
                       Me.memoryALabel, _
                       Me.memoryBLabel), _
                       Label)
 
-        Me.CountLabel = _
+        Me.ProcessCountLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.processCountALabel, _
                   Me.processCountBLabel), _
                   Label)
 
-        Me.FrequencyLabel = _
+        Me.ResolutionLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.resolutionALabel, _
                   Me.resolutionBLabel), _
                   Label)
 
-        Me.VoltageLabel = _
+        Me.AntiAliasingLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.antiAliasingALabel, _
                   Me.antiAliasingBLabel), _
                   Label)
 
-        Me.CurrentLabel = _
+        Me.TextureFilteringLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.textureFilteringALabel, _
                   Me.textureFilteringBLabel), _
                   Label)
 
-        Me.PowerLabel = _
+        Me.VsProfileLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.vsProfileALabel, _
                   Me.vsProfileBLabel), _
                   Label)
 
-        Me.EfficiencyLabel = _
+        Me.PsProfileLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.psProfileALabel, _
                   Me.psProfileBLabel), _
                   Label)
 
-        Me.NoiseLabel = _
+        Me.FixedFramerateLabel = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.fixedFramerateALabel, _
                   Me.fixedFramerateBLabel), _
                   Label)
 
-        Me.FeatureOneCheck = _
+        Me.ForceFullPrecisionCheckBox = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.forceFullPrecisionACheckBox, _
                   Me.forceFullPrecisionBCheckBox), _
                   CheckBox)
 
-        Me.FeatureTwoCheck = _
+        Me.DisableHWShadowMappingCheckBox = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.disableHWShadowMappingACheckBox, _
                   Me.disableHWShadowMappingBCheckBox), _
                   CheckBox)
 
-        Me.FeatureThreeCheck = _
+        Me.DisablePostProcessingCheckBox = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.disablePostProcessingACheckBox, _
                   Me.disablePostProcessingBCheckBox), _
                   CheckBox)
 
-        Me.FeatureFourCheck = _
+        Me.ForceSoftwareVertexShaderCheckBox = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.forceSoftwareVertexShaderACheckBox, _
                   Me.forceSoftwareVertexShaderBCheckBox), _
                   CheckBox)
 
-        Me.FeatureFiveCheck = _
+        Me.ColorMipmapsCheckBox = _
             CType(IIf(Target = _
                 ResultSet.ResultA, _
                 Me.colorMipmapsACheckBox, _
                 Me.colorMipmapsBCheckBox), _
                 CheckBox)
 
-        Me.FeatureSixCheck = _
+        Me.ForceSoftwareFPFilteringCheckBox = _
             CType(IIf(Target = _
                   ResultSet.ResultA, _
                   Me.forceSoftwareFPFilteringACheckBox, _
@@ -244,25 +244,25 @@ Partial Public Class frmMain
 
         BindControls(Target)
 
-        Me.SourceTextBox.Text = String.Empty
-        Me.SummaryLabel.Text = String.Empty
-        Me.TypeLabel.Text = String.Empty
-        Me.DescriptionLabel.Text = String.Empty
-        Me.DimensionsLabel.Text = String.Empty
-        Me.WeightLabel.Text = String.Empty
-        Me.CountLabel.Text = String.Empty
-        Me.FrequencyLabel.Text = String.Empty
-        Me.VoltageLabel.Text = String.Empty
-        Me.CurrentLabel.Text = String.Empty
-        Me.PowerLabel.Text = String.Empty
-        Me.EfficiencyLabel.Text = String.Empty
-        Me.NoiseLabel.Text = String.Empty
-        Me.FeatureOneCheck.Checked = False
-        Me.FeatureTwoCheck.Checked = False
-        Me.FeatureThreeCheck.Checked = False
-        Me.FeatureFourCheck.Checked = False
-        Me.FeatureFiveCheck.Checked = False
-        Me.FeatureSixCheck.Checked = False
+        Me.ResultFileTextBox.Text = String.Empty
+        Me.MotherboardLabel.Text = String.Empty
+        Me.ProcessorLabel.Text = String.Empty
+        Me.VideoCardLabel.Text = String.Empty
+        Me.OperatingSystemLabel.Text = String.Empty
+        Me.MemoryLabel.Text = String.Empty
+        Me.ProcessCountLabel.Text = String.Empty
+        Me.ResolutionLabel.Text = String.Empty
+        Me.AntiAliasingLabel.Text = String.Empty
+        Me.TextureFilteringLabel.Text = String.Empty
+        Me.VsProfileLabel.Text = String.Empty
+        Me.PsProfileLabel.Text = String.Empty
+        Me.FixedFramerateLabel.Text = String.Empty
+        Me.ForceFullPrecisionCheckBox.Checked = False
+        Me.DisableHWShadowMappingCheckBox.Checked = False
+        Me.DisablePostProcessingCheckBox.Checked = False
+        Me.ForceSoftwareVertexShaderCheckBox.Checked = False
+        Me.ColorMipmapsCheckBox.Checked = False
+        Me.ForceSoftwareFPFilteringCheckBox.Checked = False
 
         ' Every list item must have at least four sub-items. Column 3 is cleared for either slot,
         ' because a difference is meaningless once one side changes.
@@ -291,85 +291,85 @@ Partial Public Class frmMain
 
             ' Only the first row of each table is read. A missing table or an empty one throws,
             ' and the message below is shown before the rethrow.
-            Dim FileData As DataRow = _
+            Dim MotherboardRow As DataRow = _
                 dsData.Tables(ResourceStrings.vc(2145156179)).Rows(0)
 
-            Me.SummaryLabel.Text = _
-                CType(IIf(Not FileData(ResourceStrings.vc(2145156172)).ToString = String.Empty, _
-                          FileData(ResourceStrings.vc(2145156172)).ToString, String.Empty), _
+            Me.MotherboardLabel.Text = _
+                CType(IIf(Not MotherboardRow(ResourceStrings.vc(2145156172)).ToString = String.Empty, _
+                          MotherboardRow(ResourceStrings.vc(2145156172)).ToString, String.Empty), _
                           String)
 
-            Me.SummaryLabel.Text += _
-                IIf(Not FileData(ResourceStrings.vc(2145153977)).ToString = String.Empty, _
-                    ResourceStrings.vc(2145153965) & FileData(ResourceStrings.vc(2145153977)).ToString, _
+            Me.MotherboardLabel.Text += _
+                IIf(Not MotherboardRow(ResourceStrings.vc(2145153977)).ToString = String.Empty, _
+                    ResourceStrings.vc(2145153965) & MotherboardRow(ResourceStrings.vc(2145153977)).ToString, _
                     String.Empty)
 
-            Me.SummaryLabel.Text += _
-                IIf(Not FileData(ResourceStrings.vc(2145153948)).ToString = String.Empty, _
-                    ResourceStrings.vc(2145153934) & FileData(ResourceStrings.vc(2145153948)).ToString, _
+            Me.MotherboardLabel.Text += _
+                IIf(Not MotherboardRow(ResourceStrings.vc(2145153948)).ToString = String.Empty, _
+                    ResourceStrings.vc(2145153934) & MotherboardRow(ResourceStrings.vc(2145153948)).ToString, _
                     String.Empty)
 
-            Me.SummaryLabel.Text += _
-                IIf(Not FileData(ResourceStrings.vc(2145154043)).ToString = String.Empty, _
-                    ResourceStrings.vc(2145154024) & FileData(ResourceStrings.vc(2145154043)).ToString, _
+            Me.MotherboardLabel.Text += _
+                IIf(Not MotherboardRow(ResourceStrings.vc(2145154043)).ToString = String.Empty, _
+                    ResourceStrings.vc(2145154024) & MotherboardRow(ResourceStrings.vc(2145154043)).ToString, _
                     String.Empty)
 
-            Me.SummaryLabel.Text += _
-                IIf(Not FileData(ResourceStrings.vc(2145153984)).ToString = String.Empty, _
-                    ResourceStrings.vc(2145153848) & FileData(ResourceStrings.vc(2145153984)).ToString, _
+            Me.MotherboardLabel.Text += _
+                IIf(Not MotherboardRow(ResourceStrings.vc(2145153984)).ToString = String.Empty, _
+                    ResourceStrings.vc(2145153848) & MotherboardRow(ResourceStrings.vc(2145153984)).ToString, _
                     String.Empty)
 
             ' Trimming spaces, then '|', then spaces again removes a separator left at either end
             ' when an edge field is empty, e.g. "| B | C " becomes "B | C".
-            Me.SummaryLabel.Text = Me.SummaryLabel.Text.Trim
-            Me.SummaryLabel.Text = Me.SummaryLabel.Text.Trim("|"c)
-            Me.SummaryLabel.Text = Me.SummaryLabel.Text.Trim
+            Me.MotherboardLabel.Text = Me.MotherboardLabel.Text.Trim
+            Me.MotherboardLabel.Text = Me.MotherboardLabel.Text.Trim("|"c)
+            Me.MotherboardLabel.Text = Me.MotherboardLabel.Text.Trim
 
-            FileData = Nothing
+            MotherboardRow = Nothing
 
-            Me.TypeLabel.Text = _
+            Me.ProcessorLabel.Text = _
                 CStr(dsData.Tables(ResourceStrings.vc(2145153811)).Rows(0)(ResourceStrings.vc(2145153909)))
 
-            Me.DescriptionLabel.Text = _
+            Me.VideoCardLabel.Text = _
                 CStr(dsData.Tables(ResourceStrings.vc(2145153912)).Rows(0)(ResourceStrings.vc(2145153875)))
 
-            Dim HeaderRow As DataRow = dsData.Tables(ResourceStrings.vc(2145153857)).Rows(0)
+            Dim OperatingSystemRow As DataRow = dsData.Tables(ResourceStrings.vc(2145153857)).Rows(0)
 
-            Me.DimensionsLabel.Text = _
-                CStr(HeaderRow(ResourceStrings.vc(2145153701)) & ResourceStrings.vc(2145153706) & _
-                     HeaderRow(ResourceStrings.vc(2145153682)) & ResourceStrings.vc(2145157024) & _
-                     HeaderRow(ResourceStrings.vc(2145153948)) & ResourceStrings.vc(2145153672))
+            Me.OperatingSystemLabel.Text = _
+                CStr(OperatingSystemRow(ResourceStrings.vc(2145153701)) & ResourceStrings.vc(2145153706) & _
+                     OperatingSystemRow(ResourceStrings.vc(2145153682)) & ResourceStrings.vc(2145157024) & _
+                     OperatingSystemRow(ResourceStrings.vc(2145153948)) & ResourceStrings.vc(2145153672))
 
-            HeaderRow = Nothing
+            OperatingSystemRow = Nothing
 
-            Dim BlockA As DataRow = dsData.Tables(ResourceStrings.vc(2145153776)).Rows(0)
+            Dim MemoryRow As DataRow = dsData.Tables(ResourceStrings.vc(2145153776)).Rows(0)
 
             ' The text is trimmed of spaces, converted, scaled by 1024 and rounded to a whole
             ' number. Example: "0.5000" becomes 0.5 * 1024 = 512, "10" 10240 and "0" 0.
-            Me.WeightLabel.Text = _
-                CStr(Math.Round(CSng(BlockA.GetChildRows(ResourceStrings.vc(2145153774))(0). _
+            Me.MemoryLabel.Text = _
+                CStr(Math.Round(CSng(MemoryRow.GetChildRows(ResourceStrings.vc(2145153774))(0). _
                 GetChildRows(ResourceStrings.vc(2145153590))(0)(ResourceStrings.vc(2145153566)).ToString. _
                 Trim) * 1024, 0)) & ResourceStrings.vc(2145153655)
 
-            BlockA = Nothing
+            MemoryRow = Nothing
 
             ' This table is optional. Without it the label keeps only the scaled value.
             If dsData.Tables.Contains(ResourceStrings.vc(2145153661)) Then
 
-                Dim PropertyA As DataRow = dsData.Tables(ResourceStrings.vc(2145153661)).Rows(0)
+                Dim MemoryDetailsRow As DataRow = dsData.Tables(ResourceStrings.vc(2145153661)).Rows(0)
 
-                Me.WeightLabel.Text += _
-                    ResourceStrings.vc(2145153642) & PropertyA(ResourceStrings.vc(2145153606)).ToString.Trim & _
-                    ResourceStrings.vc(2145153460) & PropertyA(ResourceStrings.vc(2145153465)) & _
-                    ResourceStrings.vc(2145153431) & PropertyA(ResourceStrings.vc(2145153437)).ToString.Trim & _
+                Me.MemoryLabel.Text += _
+                    ResourceStrings.vc(2145153642) & MemoryDetailsRow(ResourceStrings.vc(2145153606)).ToString.Trim & _
+                    ResourceStrings.vc(2145153460) & MemoryDetailsRow(ResourceStrings.vc(2145153465)) & _
+                    ResourceStrings.vc(2145153431) & MemoryDetailsRow(ResourceStrings.vc(2145153437)).ToString.Trim & _
                     ResourceStrings.vc(2145153524)
 
-                PropertyA = Nothing
+                MemoryDetailsRow = Nothing
 
             End If
 
             ' The count shown is the number of rows in the table, not a value read from the file.
-            Me.CountLabel.Text = _
+            Me.ProcessCountLabel.Text = _
                 CStr(dsData.Tables(ResourceStrings.vc(2145153508)).Rows.Count)
 
         Catch e As Exception
@@ -386,146 +386,146 @@ Partial Public Class frmMain
             Dim dsData As New DataSet
             dsData.ReadXml(path_ListXml)
 
-            Dim BlockB As DataTable = dsData.Tables(ResourceStrings.vc(2145153297))
+            Dim ScoresTable As DataTable = dsData.Tables(ResourceStrings.vc(2145153297))
 
             Dim RowCount As Integer = 0
-            Dim ItemRow As ListViewItem = Nothing
+            Dim ScoreItem As ListViewItem = Nothing
 
             ' Rows are matched to list items by position, not by key. The list must already hold
             ' at least as many items as the table has rows, or Items(RowCount) throws.
-            For Each ChildRow As DataRow In BlockB.Rows
+            For Each ScoreRow As DataRow In ScoresTable.Rows
 
-                ItemRow = Me.resultsList.Items(RowCount)
-                ItemRow.SubItems(ValueColumn).Text = _
+                ScoreItem = Me.resultsList.Items(RowCount)
+                ScoreItem.SubItems(ValueColumn).Text = _
                     FormatValue( _
-                    ChildRow(ResourceStrings.vc(2145153295)).ToString, _
-                    CStr(ChildRow(ResourceStrings.vc(2145153400))))
+                    ScoreRow(ResourceStrings.vc(2145153295)).ToString, _
+                    CStr(ScoreRow(ResourceStrings.vc(2145153400))))
 
                 RowCount += 1
 
             Next
 
-            BlockB = Nothing
+            ScoresTable = Nothing
 
-            Dim BlockC As DataTable = _
+            Dim MarkerTable As DataTable = _
                 dsData.Tables(ResourceStrings.vc(2145153389))
 
-            Dim LevelData As DataRow = Nothing
+            Dim MarkerRow As DataRow = Nothing
 
             ' Markers and their values sit in consecutive rows: a value is read one row after its
             ' marker, and some markers also read three rows after. A marker near the end of the
             ' table without those following rows throws and aborts the load.
-            For YCoordOffset As Integer = 0 To BlockC.Rows.Count - 1
+            For RowIndex As Integer = 0 To MarkerTable.Rows.Count - 1
 
-                LevelData = BlockC.Rows(YCoordOffset)
+                MarkerRow = MarkerTable.Rows(RowIndex)
 
-                Select Case LevelData(ResourceStrings.vc(2145153373)).ToString
+                Select Case MarkerRow(ResourceStrings.vc(2145153373)).ToString
 
                     Case ResourceStrings.vc(2145153357)
-                        Me.TypeLabel.Text &= _
+                        Me.ProcessorLabel.Text &= _
                             ResourceStrings.vc(2145153189) & _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString
 
                     Case ResourceStrings.vc(2145153195)
 
-                        If Not BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString = _
+                        If Not MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString = _
                             ResourceStrings.vc(2145153164) Then
 
-                            Me.DescriptionLabel.Text &= _
+                            Me.VideoCardLabel.Text &= _
                                 ResourceStrings.vc(2145153189) & _
-                                BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString
+                                MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString
 
                         End If
 
                     Case ResourceStrings.vc(2145153264)
 
-                        If Not BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString = _
+                        If Not MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString = _
                             ResourceStrings.vc(2145153164) Then
 
-                            Me.DescriptionLabel.Text &= _
+                            Me.VideoCardLabel.Text &= _
                                 ResourceStrings.vc(2145153233) & _
-                                BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString
+                                MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString
 
                         End If
 
                     Case ResourceStrings.vc(2145153230)
-                        Me.FrequencyLabel.Text = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString & _
+                        Me.ResolutionLabel.Text = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString & _
                             ResourceStrings.vc(2145153074) & _
-                            BlockC.Rows(YCoordOffset + 3)(ResourceStrings.vc(2145153373)).ToString
+                            MarkerTable.Rows(RowIndex + 3)(ResourceStrings.vc(2145153373)).ToString
 
                     Case ResourceStrings.vc(2145153082)
 
-                        Me.VoltageLabel.Text = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString
+                        Me.AntiAliasingLabel.Text = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString
 
                         ' The value must be non-empty, because Text(0) on an empty string throws.
                         ' The second part is appended only when the value starts with a digit.
-                        If IsNumeric(Me.VoltageLabel.Text(0)) Then
+                        If IsNumeric(Me.AntiAliasingLabel.Text(0)) Then
 
-                            Me.VoltageLabel.Text &= _
+                            Me.AntiAliasingLabel.Text &= _
                                 ResourceStrings.vc(2145153046) & _
-                                BlockC.Rows(YCoordOffset + 3)(ResourceStrings.vc(2145153373)).ToString
+                                MarkerTable.Rows(RowIndex + 3)(ResourceStrings.vc(2145153373)).ToString
 
                         End If
 
                     Case ResourceStrings.vc(2145153028)
 
-                        Me.CurrentLabel.Text = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString
+                        Me.TextureFilteringLabel.Text = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString
 
-                        If Me.CurrentLabel.Text = ResourceStrings.vc(2145153148) Then
+                        If Me.TextureFilteringLabel.Text = ResourceStrings.vc(2145153148) Then
 
-                            Me.CurrentLabel.Text &= _
+                            Me.TextureFilteringLabel.Text &= _
                                 ResourceStrings.vc(2145153706) & _
-                                BlockC.Rows(YCoordOffset + 3)(ResourceStrings.vc(2145153373)).ToString & _
+                                MarkerTable.Rows(RowIndex + 3)(ResourceStrings.vc(2145153373)).ToString & _
                                 ResourceStrings.vc(2145153074)
 
                         End If
 
                     Case ResourceStrings.vc(2145153130)
-                        Me.PowerLabel.Text = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString
+                        Me.VsProfileLabel.Text = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString
 
                     Case ResourceStrings.vc(2145153113)
-                        Me.EfficiencyLabel.Text = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString
+                        Me.PsProfileLabel.Text = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString
 
                     Case ResourceStrings.vc(2145153096)
-                        Me.NoiseLabel.Text = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString
+                        Me.FixedFramerateLabel.Text = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString
 
                     ' The box is checked only on an exact, case-sensitive match with the expected
                     ' string. Anything else, including an absent marker, leaves it unchecked after
                     ' the reset.
                     Case ResourceStrings.vc(2145150237)
-                        Me.FeatureOneCheck.Checked = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString = _
+                        Me.ForceFullPrecisionCheckBox.Checked = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString = _
                             ResourceStrings.vc(2145154978)
 
                     Case ResourceStrings.vc(2145150426)
-                        Me.FeatureTwoCheck.Checked = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString = _
+                        Me.DisableHWShadowMappingCheckBox.Checked = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString = _
                             ResourceStrings.vc(2145154978)
 
                     Case ResourceStrings.vc(2145150361)
-                        Me.FeatureThreeCheck.Checked = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString = _
+                        Me.DisablePostProcessingCheckBox.Checked = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString = _
                             ResourceStrings.vc(2145154978)
 
                     Case ResourceStrings.vc(2145150556)
-                        Me.FeatureFourCheck.Checked = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString = _
+                        Me.ForceSoftwareVertexShaderCheckBox.Checked = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString = _
                             ResourceStrings.vc(2145154978)
 
                     Case ResourceStrings.vc(2145150468)
-                        Me.FeatureFiveCheck.Checked = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString = _
+                        Me.ColorMipmapsCheckBox.Checked = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString = _
                             ResourceStrings.vc(2145154978)
 
                     Case ResourceStrings.vc(2145150669)
-                        Me.FeatureSixCheck.Checked = _
-                            BlockC.Rows(YCoordOffset + 1)(ResourceStrings.vc(2145153373)).ToString = _
+                        Me.ForceSoftwareFPFilteringCheckBox.Checked = _
+                            MarkerTable.Rows(RowIndex + 1)(ResourceStrings.vc(2145153373)).ToString = _
                             ResourceStrings.vc(2145154978)
 
                 End Select
@@ -594,14 +594,14 @@ Partial Public Class frmMain
         Dim amount_B As String = _
             String.Empty
 
-        Dim clr As Double = _
+        Dim PercentChange As Double = _
             0
 
-        For Each Struct As ListViewItem In _
+        For Each Item As ListViewItem In _
             Me.resultsList.Items
 
-            amount_A = Struct.SubItems(1).Text
-            amount_B = Struct.SubItems(2).Text
+            amount_A = Item.SubItems(1).Text
+            amount_B = Item.SubItems(2).Text
 
             ' Rows where either side holds the placeholder are skipped. FormatValue writes the
             ' placeholder for zero or negative values, so those rows never reach the division.
@@ -622,17 +622,17 @@ Partial Public Class frmMain
                 ' The values are parsed back from the displayed text, not the raw XML, so the
                 ' result is only as precise as FormatValue's number format. Example: A = 200, B =
                 ' 250 gives (250 - 200) / 200 * 100 = 25.
-                clr = Math.Round(((CDbl(amount_B) - CDbl(amount_A)) / CDbl(amount_A)) * 100, 2)
+                PercentChange = Math.Round(((CDbl(amount_B) - CDbl(amount_A)) / CDbl(amount_A)) * 100, 2)
 
-                Struct.SubItems(3).Text = _
+                Item.SubItems(3).Text = _
                     Format(CDbl(amount_B) - CDbl(amount_A), ResourceStrings.vc(2145154872))
 
-                Struct.SubItems(3).Text &= _
-                    ResourceStrings.vc(2145157024) & CStr(clr) & ResourceStrings.vc(2145154844)
+                Item.SubItems(3).Text &= _
+                    ResourceStrings.vc(2145157024) & CStr(PercentChange) & ResourceStrings.vc(2145154844)
 
                 ' Only a strictly positive change gets this prefix. A zero change gets none.
-                If clr > 0 Then
-                    Struct.SubItems(3).Text = ResourceStrings.vc(2145154819) & Struct.SubItems(3).Text
+                If PercentChange > 0 Then
+                    Item.SubItems(3).Text = ResourceStrings.vc(2145154819) & Item.SubItems(3).Text
                 End If
 
             End If

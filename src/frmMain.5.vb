@@ -6,13 +6,13 @@ Imports System.Text
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-#Region ""
+#Region "Export"
 
     ''' <summary>
     ''' Exports one result to a text file. The result is bound to the shared controls first, and the
     ''' sections the settings allow are written from them.
     ''' </summary>
-    Private Sub ExportResults(ByVal e As ResultSet)
+    Private Sub ExportResults(ByVal Target As ResultSet)
         Try
             Me.Cursor = Cursors.WaitCursor
 
@@ -20,22 +20,22 @@ Partial Public Class frmMain
             With sfd
                 .Filter = ResourceStrings.vc(2145154827)
                 ' Every value other than ResultA goes to the second tab.
-                Select Case e
+                Select Case Target
                     Case ResultSet.ResultA
                         .Title = ResourceStrings.vc(2145154925)
-                        tabControl().SelectedIndex = 0
+                        tabControl.SelectedIndex = ResultSet.ResultA
                     Case Else
                         .Title = ResourceStrings.vc(2145154887)
-                        tabControl().SelectedIndex = 1
+                        tabControl.SelectedIndex = ResultSet.ResultB
                 End Select
                 ' The chosen set is kept so later code knows which result the controls show.
-                _currentResultSet = e
-                ' Controls are bound before SourceTextBox is read, so the suggested folder and
+                _currentResultSet = Target
+                ' Controls are bound before ResultFileTextBox is read, so the suggested folder and
                 ' file name come from the chosen result's source file.
                 BindControls(_currentResultSet)
-                If IO.File.Exists(SourceTextBox.Text) Then
-                    .InitialDirectory = IO.Path.GetDirectoryName(SourceTextBox.Text)
-                    .FileName = IO.Path.GetFileNameWithoutExtension(SourceTextBox.Text) & ResourceStrings.vc(2145154737)
+                If IO.File.Exists(ResultFileTextBox.Text) Then
+                    .InitialDirectory = IO.Path.GetDirectoryName(ResultFileTextBox.Text)
+                    .FileName = IO.Path.GetFileNameWithoutExtension(ResultFileTextBox.Text) & ResourceStrings.vc(2145154737)
                 End If
                 ' Leaving here on cancel still runs the Finally block, which resets the cursor.
                 If .ShowDialog <> DialogResult.OK Then Exit Sub
@@ -49,34 +49,34 @@ Partial Public Class frmMain
                 ' Labels are padded to 32 characters to line up the value column. A 9-character
                 ' label gets 23 spaces, but a label longer than 32 characters is not cut and
                 ' shifts its value right.
-                lines &= motherboardTitleLabel.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= videoCardTitleLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= processorTitleLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= memoryTitleLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= operatingSystemTitleLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= processCountTitleLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= motherboardTitleLabel.Text.PadRight(32) & MotherboardLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= videoCardTitleLabel.Text.PadRight(32) & VideoCardLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processorTitleLabel.Text.PadRight(32) & ProcessorLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= memoryTitleLabel.Text.PadRight(32) & MemoryLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= operatingSystemTitleLabel.Text.PadRight(32) & OperatingSystemLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processCountTitleLabel.Text.PadRight(32) & ProcessCountLabel.Text & ResourceStrings.vc(2145155367)
                 lines &= ResourceStrings.vc(2145155367)
             End If
 
             If Settings.ExportBenchmarkSettings = True Then
                 lines &= ResourceStrings.vc(2145154785)
-                lines &= resolutionTitleLabel.Text.PadRight(32) & FrequencyLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= antiAliasingTitleLabel.Text.PadRight(32) & VoltageLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= textureFilteringTitleLabel.Text.PadRight(32) & CurrentLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= vsProfileTitleLabel.Text.PadRight(32) & PowerLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= psProfileTitleLabel.Text.PadRight(32) & EfficiencyLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= fixedFramerateTitleLabel.Text.PadRight(32) & NoiseLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= (FeatureOneCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureOneCheck.Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureTwoCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureTwoCheck.Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureThreeCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureThreeCheck.Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureFourCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFourCheck.Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureFiveCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFiveCheck.Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureSixCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureSixCheck.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= resolutionTitleLabel.Text.PadRight(32) & ResolutionLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= antiAliasingTitleLabel.Text.PadRight(32) & AntiAliasingLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= textureFilteringTitleLabel.Text.PadRight(32) & TextureFilteringLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= vsProfileTitleLabel.Text.PadRight(32) & VsProfileLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= psProfileTitleLabel.Text.PadRight(32) & PsProfileLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= fixedFramerateTitleLabel.Text.PadRight(32) & FixedFramerateLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= (ForceFullPrecisionCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & ForceFullPrecisionCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (DisableHWShadowMappingCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & DisableHWShadowMappingCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (DisablePostProcessingCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & DisablePostProcessingCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (ForceSoftwareVertexShaderCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & ForceSoftwareVertexShaderCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (ColorMipmapsCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & ColorMipmapsCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (ForceSoftwareFPFilteringCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & ForceSoftwareFPFilteringCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
                 lines &= ResourceStrings.vc(2145155367)
             End If
 
             Dim hasValues As Boolean = False
-            For Each lvg As ListViewGroup In resultsList().Groups
+            For Each lvg As ListViewGroup In resultsList.Groups
                 ' The flag is reset for every group, so each group is judged only on its own
                 ' items.
                 hasValues = False
@@ -126,9 +126,9 @@ Partial Public Class frmMain
                 ' The suggested name joins the ResultA source name and the output file name, so
                 ' ResultA must be bound first.
                 BindControls(ResultSet.ResultA)
-                If IO.File.Exists(SourceTextBox.Text) Then
-                    .InitialDirectory = IO.Path.GetDirectoryName(SourceTextBox.Text)
-                    .FileName = IO.Path.GetFileNameWithoutExtension(SourceTextBox.Text) & ResourceStrings.vc(2145154470) & IO.Path.GetFileNameWithoutExtension(resultFileBTextBox().Text) & ResourceStrings.vc(2145154737)
+                If IO.File.Exists(ResultFileTextBox.Text) Then
+                    .InitialDirectory = IO.Path.GetDirectoryName(ResultFileTextBox.Text)
+                    .FileName = IO.Path.GetFileNameWithoutExtension(ResultFileTextBox.Text) & ResourceStrings.vc(2145154470) & IO.Path.GetFileNameWithoutExtension(resultFileBTextBox.Text) & ResourceStrings.vc(2145154737)
                 End If
                 If .ShowDialog <> DialogResult.OK Then Exit Sub
                 Me.Cursor = Cursors.WaitCursor
@@ -142,22 +142,22 @@ Partial Public Class frmMain
                 ' bound.
                 BindControls(ResultSet.ResultA)
                 lines &= ResourceStrings.vc(2145154553).PadRight(32) & ResourceStrings.vc(2145154526)
-                lines &= motherboardTitleLabel.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= videoCardTitleLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= processorTitleLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= memoryTitleLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= operatingSystemTitleLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= processCountTitleLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= motherboardTitleLabel.Text.PadRight(32) & MotherboardLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= videoCardTitleLabel.Text.PadRight(32) & VideoCardLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processorTitleLabel.Text.PadRight(32) & ProcessorLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= memoryTitleLabel.Text.PadRight(32) & MemoryLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= operatingSystemTitleLabel.Text.PadRight(32) & OperatingSystemLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processCountTitleLabel.Text.PadRight(32) & ProcessCountLabel.Text & ResourceStrings.vc(2145155367)
                 lines &= ResourceStrings.vc(2145155367)
 
                 BindControls(ResultSet.ResultB)
                 lines &= ResourceStrings.vc(2145154553).PadRight(32) & ResourceStrings.vc(2145154507)
-                lines &= motherboardTitleLabel.Text.PadRight(32) & SummaryLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= videoCardTitleLabel().Text.PadRight(32) & DescriptionLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= processorTitleLabel().Text.PadRight(32) & TypeLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= memoryTitleLabel().Text.PadRight(32) & WeightLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= operatingSystemTitleLabel().Text.PadRight(32) & DimensionsLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= processCountTitleLabel().Text.PadRight(32) & CountLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= motherboardTitleLabel.Text.PadRight(32) & MotherboardLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= videoCardTitleLabel.Text.PadRight(32) & VideoCardLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processorTitleLabel.Text.PadRight(32) & ProcessorLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= memoryTitleLabel.Text.PadRight(32) & MemoryLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= operatingSystemTitleLabel.Text.PadRight(32) & OperatingSystemLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= processCountTitleLabel.Text.PadRight(32) & ProcessCountLabel.Text & ResourceStrings.vc(2145155367)
                 lines &= ResourceStrings.vc(2145155367)
             End If
 
@@ -167,24 +167,24 @@ Partial Public Class frmMain
                 ' set of labels and check boxes.
                 BindControls(ResultSet.ResultA)
                 lines &= ResourceStrings.vc(2145154360).PadRight(32) & ResourceStrings.vc(2145154333).PadRight(28) & ResourceStrings.vc(2145154507)
-                lines &= resolutionTitleLabel.Text.PadRight(32) & FrequencyLabel.Text.PadRight(28) & resolutionBLabel().Text & ResourceStrings.vc(2145155367)
-                lines &= antiAliasingTitleLabel.Text.PadRight(32) & VoltageLabel.Text.PadRight(28) & antiAliasingBLabel().Text & ResourceStrings.vc(2145155367)
-                lines &= textureFilteringTitleLabel.Text.PadRight(32) & CurrentLabel.Text.PadRight(28) & textureFilteringBLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= vsProfileTitleLabel.Text.PadRight(32) & PowerLabel.Text.PadRight(28) & vsProfileBLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= psProfileTitleLabel.Text.PadRight(32) & EfficiencyLabel.Text.PadRight(28) & psProfileBLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= fixedFramerateTitleLabel.Text.PadRight(32) & NoiseLabel.Text.PadRight(28) & fixedFramerateBLabel.Text & ResourceStrings.vc(2145155367)
-                lines &= (FeatureOneCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureOneCheck.Checked.ToString.PadRight(28) & forceFullPrecisionBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureTwoCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureTwoCheck.Checked.ToString.PadRight(28) & disableHWShadowMappingBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureThreeCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureThreeCheck.Checked.ToString.PadRight(28) & disablePostProcessingBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureFourCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFourCheck.Checked.ToString.PadRight(28) & forceSoftwareVertexShaderBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureFiveCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureFiveCheck.Checked.ToString.PadRight(28) & colorMipmapsBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
-                lines &= (FeatureSixCheck.Text & ResourceStrings.vc(2145154756)).PadRight(32) & FeatureSixCheck.Checked.ToString.PadRight(28) & forceSoftwareFPFilteringBCheckBox().Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= resolutionTitleLabel.Text.PadRight(32) & ResolutionLabel.Text.PadRight(28) & resolutionBLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= antiAliasingTitleLabel.Text.PadRight(32) & AntiAliasingLabel.Text.PadRight(28) & antiAliasingBLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= textureFilteringTitleLabel.Text.PadRight(32) & TextureFilteringLabel.Text.PadRight(28) & textureFilteringBLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= vsProfileTitleLabel.Text.PadRight(32) & VsProfileLabel.Text.PadRight(28) & vsProfileBLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= psProfileTitleLabel.Text.PadRight(32) & PsProfileLabel.Text.PadRight(28) & psProfileBLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= fixedFramerateTitleLabel.Text.PadRight(32) & FixedFramerateLabel.Text.PadRight(28) & fixedFramerateBLabel.Text & ResourceStrings.vc(2145155367)
+                lines &= (ForceFullPrecisionCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & ForceFullPrecisionCheckBox.Checked.ToString.PadRight(28) & forceFullPrecisionBCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (DisableHWShadowMappingCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & DisableHWShadowMappingCheckBox.Checked.ToString.PadRight(28) & disableHWShadowMappingBCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (DisablePostProcessingCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & DisablePostProcessingCheckBox.Checked.ToString.PadRight(28) & disablePostProcessingBCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (ForceSoftwareVertexShaderCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & ForceSoftwareVertexShaderCheckBox.Checked.ToString.PadRight(28) & forceSoftwareVertexShaderBCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (ColorMipmapsCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & ColorMipmapsCheckBox.Checked.ToString.PadRight(28) & colorMipmapsBCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
+                lines &= (ForceSoftwareFPFilteringCheckBox.Text & ResourceStrings.vc(2145154756)).PadRight(32) & ForceSoftwareFPFilteringCheckBox.Checked.ToString.PadRight(28) & forceSoftwareFPFilteringBCheckBox.Checked.ToString & ResourceStrings.vc(2145155367)
                 lines &= ResourceStrings.vc(2145155367)
             End If
 
             Dim hasValues As Boolean = False
             Dim hasHeader As Boolean = False
-            For Each lvg As ListViewGroup In resultsList().Groups
+            For Each lvg As ListViewGroup In resultsList.Groups
                 hasValues = False
                 For Each lvi As ListViewItem In lvg.Items
                     ' A row counts as having values if either column 1 or column 2 differs from
@@ -228,10 +228,10 @@ Partial Public Class frmMain
 
 #End Region
 
-#Region ""
+#Region "Test Menu"
 
     Private Sub ShowFormSize(ByVal sender As Object, ByVal e As EventArgs) Handles mainWindowSizeMenu.Click
-        Dim res As MsgBoxResult = MsgBox(Me.Size.ToString)
+        MsgBox(Me.Size.ToString)
     End Sub
 
     ''' <summary>
@@ -239,15 +239,13 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub ShowColumnWidths(ByVal sender As Object, ByVal e As EventArgs) Handles listViewColumnSizesMenu.Click
         Dim size(6) As String
-        For i As Integer = 0 To 0
-            size(i) = CStr(resultsList().Columns(i).Width)
-        Next
+        size(0) = CStr(resultsList.Columns(0).Width)
         size(1) = ResourceStrings.vc(2145155367)
-        size(2) = CStr(resultsList().Columns(1).Width)
+        size(2) = CStr(resultsList.Columns(1).Width)
         size(3) = ResourceStrings.vc(2145155367)
-        size(4) = CStr(resultsList().Columns(2).Width)
+        size(4) = CStr(resultsList.Columns(2).Width)
         size(5) = ResourceStrings.vc(2145155367)
-        size(6) = CStr(resultsList().Columns(3).Width)
+        size(6) = CStr(resultsList.Columns(3).Width)
         MsgBox(String.Concat(size))
     End Sub
 

@@ -66,29 +66,29 @@ Partial Public Class frmMain
     ''' </summary>
     Private HasResultA As Boolean = False
     Private HasResultB As Boolean = False
-    Private SourceTextBox As System.Windows.Forms.TextBox
+    Private ResultFileTextBox As System.Windows.Forms.TextBox
     ''' <summary>
     ''' List view columns are indexed from zero, so 1 selects the second column.
     ''' </summary>
     Private ValueColumn As Integer = 1
-    Private SummaryLabel As System.Windows.Forms.Label
-    Private TypeLabel As System.Windows.Forms.Label
-    Private DescriptionLabel As System.Windows.Forms.Label
-    Private DimensionsLabel As System.Windows.Forms.Label
-    Private WeightLabel As System.Windows.Forms.Label
-    Private CountLabel As System.Windows.Forms.Label
-    Private FrequencyLabel As System.Windows.Forms.Label
-    Private VoltageLabel As System.Windows.Forms.Label
-    Private CurrentLabel As System.Windows.Forms.Label
-    Private PowerLabel As System.Windows.Forms.Label
-    Private EfficiencyLabel As System.Windows.Forms.Label
-    Private NoiseLabel As System.Windows.Forms.Label
-    Private FeatureOneCheck As System.Windows.Forms.CheckBox
-    Private FeatureTwoCheck As System.Windows.Forms.CheckBox
-    Private FeatureThreeCheck As System.Windows.Forms.CheckBox
-    Private FeatureFourCheck As System.Windows.Forms.CheckBox
-    Private FeatureFiveCheck As System.Windows.Forms.CheckBox
-    Private FeatureSixCheck As System.Windows.Forms.CheckBox
+    Private MotherboardLabel As System.Windows.Forms.Label
+    Private ProcessorLabel As System.Windows.Forms.Label
+    Private VideoCardLabel As System.Windows.Forms.Label
+    Private OperatingSystemLabel As System.Windows.Forms.Label
+    Private MemoryLabel As System.Windows.Forms.Label
+    Private ProcessCountLabel As System.Windows.Forms.Label
+    Private ResolutionLabel As System.Windows.Forms.Label
+    Private AntiAliasingLabel As System.Windows.Forms.Label
+    Private TextureFilteringLabel As System.Windows.Forms.Label
+    Private VsProfileLabel As System.Windows.Forms.Label
+    Private PsProfileLabel As System.Windows.Forms.Label
+    Private FixedFramerateLabel As System.Windows.Forms.Label
+    Private ForceFullPrecisionCheckBox As System.Windows.Forms.CheckBox
+    Private DisableHWShadowMappingCheckBox As System.Windows.Forms.CheckBox
+    Private DisablePostProcessingCheckBox As System.Windows.Forms.CheckBox
+    Private ForceSoftwareVertexShaderCheckBox As System.Windows.Forms.CheckBox
+    Private ColorMipmapsCheckBox As System.Windows.Forms.CheckBox
+    Private ForceSoftwareFPFilteringCheckBox As System.Windows.Forms.CheckBox
     ''' <summary>
     ''' This is the zero Size until something assigns it, so it cannot be used as a real window size
     ''' before then.

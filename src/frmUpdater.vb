@@ -408,7 +408,7 @@ Checked:
             If IO.File.Exists(strNewFileSaveName) Then
                 Process.Start(ResourceStrings.GetString(2145140850), ResourceStrings.GetString(2145140847) & strNewFileSaveName & ResourceStrings.GetString(2145140865))
             Else
-                Dim Unused As MsgBoxResult = MsgBox(ResourceStrings.GetString(2145155311) & strNewFileSaveName, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+                MsgBox(ResourceStrings.GetString(2145155311) & strNewFileSaveName, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
             End If
         Catch exception As Exception
             MsgBox(ResourceStrings.GetString(2145140831) & exception.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
