@@ -2,33 +2,15 @@
 ''' Each delegate takes a sender and an args object. Paired Handler and DoneHandler delegates share
 ''' one args type.
 ''' </summary>
-Friend Delegate Sub ArchiveEventHandler(ByVal sender As Object, ByVal e As ArchiveEventArgs)
+Friend Delegate Sub ArchiveEventHandler(ByVal sender As Object, ByVal e As DirectoryEventArgs)
 
-Friend Delegate Sub FileEntryHandler(ByVal sender As Object, ByVal e As FileEntryEventArgs)
+Friend Delegate Sub FileEntryHandler(ByVal sender As Object, ByVal e As ScanEventArgs)
 
-Friend Delegate Sub FileEntryDoneHandler(ByVal sender As Object, ByVal e As FileEntryEventArgs)
+Friend Delegate Sub FileEntryDoneHandler(ByVal sender As Object, ByVal e As ScanEventArgs)
 
-Friend Delegate Sub ItemHandler(ByVal sender As Object, ByVal e As ItemEventArgs)
+Friend Delegate Sub ItemHandler(ByVal sender As Object, ByVal e As ProgressEventArgs)
 
-Friend Delegate Sub ChunkHandler(ByVal sender As Object, ByVal e As ChunkEventArgs)
+Friend Delegate Sub ChunkHandler(ByVal sender As Object, ByVal e As ScanFailureEventArgs)
 
-Friend Delegate Sub ChunkDoneHandler(ByVal sender As Object, ByVal e As ChunkEventArgs)
+Friend Delegate Sub ChunkDoneHandler(ByVal sender As Object, ByVal e As ScanFailureEventArgs)
 
-''' <summary>
-''' The args types that the delegates above take. Nothing reads a member of them.
-''' </summary>
-Friend Class ArchiveEventArgs
-    Inherits EventArgs
-End Class
-
-Friend Class FileEntryEventArgs
-    Inherits EventArgs
-End Class
-
-Friend Class ItemEventArgs
-    Inherits EventArgs
-End Class
-
-Friend Class ChunkEventArgs
-    Inherits EventArgs
-End Class

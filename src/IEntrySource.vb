@@ -5,22 +5,22 @@ Friend Interface IEntrySource
     ''' <summary>
     '''   Opens an entry for a file given its name.
     ''' </summary>
-    Function Open(ByVal fileName As String) As ArchiveEntry
+    Function Open(ByVal fileName As String) As ZipEntry
 
     ''' <summary>
     '''   Opens an entry for a file given its name.
     ''' </summary>
-    Function Open(ByVal fileName As String, ByVal useFileSystem As Boolean) As ArchiveEntry
+    Function Open(ByVal fileName As String, ByVal useFileSystem As Boolean) As ZipEntry
 
     ''' <summary>
     '''   Creates an entry for the name passed.
     ''' </summary>
-    Function Create(ByVal directoryName As String) As ArchiveEntry
+    Function Create(ByVal directoryName As String) As ZipEntry
 
     ''' <summary>
     '''   Creates an entry for the name passed.
     ''' </summary>
-    Function Create(ByVal directoryName As String, ByVal useFileSystem As Boolean) As ArchiveEntry
+    Function Create(ByVal directoryName As String, ByVal useFileSystem As Boolean) As ZipEntry
 
     ''' <summary>
     '''   Gets the encoder applied to entry names.

@@ -39,7 +39,7 @@ Partial Public Class frmMain
             End If
 
             ' extract the file data.
-            f.dr(DebugFile, _tempPath, String.Empty)
+            Call New FastZip().ExtractZip(DebugFile, _tempPath, String.Empty)
 
             ' load the debug info.
             PopulateFromXml(_tempPath)

@@ -63,7 +63,9 @@ Public Class MainWindowTests
                            Flag("HasResultA").SetValue(main, True)
                            Flag("HasResultB").SetValue(main, True)
                            ' Not an archive: the loader's own error message alone.
-                           Dim data As New DataObject(DataFormats.FileDrop, New String() {Path.GetTempFileName()})
+                           Dim dropped As String = Path.GetTempFileName()
+                           File.WriteAllText(dropped, "not an archive")
+                           Dim data As New DataObject(DataFormats.FileDrop, New String() {dropped})
                            Ui.Raise(main.resultsList, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
 
                            Assert.Equal(1, Ui.Messages.Count)
