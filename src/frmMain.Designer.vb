@@ -297,14 +297,14 @@ Partial Class frmMain
         '
         'openResultAMenu
         '
-        Me.openResultAMenu.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
+        Me.openResultAMenu.Image = My.Resources.ImageOpen
         Me.openResultAMenu.Name = "mnuFile_Load"
         Me.openResultAMenu.Size = New System.Drawing.Size(149, 22)
         Me.openResultAMenu.Text = "&Load Level"
         '
         'openResultBMenu
         '
-        Me.openResultBMenu.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
+        Me.openResultBMenu.Image = My.Resources.ImageOpen
         Me.openResultBMenu.Name = "mnuFile_ListRecentFiles"
         Me.openResultBMenu.Size = New System.Drawing.Size(149, 22)
         Me.openResultBMenu.Text = "Recent Files"
@@ -334,7 +334,7 @@ Partial Class frmMain
         'exportMenu
         '
         Me.exportMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.exportResultAMenu, Me.exportResultBMenu, Me.separator5, Me.exportResultComparisonMenu})
-        Me.exportMenu.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
+        Me.exportMenu.Image = My.Resources.ImageMenu
         Me.exportMenu.Name = "mnuFile_ProgramInformation"
         Me.exportMenu.Size = New System.Drawing.Size(149, 22)
         Me.exportMenu.Text = "Program Information"
@@ -542,7 +542,7 @@ Partial Class frmMain
         '
         'contextExportResultAMenu
         '
-        Me.contextExportResultAMenu.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
+        Me.contextExportResultAMenu.Image = My.Resources.ImageMenu
         Me.contextExportResultAMenu.Name = "lvLevelListMenu_SelectAll"
         Me.contextExportResultAMenu.ShowShortcutKeys = False
         Me.contextExportResultAMenu.Size = New System.Drawing.Size(203, 22)
@@ -550,7 +550,7 @@ Partial Class frmMain
         '
         'contextExportResultBMenu
         '
-        Me.contextExportResultBMenu.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
+        Me.contextExportResultBMenu.Image = My.Resources.ImageMenu
         Me.contextExportResultBMenu.Name = "lvLevelListMenu_SelectNone"
         Me.contextExportResultBMenu.ShowShortcutKeys = False
         Me.contextExportResultBMenu.Size = New System.Drawing.Size(203, 22)
@@ -563,7 +563,7 @@ Partial Class frmMain
         '
         'contextExportResultComparisonMenu
         '
-        Me.contextExportResultComparisonMenu.Image = CType(Resources2.ImageMenu, System.Drawing.Image)
+        Me.contextExportResultComparisonMenu.Image = My.Resources.ImageMenu
         Me.contextExportResultComparisonMenu.Name = "lvLevelListMenu_Refresh"
         Me.contextExportResultComparisonMenu.ShowShortcutKeys = False
         Me.contextExportResultComparisonMenu.Size = New System.Drawing.Size(203, 22)
@@ -981,7 +981,7 @@ Partial Class frmMain
         '
         'openResultAButton
         '
-        Me.openResultAButton.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
+        Me.openResultAButton.Image = My.Resources.ImageOpen
         Me.openResultAButton.Location = New System.Drawing.Point(4, 15)
         Me.openResultAButton.Name = "cmdLevelSavebrowse"
         Me.openResultAButton.Size = New System.Drawing.Size(24, 24)
@@ -1027,7 +1027,7 @@ Partial Class frmMain
         '
         'openResultBButton
         '
-        Me.openResultBButton.Image = CType(Resources2.ImageOpen, System.Drawing.Image)
+        Me.openResultBButton.Image = My.Resources.ImageOpen
         Me.openResultBButton.Location = New System.Drawing.Point(4, 15)
         Me.openResultBButton.Name = "cmdModelSaveBrowse"
         Me.openResultBButton.Size = New System.Drawing.Size(24, 24)
