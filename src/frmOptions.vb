@@ -18,8 +18,7 @@ Public Class frmOptions
     Private Sub frmOptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.OptionsTabs.Select()
 
-        Dim chk As CheckBox = Me.TooltipsCheckBox
-        chk.Checked = _Settings.InfoTooltips
+        Me.TooltipsCheckBox.Checked = _Settings.InfoTooltips
         ' Set the tooltip state directly, because assigning Checked its current value raises no
         ' CheckedChanged event, so the handler would not sync it.
         Me.InfoToolTip.Active = _Settings.InfoTooltips

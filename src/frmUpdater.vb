@@ -11,7 +11,7 @@ Public Class frmUpdater
     Public Shared strOnlineDocumentationURL As String = String.Empty
 
 #Region "Used Strings"
-    Private Shared strNewFileSize As Long = 0
+    Private Shared lngNewFileSize As Long = 0
     Private Shared strNewVersionTitle As String
     Private Shared strNewDownloadURL As String
     Private Shared strNewVersionMoreInfoURL As String
@@ -165,9 +165,9 @@ Public Class frmUpdater
                                 While Not sUpdateSteps(iINFO).StartsWith(ResourceStrings.GetString(2145154763)) And Not sUpdateSteps(iINFO).EndsWith(ResourceStrings.GetString(2145154316))
                                     If sUpdateSteps(iINFO).ToLower.StartsWith(ResourceStrings.GetString(2145144104)) Then
                                         Try
-                                            strNewFileSize = CLng(Replace(sUpdateSteps(iINFO), ResourceStrings.GetString(2145144104), String.Empty, 1, -1, CompareMethod.Text))
+                                            lngNewFileSize = CLng(Replace(sUpdateSteps(iINFO), ResourceStrings.GetString(2145144104), String.Empty, 1, -1, CompareMethod.Text))
                                         Catch ex As Exception
-                                            strNewFileSize = 0
+                                            lngNewFileSize = 0
                                             bFatal = True
                                             Throw New Exception(ResourceStrings.GetString(2145144071) & ex.Message)
                                         End Try
@@ -297,12 +297,12 @@ Public Class frmUpdater
 
             Try
                 Dim info As New System.IO.FileInfo(strNewFileSaveName)
-                If info.Length <> strNewFileSize Then
+                If info.Length <> lngNewFileSize Then
                     Try
                         System.IO.File.Delete(strNewFileSaveName)
                     Catch
                     End Try
-                    MsgBox(ResourceStrings.GetString(2145141568) & strNewFileSize & ResourceStrings.GetString(2145141378) & info.Length & ResourceStrings.GetString(2145141497), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+                    MsgBox(ResourceStrings.GetString(2145141568) & lngNewFileSize & ResourceStrings.GetString(2145141378) & info.Length & ResourceStrings.GetString(2145141497), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
                     Exit Sub
                 Else
                     md5 = MD5CalcFile(strNewFileSaveName)
